@@ -1,0 +1,4 @@
+Partial Class frmFindDownload
+    Inherits System.Windows.Forms.Form
+
+End Class

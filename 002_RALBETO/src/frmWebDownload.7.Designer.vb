@@ -1,0 +1,53 @@
+Partial Class frmWebDownload
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmbKind As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbName As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbMani As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbUn As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbFg As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbCo As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbSh As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbSun As GrapeCity.Win.Input.Combo
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents dgvManiE01 As System.Windows.Forms.DataGridView
+    Friend WithEvents LayoutNoE01 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KinouNoE01 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ErrCodeE01 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KeyNumE01 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MnoE01 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dt_AutoNumE01 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cmbYb As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbTcd As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbTJcd As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbTun As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbYun As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbSScdR04 As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbSSjcdR04 As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbSSjcdR13 As GrapeCity.Win.Input.Combo
+    Friend WithEvents cmbSScdR13 As GrapeCity.Win.Input.Combo
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents TipMsg As GrapeCity.Win.Input.BalloonTip
+    Friend WithEvents LayoutNoR02 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KinouNoR02 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents db_YbCodeR02 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents db_YbNameR02 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents YbCodeR02 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents YbNameR02 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ErrCntR02 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents web_KeyNumR02 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents web_MnoR02 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents web_YbCodeR02 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dt_AutoNumR02 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LayoutNoR19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KinouNoR19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MnoR19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KukanR19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TedinoR19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents db_TcodeR19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents db_TnameR19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TnameR19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TynoR19 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
