@@ -4,7 +4,6 @@
 set -u
 root=$(cd "$(dirname "$0")/.." && pwd)
 cd "$root"
-export MONO_IOMAP=all
 dotnet build tests/RALBETO.Tests/RALBETO.Tests.vbproj -nologo -v q || { echo "0 passed, 1 failed"; exit 1; }
 if [ -f stubs/start.sh ]; then
     bash stubs/start.sh || { echo "0 passed, 1 failed"; exit 1; }
@@ -13,6 +12,7 @@ if [ -z "${DISPLAY:-}" ]; then
     export DISPLAY=:97
     pgrep -f "Xvfb $DISPLAY" >/dev/null || { Xvfb $DISPLAY -screen 0 1280x1024x24 >/dev/null 2>&1 & sleep 2; }
 fi
+source stubs/WinPaths/env.sh || { echo "0 passed, 1 failed"; exit 1; }
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 out=$(mktemp)
 mono "$runner" tests/RALBETO.Tests/bin/Debug/RALBETO.Tests.dll -noshadow -parallel none "$@" 2>&1 | tee "$out"

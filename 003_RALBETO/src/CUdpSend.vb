@@ -227,6 +227,18 @@ Public Class CUdpSend
     ''' Default port, used until SetPort_ reads a positive number from the listener's port file.
     ''' </summary>
     Private m_iPort As Integer = 11000 '125
+    ''' <summary>
+    ''' The address that SendStr sends to: the multicast group above unless a caller points it
+    ''' elsewhere (a run or test on one machine sets 127.0.0.1).
+    ''' </summary>
+    Public Property Address() As String
+        Get
+            Return S_IP
+        End Get
+        Set(ByVal value As String)
+            S_IP = value
+        End Set
+    End Property
     'Windowsメッセージ(イチロー側に通達)
     Public Const WM_USER As Integer = 1024
     ''' <summary>

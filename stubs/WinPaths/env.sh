@@ -1,0 +1,10 @@
+# Stand-in for Windows paths under Mono (see winpaths.c). Sourced before mono runs the program or
+# its tests: builds the library when needed and loads it into every mono started afterwards.
+winpaths_dir=$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)
+winpaths_lib=$winpaths_dir/bin/libwinpaths.so
+if [ ! -f "$winpaths_lib" ] || [ "$winpaths_dir/winpaths.c" -nt "$winpaths_lib" ]; then
+    mkdir -p "$winpaths_dir/bin"
+    gcc -shared -fPIC -O2 -o "$winpaths_lib" "$winpaths_dir/winpaths.c" -ldl || return 1
+fi
+export LD_PRELOAD=$winpaths_lib MONO_IOMAP=all
+export WINPATHS_ROOT=${WINPATHS_ROOT:-/var/lib/winpaths}
