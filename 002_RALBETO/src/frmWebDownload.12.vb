@@ -11,15 +11,6 @@ Partial Public Class frmWebDownload
 
 #Region "Global Variables"
 
-    Private Const WEBDOWN_ERR_R194 As Integer = &H20I                                                                 '2010/05/03 ADD 
-
-    Private Const WEBDOWN_ERR_R195 As Integer = &H40I                                                                 '2010/05/03 ADD 
-
-    '2010/02/03 ADD S-------------------------------------------------------------------------------------------------
-    Private Const WEBDOWN_ERR_R04 As Integer = &H80I
-    Private Const WEBDOWN_ERR_R13 As Integer = &H100I
-    '2010/02/03 ADD E-------------------------------------------------------------------------------------------------
-
     '使用先テーブル情報
 
 #End Region 'Global Variables

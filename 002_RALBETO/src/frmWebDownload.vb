@@ -224,16 +224,6 @@ Partial Public Class frmWebDownload
     Private Const WEBDOWN_KEY_R04 As String = "dt_AutoNumR04"
     Private Const WEBDOWN_KEY_R13 As String = "dt_AutoNumR13"
 
-    'イチローマニフェスト起動チェック用PHPファイル
-    Private Const WEBDOWN_UNICHECK As String = "/ElbezoCheck.php"
-    'QRコード用のボタンを押されたときにアクセスするアドレス
-    Private Const WEBDOWN_QRCODE As String = "https://www3.upload-host.example/test/photoup.php"
-    ''' <summary>
-    ''' The three upload addresses share the same path and differ only in host and scheme, so a
-    ''' change to the path has to be made in all three.
-    ''' </summary>
-    Private Const WEBDOWN_QRCODE_DEVP As String = "https://www4.upload-host.example/test/photoup.php"
-    Private Const WEBDOWN_QRCODE_DEMO As String = "http://www4.upload-host.example/test/photoup.php"
 
     ''' <summary>
     ''' This is a fixed absolute path. Creating a file here fails unless the folder already exists,

@@ -1,0 +1,115 @@
+#!/bin/bash
+# Installs and starts every stand-in the program needs on a new Debian machine (see
+# ../shared/ARCHITECTURE.md and the README). Idempotent: run it again and it only starts what
+# is not running. Each section below is one stand-in: a function and its call line right after
+# it. Add a section by appending a function and one call line.
+set -u
+STUBS_ROOT="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)"
+
+# =====================================================================================
+# Section: web centre (stand-in for the vendor's web centre and JWNET, stubs/WebCenter)
+#          and its FTP server (Debian's vsftpd, user html).
+# Hosts the program names map to 127.0.0.1; a local CA (made here with openssl, trusted
+# through update-ca-certificates, which ca-certificates-mono syncs into Mono's store)
+# signs their certificate. State: /var/lib/webcenter (from stubs/WebCenter/sample.json on
+# first start; delete the folder to start over). Log: /tmp/webcenter.log.
+# =====================================================================================
+WEBCENTER_HOSTS="www.webcenter.example www3.webcenter.example www4.webcenter.example
+ www5.webcenter.example www6.webcenter.example www7.webcenter.example
+ www.portal.example www3.portal.example www5.portal.example www6.portal.example www7.portal.example
+ www.manifest-service.example www4.manifest-service.example
+ www3.datahost.example www4.datahost.example"
+WEBCENTER_ETC=/etc/webcenter
+WEBCENTER_BIN=/opt/webcenter-build/bin/WebCenter/release
+
+webcenter_ftp_pass() {
+    # The FTP password is the placeholder constant WEBDATA_PASS the code sends (Cls_WebData*.vb);
+    # where it stands twice, the typed copy (As String) is the one taken.
+    local defs
+    defs=$(grep -h 'Const WEBDATA_PASS' "$STUBS_ROOT"/../001_RALBETO/src/Cls_WebData*.vb | grep -v "^[[:space:]]*'")
+    { echo "$defs" | grep 'As String' || echo "$defs"; } | head -1 | sed 's/^[^"]*"\([^"]*\)".*/\1/'
+}
+
+webcenter_start() {
+    local need="" p h pass san
+    for p in vsftpd openssl ca-certificates ca-certificates-mono curl; do
+        dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"
+    done
+    if [ -n "$need" ]; then
+        apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y $need
+    fi
+
+    for h in $WEBCENTER_HOSTS; do
+        grep -qE "^127\.0\.0\.1[[:space:]]+(.*[[:space:]])?$h([[:space:]]|\$)" /etc/hosts || echo "127.0.0.1 $h" >> /etc/hosts
+    done
+
+    mkdir -p "$WEBCENTER_ETC"
+    if [ ! -f "$WEBCENTER_ETC/ca.key" ]; then
+        openssl req -x509 -newkey rsa:2048 -nodes -sha256 -days 3650 -subj "/CN=SanpaiWEB stand-in local CA" \
+            -keyout "$WEBCENTER_ETC/ca.key" -out "$WEBCENTER_ETC/ca.crt"
+        rm -f "$WEBCENTER_ETC/server.crt"
+    fi
+    san=$(echo $WEBCENTER_HOSTS | sed 's/\([^ ]*\)/DNS:\1/g; s/ /,/g')
+    if [ ! -f "$WEBCENTER_ETC/server.crt" ] || [ "$(cat "$WEBCENTER_ETC/server.san" 2>/dev/null)" != "$san" ]; then
+        openssl req -newkey rsa:2048 -nodes -sha256 -subj "/CN=www.webcenter.example" \
+            -keyout "$WEBCENTER_ETC/server.key" -out "$WEBCENTER_ETC/server.csr"
+        printf 'subjectAltName=%s\nbasicConstraints=CA:FALSE\nkeyUsage=digitalSignature,keyEncipherment\nextendedKeyUsage=serverAuth\n' "$san" > "$WEBCENTER_ETC/server.ext"
+        openssl x509 -req -sha256 -days 825 -in "$WEBCENTER_ETC/server.csr" -CA "$WEBCENTER_ETC/ca.crt" -CAkey "$WEBCENTER_ETC/ca.key" \
+            -CAcreateserial -extfile "$WEBCENTER_ETC/server.ext" -out "$WEBCENTER_ETC/server.crt"
+        echo "$san" > "$WEBCENTER_ETC/server.san"
+    fi
+    if ! cmp -s "$WEBCENTER_ETC/ca.crt" /usr/local/share/ca-certificates/sanpaiweb-webcenter-ca.crt; then
+        cp "$WEBCENTER_ETC/ca.crt" /usr/local/share/ca-certificates/sanpaiweb-webcenter-ca.crt
+        update-ca-certificates
+    fi
+
+    # FTP: local user html (home /home/html with upload/ and download/), passive mode on 127.0.0.1.
+    pass=$(webcenter_ftp_pass)
+    id html >/dev/null 2>&1 || useradd -m -d /home/html -s /bin/bash html
+    echo "html:$pass" | chpasswd
+    mkdir -p /home/html/upload /home/html/download
+    chown html:html /home/html /home/html/upload /home/html/download
+    cat > /etc/vsftpd.conf <<'CONF'
+listen=YES
+listen_ipv6=NO
+background=YES
+anonymous_enable=NO
+local_enable=YES
+write_enable=YES
+chmod_enable=YES
+local_umask=000
+file_open_mode=0666
+chroot_local_user=NO
+pasv_enable=YES
+pasv_address=127.0.0.1
+pasv_min_port=40000
+pasv_max_port=40100
+connect_from_port_20=NO
+seccomp_sandbox=NO
+secure_chroot_dir=/var/run/vsftpd/empty
+pam_service_name=vsftpd
+xferlog_enable=YES
+vsftpd_log_file=/tmp/vsftpd.log
+CONF
+    mkdir -p /var/run/vsftpd/empty
+    if ! (exec 3<>/dev/tcp/127.0.0.1/21) 2>/dev/null; then
+        /usr/sbin/vsftpd /etc/vsftpd.conf
+    fi
+
+    # The web centre: built outside the repo (/opt/webcenter-build), started in the background
+    # (pid in /tmp/webcenter.pid; kill it and run this again to restart after a change).
+    if ! curl -s -o /dev/null -d " " https://www.webcenter.example/SystemTime.php; then
+        dotnet build "$STUBS_ROOT/WebCenter/WebCenter.vbproj" -c Release --artifacts-path /opt/webcenter-build -nologo -v q
+        WEBCENTER_CERT="$WEBCENTER_ETC/server.crt" WEBCENTER_KEY="$WEBCENTER_ETC/server.key" \
+        WEBCENTER_FTP_ROOT=/home/html WEBCENTER_FTP_USER=html WEBCENTER_FTP_PASS="$pass" \
+            nohup dotnet "$WEBCENTER_BIN/WebCenter.dll" > /tmp/webcenter.log 2>&1 &
+        echo $! > /tmp/webcenter.pid
+        for p in $(seq 1 60); do
+            curl -s -o /dev/null -d " " https://www.webcenter.example/SystemTime.php && break
+            sleep 1
+        done
+    fi
+    curl -s -d " " https://www.webcenter.example/SystemTime.php >/dev/null || { echo "web centre did not start (see /tmp/webcenter.log)" >&2; return 1; }
+    echo "web centre: $(curl -s -d ' ' https://www.webcenter.example/SystemTime.php) (Japan time)"
+}
+webcenter_start
