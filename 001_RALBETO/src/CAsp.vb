@@ -8,6 +8,21 @@ Imports RALBETO.dsAspData
 Public Class CAsp
 
     ''' <summary>
+    ''' GetM01 の取得項目（CWebUtl の ASP_M01_* に続く番号）
+    ''' </summary>
+    Public Enum CNS_M01 As Integer
+        jw_news = 26        ' 個別建廃フラグ
+    End Enum
+
+    ''' <summary>
+    ''' GetM06 の取得項目（CWebUtl の ASP_M06_CO / ASP_M06_SH と同じ番号）
+    ''' </summary>
+    Public Enum CNS_M06 As Integer
+        jw_cocode = 31      ' 会社コード（co_code1）
+        jw_shisetuno = 32   ' 施設番号（sh_code1）
+    End Enum
+
+    ''' <summary>
     ''' Returns one column of the shipper row for code iHcd. Selectors 2 to 6 give name, adr1, adr2,
     ''' y_no and tel, 21 gives EDI_NO, and 23 to 25 give flags. Selector 1 falls to Case Else here.
     ''' A missing row returns "".
@@ -90,6 +105,12 @@ Public Class CAsp
                         sRet = "0"
                     Else
                         sRet = rsAsp(0).mani_kbn.ToString
+                    End If
+                Case CNS_M01.jw_news     ' 個別建廃フラグ（列がない場合は "0"）
+                    If rsAsp.Columns.Contains("jw_news") = False OrElse rsAsp(0).IsNull("jw_news") Then
+                        sRet = "0"
+                    Else
+                        sRet = CInt(rsAsp(0)("jw_news")).ToString
                     End If
                 Case Else
                     sRet = ""

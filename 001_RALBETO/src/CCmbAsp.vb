@@ -122,6 +122,34 @@ Public Class CCmbAsp
         End Using
     End Sub
 
+    ''' <summary>
+    ''' 種類（品名基本マスタ m101）をコンボボックスにセットする
+    ''' </summary>
+    Shared Sub Kind(ByRef pCmb As GrapeCity.Win.Input.Combo)
+        Using tA As New dsAspComboTableAdapters.m101TableAdapter
+            With pCmb
+                .DataSource = tA.GetData()
+                .ValueMember = "code"
+                .DisplayMember = "name"
+                .DescriptionMember = "name"
+            End With
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' 種類 iKcd の名称（品名マスタ m102）をコンボボックスにセットする
+    ''' </summary>
+    Shared Sub Nam(ByRef pCmb As GrapeCity.Win.Input.Combo, ByVal iKcd As Integer)
+        Using tA As New dsAspComboTableAdapters.m102TableAdapter
+            With pCmb
+                .DataSource = tA.GetDataByCombo(iKcd)
+                .ValueMember = "code"
+                .DisplayMember = "name"
+                .DescriptionMember = "name"
+            End With
+        End Using
+    End Sub
+
     Shared Sub m11(ByRef pCmb As GrapeCity.Win.Input.Combo)
         Using tA As New dsAspComboTableAdapters.m11TableAdapter
             With pCmb

@@ -26,15 +26,15 @@ Partial Public Class Cls_WebData
 
     Private Const WEBDATA_SVRURL = "https://www.webcenter.example/usesvr.php"
     Private Const WEBDATA_SVRURL3 = "https://www.webcenter.example/usesvr.php"
-    Private Const WEBDATA_SVRDEMO = "http://www4.webcenter.example/usesvr.php"
-    Private Const WEBDATA_SVRDEVP = "https://www4.webcenter.example/usesvr.php"
+    'Private Const WEBDATA_SVRDEMO = "http://www4.webcenter.example/usesvr.php"
+    'Private Const WEBDATA_SVRDEVP = "https://www4.webcenter.example/usesvr.php"
     Private Const WEBDATA_SVRURL5 = "https://www5.webcenter.example/usesvr.php"
     Private Const WEBDATA_SVRURL6 = "https://www6.webcenter.example/usesvr.php"
     Private Const WEBDATA_SVRURL7 = "https://www7.webcenter.example/usesvr.php"
 
     'ログインユーザ（ＡＳＰ固定）
     'ログインパスワード（ＡＳＰ固定）
-    Private Const WEBDATA_PASS = "<FTP_PASSWORD>"
+    'Private Const WEBDATA_PASS = "<FTP_PASSWORD>"
 
     '廃棄物情報・大項目コード
     Private Const WEBDATA_CNST = 1

@@ -52,7 +52,7 @@ Public Class frmAllUpload
 #End Region
 
     Private Sub frmAllUpload_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        Dim cFormSize As New CFormPos
+        Dim cFormSize As New CFormPosEx
 
         ' Saves the position and size before the form is disposed below.
         Call cFormSize.Save(Me)
@@ -90,7 +90,7 @@ Public Class frmAllUpload
 
         Call SetLabel_()
 
-        Dim cFormSize As New CFormPos
+        Dim cFormSize As New CFormPosEx
 
         If cFormSize.Move(Me) = False Then
             ' サイズを移動できなければ、中央へ

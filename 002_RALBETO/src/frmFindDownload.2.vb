@@ -64,7 +64,7 @@ Partial Public Class frmFindDownload
 
         ' The saved position is applied after ReadPara; if none is found, the window is centred
         ' instead.
-        Dim FormPos As New CFormPos
+        Dim FormPos As New CFormPosEx
         FormPos.NoSize = True
 
         '前回保存した位置にウィンドウを移動する
@@ -78,7 +78,7 @@ Partial Public Class frmFindDownload
     Private Sub frmFindDownload_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
 
         ' Position is saved on every close, including Cancel and the window's close box.
-        Dim FormPos As New CFormPos
+        Dim FormPos As New CFormPosEx
 
         FormPos.Save(Me)
 

@@ -46,7 +46,7 @@ Partial Public Class frmHimoFind
     'フォームを閉じる時
     '---------------------
     Private Sub frmHimoFind_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Dim cPos As New CFormPos     'コントロールの設定（位置、サイズ）
+        Dim cPos As New CFormPosEx     'コントロールの設定（位置、サイズ）
 
         ' Search settings are saved only if a search ran in this session. Load clears m_bFind
         ' after restoring the saved settings, so just opening and closing the dialog writes
@@ -69,7 +69,7 @@ Partial Public Class frmHimoFind
     'DIFINE  :フォームロード時
     '----------------------------------------------------------------------------------
     Private Sub frmHimoFind_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim cPos As New CFormPos     'コントロールの設定（位置、サイズ）
+        Dim cPos As New CFormPosEx     'コントロールの設定（位置、サイズ）
 
         ' m_bOpen stays False while the combos are filled and the window is placed, so the
         ' SelectedIndexChanged handlers exit early and do not refill name fields or cmbJcode in

@@ -53,7 +53,7 @@ Public Class frmHimoUp
             End If
         End If
 
-        Dim os As New CFormPos
+        Dim os As New CFormPosEx
 
         os.Save(Me)
         ' m_cWeb exists only after Load, so closing a form that never loaded would fail here.
@@ -68,7 +68,7 @@ Public Class frmHimoUp
         m_cWeb = New Cls_WebData(m_iWeb)
         Me.Text = Me.Text & CWebUtl.SystemTitle(m_cWeb.AspKbn)
 
-        Dim os As New CFormPos
+        Dim os As New CFormPosEx
 
         If os.Move(Me) = False Then
             os.CenterWindow(Me)

@@ -170,7 +170,7 @@ Public Class frmPrintPreviewSO
 
         Call MakeEvents_()      'イベントハンドラ生成
 
-        With New CFormPos
+        With New CFormPosEx
             If .Move(Me) = False Then
                 .CenterWindow(Me)
             End If

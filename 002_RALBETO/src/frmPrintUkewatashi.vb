@@ -143,7 +143,7 @@ Public Class frmPrintUkewatashi
         Call DoPrintPreview_()
         Call SetPdfButton_()
 
-        Dim ofp As New CFormPos
+        Dim ofp As New CFormPosEx
 
         If ofp.Move(Me) = False Then
             'フォームを画面の中央に
@@ -152,7 +152,7 @@ Public Class frmPrintUkewatashi
     End Sub
 
     Private Sub frmPrintUkewatashi_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Closed
-        Dim ofp As New CFormPos
+        Dim ofp As New CFormPosEx
         ofp.Save(Me)
         Me.Dispose()
         Me.Dispose()

@@ -44,7 +44,7 @@ Public Class frmRealtime
         If (Not m_frmDown Is Nothing) AndAlso (Not m_frmDown.IsDisposed) Then
             m_frmDown.Dispose()
         End If
-        Call (New CFormPos).Save(Me)
+        Call (New CFormPosEx).Save(Me)
         ' m_cWeb is created in Load, so this line relies on Load having run.
         m_cWeb.Dispose()
         MyBase.Dispose()
@@ -55,7 +55,7 @@ Public Class frmRealtime
     '--------------------------------------------------------
     '----------------------------------
     Private Sub frmManiReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim cFP As CFormPos
+        Dim cFP As CFormPosEx
         ' m_iWeb must be set through SetWebKbn before the form loads, because it is read only here
         ' to create m_cWeb.
         m_cWeb = New Cls_WebData(m_iWeb)
@@ -63,7 +63,7 @@ Public Class frmRealtime
         ' コンボ設定
         Call SetComboKing.Bsec(cmbBumon)
 
-        cFP = New CFormPos()
+        cFP = New CFormPosEx()
         If (Not cFP.Move(Me)) Then
             Call cFP.CenterWindow(Me, Nothing, 0, 0)
         End If

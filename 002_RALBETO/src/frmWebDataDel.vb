@@ -29,7 +29,7 @@ Public Class frmWebDataDel
 
     Private Sub frmUseDataDel_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         m_cWeb.Dispose()
-        Dim cFormPos As New CFormPos
+        Dim cFormPos As New CFormPosEx
         cFormPos.Save(Me)
         MyBase.Dispose()
     End Sub
@@ -41,7 +41,7 @@ Public Class frmWebDataDel
 
         Me.Text &= CWebUtl.SystemTitle(m_cWeb.AspKbn)
 
-        Dim cFormPos As New CFormPos
+        Dim cFormPos As New CFormPosEx
         If cFormPos.Move(Me) = False Then
             cFormPos.CenterWindow(Me, Nothing, 0, 0)
         End If

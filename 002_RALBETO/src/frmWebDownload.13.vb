@@ -353,12 +353,12 @@ Partial Public Class frmWebDownload
         If m_bEnv Then
             Using ta As New dsSanpaiWEBTableAdapters.QueriesTableAdapterUpdateDB
                 Try
-                    If Cls_Data.CSmsdb.IsExistsField("m02", {"jw_name", "jw_zip", "jw_adr1", "jw_adr2", "jw_adr3", "jw_adr4", "jw_tel"}) Then
+                    If CSmsdb.IsExistsField("m02", {"jw_name", "jw_zip", "jw_adr1", "jw_adr2", "jw_adr3", "jw_adr4", "jw_tel"}) Then
                         If Not drR18.Isdb_HcodeNull AndAlso Not drR18.Isdb_JcodeNull Then
                             ta.UpdateQueryM02Jwnet(drR18.Jname, drR18.Jyno, drR18.Jadr1, drR18.Jadr2, drR18.Jadr3, drR18.Jadr4, drR18.Jtel, drR18.db_Hcode, drR18.db_Jcode)
                         End If
                     End If
-                    If Cls_Data.CSmsdb.IsExistsField("m06", {"jw_name", "jw_zip", "jw_adr1", "jw_adr2", "jw_adr3", "jw_adr4", "jw_tel"}) Then
+                    If CSmsdb.IsExistsField("m06", {"jw_name", "jw_zip", "jw_adr1", "jw_adr2", "jw_adr3", "jw_adr4", "jw_tel"}) Then
                         If Not drR18.Isdb_ScodeNull AndAlso Not drR18.Isdb_SJcodeNull Then
                             ta.UpdateQueryM06Jwnet(drR18.SJname, drR18.SJyno, drR18.SJadr1, drR18.SJadr2, drR18.SJadr3, drR18.SJadr4, drR18.SJtel, drR18.db_Scode, drR18.db_SJcode)
                         End If
@@ -650,7 +650,7 @@ Partial Public Class frmWebDownload
             '10/30 フラグごとに処理実行
             'マスタ送信処理追加 
             '=========================================================
-            If m_bEnv AndAlso Cls_Data.CSmsdb.IsExistsField("m06", {"jw_name", "jw_zip", "jw_adr1", "jw_adr2", "jw_adr3", "jw_adr4", "jw_tel"}) Then
+            If m_bEnv AndAlso CSmsdb.IsExistsField("m06", {"jw_name", "jw_zip", "jw_adr1", "jw_adr2", "jw_adr3", "jw_adr4", "jw_tel"}) Then
                 Using ta As New dsSanpaiWEBTableAdapters.QueriesTableAdapterUpdateDB
                     Try
                         If Not dtR13Row.Isdb_SScodeNull AndAlso Not dtR13Row.Isdb_SSjcodeNull Then

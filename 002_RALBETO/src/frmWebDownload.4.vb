@@ -140,7 +140,7 @@ Partial Public Class frmWebDownload
         cDgv.SaveCell(Me, Me.dgvManiR32)
         cDgv.SaveCell(Me, Me.dgvManiE01)
 
-        Dim cForm As New CFormPos
+        Dim cForm As New CFormPosEx
         ' フォーム個別処理を行う
         cForm.Save(Me)
 
@@ -316,7 +316,7 @@ Partial Public Class frmWebDownload
 
             Rem フォームの位置
             Dim iRet As Boolean = False
-            Dim cForm As New CFormPos
+            Dim cForm As New CFormPosEx
             'フォーム個別処理を行う
             iRet = cForm.Move(Me)
 

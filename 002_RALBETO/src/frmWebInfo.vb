@@ -62,7 +62,7 @@ Public Class frmWebInfo
     Private Sub frmWebInfo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         ' フォームの座標を保持
-        Dim cFrmPos As New CFormPos
+        Dim cFrmPos As New CFormPosEx
         cFrmPos.Save(Me)
         ' Web共通クラスを破棄する
         m_cWeb.Dispose()
@@ -94,7 +94,7 @@ Public Class frmWebInfo
         btnInsert.PerformClick()
 
         ' フォームの座標を設定
-        Dim cFrmPos As New CFormPos
+        Dim cFrmPos As New CFormPosEx
         With cFrmPos
             If (.Move(Me) = False) Then
                 ' Used when no saved position can be applied.

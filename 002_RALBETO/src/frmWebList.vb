@@ -85,7 +85,7 @@ Public Class frmWebList
             File.Delete("C:\Soft\RALBETO\Dat\Web\YoyakuList.dat")
         End If
 
-        Dim cFpos As New CFormPos
+        Dim cFpos As New CFormPosEx
         cFpos.Save(Me)
         ' Relies on Load having created m_cWeb.
         m_cWeb.Dispose()
@@ -109,7 +109,7 @@ Public Class frmWebList
         SetCombo_()
 
         ' Restores the position saved on close; if none can be applied the form is centred.
-        With New CFormPos
+        With New CFormPosEx
             If Not .Move(Me) Then
                 .CenterWindow(Me, Nothing, 0, 0)
             End If

@@ -112,7 +112,7 @@ Public Class frmWebNotice
 
         ' The position saved here is what CFormPos.Move restores in Load the next time the screen
         ' opens.
-        Dim cFrmP As New CFormPos
+        Dim cFrmP As New CFormPosEx
         cFrmP.Save(Me)
         m_cWeb.Dispose()
         MyBase.Dispose()
@@ -133,7 +133,7 @@ Public Class frmWebNotice
         SetBalloonTipInfo_()
 
         ' Move returns False when there is no saved position, and the window is centred instead.
-        Dim dlg As New CFormPos()                   '画面表示位置の調整
+        Dim dlg As New CFormPosEx()                   '画面表示位置の調整
         If Not dlg.Move(Me) Then                    '    〃
             dlg.CenterWindow(Me, Nothing, 0, 0)     '   〃
         End If                                      '   〃

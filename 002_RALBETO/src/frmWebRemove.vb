@@ -123,7 +123,7 @@ Public Class frmWebRemove
     ''' <param name="e">イベント一覧(マウス位置、クリック有無、ホイールの回転数等)</param>
     ''' <remarks></remarks>
     Private Sub frmWebList_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Dim pos As New CFormPos                                                 ' フォーム座標クラス
+        Dim pos As New CFormPosEx                                                 ' フォーム座標クラス
         Dim path As String                                                      ' Ｗｅｂ検索結果ファイルパス
 
         ' This fixed path is the same file that SetDataRead_ reads, so the list is removed when
@@ -146,7 +146,7 @@ Public Class frmWebRemove
     ''' <param name="e">イベント一覧(マウス位置、クリック有無、ホイールの回転数等)</param>
     ''' <remarks></remarks>
     Private Sub frmWebList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim pos As New CFormPos                                                 ' フォーム座標クラス
+        Dim pos As New CFormPosEx                                                 ' フォーム座標クラス
 
         m_cWeb = New Cls_WebData(m_iWeb)
         ' m_iKind 0 is the bulk-cancel screen. Any other value reuses the form as a read-only

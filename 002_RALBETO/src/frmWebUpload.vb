@@ -42,7 +42,7 @@ Public Class frmWebUpload
     End Property
     'フォームクローズ
     Private Sub frmAllUpload_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
-        Dim cls As CFormPos = New CFormPos
+        Dim cls As CFormPosEx = New CFormPosEx
 
         ' Saves the position on close so that Load can restore it through cls.Move.
         cls.Save(Me)
@@ -60,7 +60,7 @@ Public Class frmWebUpload
     End Sub
     'フォームロード
     Private Sub frmAllUpload_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim cls As CFormPos = New CFormPos
+        Dim cls As CFormPosEx = New CFormPosEx
 
         m_cWeb = New Cls_WebData(m_iWeb)
         ' The designer title gets a suffix chosen by the AspKbn of the Cls_WebData just created.
