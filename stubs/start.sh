@@ -113,3 +113,97 @@ CONF
     echo "web centre: $(curl -s -d ' ' https://www.webcenter.example/SystemTime.php) (Japan time)"
 }
 webcenter_start
+
+# =====================================================================================
+# Section: SQL Server (stand-in for Microsoft SQL Server, stubs/SqlServer): a TDS 7.4 front
+#          end on 127.0.0.1:1433 in front of Debian's MariaDB (lower_case_table_names=1).
+# The MariaDB login is the SQL login of app.config (User ID / Password); the schema ralbeto is
+# a MariaDB database. When that database is new, 002_RALBETO/src/Database/ralbeto.sql and then
+# stubs/SqlServer/sample.sql (each if present) are applied through the stand-in's tool mode;
+# when either file changes, or with SQLSERVER_FRESH=1, the database is made again from them.
+# Log: /tmp/sqlserver.log.
+# =====================================================================================
+SQLSERVER_PORT=1433
+SQLSERVER_CNF=/etc/mysql/mariadb.conf.d/90-sanpaiweb.cnf
+SQLSERVER_BIN=/opt/sqlserver-build/bin/SqlServer/release
+SQLSERVER_SCHEMA="$STUBS_ROOT/../002_RALBETO/src/Database/ralbeto.sql"
+SQLSERVER_SAMPLE="$STUBS_ROOT/SqlServer/sample.sql"
+SQLSERVER_SUM=/var/lib/sanpaiweb/ralbeto.sha256
+
+sqlserver_login() {
+    # "USER PASSWORD" from the connection string in app.config (fallback: the values it names).
+    local cs user pass
+    cs=$(grep -o 'Data Source=127\.0\.0\.1,1433;[^"<]*' "$STUBS_ROOT/../002_RALBETO/src/app.config" 2>/dev/null | head -1)
+    user=$(echo "$cs" | sed -n 's/.*User ID=\([^;]*\).*/\1/p')
+    pass=$(echo "$cs" | sed -n 's/.*Password=\([^;]*\).*/\1/p')
+    echo "${user:-sa} ${pass:-Ralbeto#2026}"
+}
+
+sqlserver_port_open() {
+    (exec 3<>/dev/tcp/127.0.0.1/"$1") 2>/dev/null
+}
+
+sqlserver_start() {
+    local login user pass p sum
+    login=$(sqlserver_login); user=${login%% *}; pass=${login#* }
+
+    # MariaDB: the setting goes in before the package first initialises its data directory.
+    mkdir -p "$(dirname "$SQLSERVER_CNF")"
+    printf '[mysqld]\nlower_case_table_names = 1\n' > "$SQLSERVER_CNF"
+    if ! dpkg -s mariadb-server >/dev/null 2>&1; then
+        apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y mariadb-server
+    fi
+    [ -d /var/lib/mysql/mysql ] || mariadb-install-db --user=mysql --datadir=/var/lib/mysql >/tmp/mariadb-install.log 2>&1
+    if [ "$(mariadb -N -e 'SELECT @@lower_case_table_names' 2>/dev/null)" != "1" ]; then
+        mariadb -e 'SELECT 1' >/dev/null 2>&1 && service mariadb stop
+        service mariadb start || { mkdir -p /run/mysqld && chown mysql:mysql /run/mysqld && (mysqld_safe --user=mysql >/tmp/mariadb.log 2>&1 &); }
+        for p in $(seq 1 30); do
+            mariadb -e 'SELECT 1' >/dev/null 2>&1 && break
+            sleep 1
+        done
+    fi
+    [ "$(mariadb -N -e 'SELECT @@lower_case_table_names' 2>/dev/null)" = "1" ] || { echo "MariaDB did not start with lower_case_table_names=1" >&2; return 1; }
+
+    # The SQL login of app.config, as a MariaDB user (the stand-in logs in with it).
+    for h in localhost 127.0.0.1; do
+        mariadb -e "CREATE USER IF NOT EXISTS '$user'@'$h' IDENTIFIED BY '$pass'; ALTER USER '$user'@'$h' IDENTIFIED BY '$pass'; GRANT ALL PRIVILEGES ON *.* TO '$user'@'$h' WITH GRANT OPTION;"
+    done
+
+    # The stand-in: built outside the repo (/opt/sqlserver-build), started in the background
+    # (pid in /tmp/sqlserver.pid; kill it and run this again to restart after a change).
+    if ! sqlserver_port_open "$SQLSERVER_PORT" || [ ! -f "$SQLSERVER_BIN/SqlServer.dll" ]; then
+        dotnet build "$STUBS_ROOT/SqlServer/SqlServer.vbproj" -c Release --artifacts-path /opt/sqlserver-build -nologo -v q || return 1
+    fi
+    if ! sqlserver_port_open "$SQLSERVER_PORT"; then
+        nohup dotnet "$SQLSERVER_BIN/SqlServer.dll" --port "$SQLSERVER_PORT" --mariadb "Server=127.0.0.1;Port=3306" > /tmp/sqlserver.log 2>&1 &
+        echo $! > /tmp/sqlserver.pid
+        for p in $(seq 1 60); do
+            sqlserver_port_open "$SQLSERVER_PORT" && break
+            sleep 1
+        done
+    fi
+    sqlserver_port_open "$SQLSERVER_PORT" || { echo "SQL Server stand-in did not start (see /tmp/sqlserver.log)" >&2; return 1; }
+
+    # Schema and sample data, when the database is new. A database made from other versions of
+    # these files (checksum in $SQLSERVER_SUM), or SQLSERVER_FRESH=1, makes it new again.
+    sum=$(cat "$SQLSERVER_SCHEMA" "$SQLSERVER_SAMPLE" 2>/dev/null | sha256sum | cut -d' ' -f1)
+    if [ -n "$(mariadb -N -e "SHOW DATABASES LIKE 'ralbeto'")" ] && [ -f "$SQLSERVER_SCHEMA" ] &&
+       { [ "${SQLSERVER_FRESH:-0}" = 1 ] || { [ -f "$SQLSERVER_SUM" ] && [ "$(cat "$SQLSERVER_SUM")" != "$sum" ]; }; }; then
+        echo "database ralbeto is made again from $SQLSERVER_SCHEMA"
+        mariadb -e 'DROP DATABASE ralbeto'
+    fi
+    if [ -z "$(mariadb -N -e "SHOW DATABASES LIKE 'ralbeto'")" ] && [ -f "$SQLSERVER_SCHEMA" ]; then
+        mariadb -e 'CREATE DATABASE ralbeto CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci'
+        for f in "$SQLSERVER_SCHEMA" "$SQLSERVER_SAMPLE"; do
+            [ -f "$f" ] || continue
+            if ! dotnet "$SQLSERVER_BIN/SqlServer.dll" --apply "$f" --user "$user" --password "$pass"; then
+                echo "applying $f failed; database ralbeto dropped so that the next run tries again" >&2
+                mariadb -e 'DROP DATABASE ralbeto'
+                return 1
+            fi
+        done
+        mkdir -p "$(dirname "$SQLSERVER_SUM")" && echo "$sum" > "$SQLSERVER_SUM"
+    fi
+    echo "SQL Server stand-in: 127.0.0.1,$SQLSERVER_PORT (MariaDB $(mariadb -N -e 'SELECT VERSION()'))"
+}
+sqlserver_start

@@ -26,6 +26,18 @@ Module Program
     ''' </summary>
     Private Function NewScreen_(ByVal sScreen As String, ByVal iKbn As Integer) As Form
         Select Case sScreen.ToLower()
+            Case "realtime" : Return New frmRealtime With {.SetWebKbn = iKbn, .SetUserID = My.Settings.UserID}
+            Case "webdownload" : Return New frmWebDownload With {.SetWebKbn = iKbn, .SetUserID = My.Settings.UserID}
+            Case "webdownloadex" : Return New frmWebDownloadEx With {.SetWebKbn = iKbn, .SetUserID = My.Settings.UserID}
+            Case "weblist" : Return New frmWebList With {.SetWebKbn = iKbn, .SetUserID = My.Settings.UserID}
+            Case "webremove" : Return New frmWebRemove With {.SetWebKbn = iKbn, .SetUserID = My.Settings.UserID}
+            Case "webnotice" : Return New frmWebNotice With {.SetWebKbn = iKbn, .SetUserID = My.Settings.UserID}
+            Case "himoup" : Return New frmHimoUp With {.SetWebKbn = iKbn, .SetUserID = My.Settings.UserID}
+            Case "webdatadel" : Return New frmWebDataDel With {.SetWebKbn = iKbn, .SetUserID = My.Settings.UserID}
+            Case "allupload" : Return New frmAllUpload With {.SetWebKbn = iKbn, .SetUserID = My.Settings.UserID}
+            Case "webupload" : Return New frmWebUpload With {.SetWebKbn = iKbn, .SetUserID = My.Settings.UserID}
+            Case "webinfo" : Return New frmWebInfo With {.SetWebKbn = iKbn, .SetUserID = My.Settings.UserID}
+            Case "websetting" : Return New frmWebSetting With {.SetUserID = My.Settings.UserID}
         End Select
         Return Nothing
     End Function

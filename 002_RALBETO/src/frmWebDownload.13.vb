@@ -339,7 +339,7 @@ Partial Public Class frmWebDownload
         If dr.Iscom_bikou5Null Then dr.com_bikou5 = ""
 
         ' The lock date is 180 days after TourokuDay, which must be a numeric yyyymmdd value.
-        dr.lock_date = DateAdd(DateInterval.Day, 180, CInt(drR18.TourokuDay).ToString("0000/00/00"))
+        dr.lock_date = DateAdd(DateInterval.Day, 180, CDate(CInt(drR18.TourokuDay).ToString("0000/00/00")))
 
         '取得したデータから最終的に作成していく。いくらなんでも量多すぎ。
         If dr.Ism01mailNull Then dr.m01mail = "" '備考１（物理メールアドレスTEL)

@@ -234,7 +234,7 @@ Public Class frmWebDownloadEx
 
         ' Registration date (yyyymmdd) plus 180 days; for example, 20180101 gives a lock date of
         ' 2018/06/30.
-        dr.lock_date = DateAdd(DateInterval.Day, 180, CInt(drR18.TourokuDay).ToString("0000/00/00"))
+        dr.lock_date = DateAdd(DateInterval.Day, 180, CDate(CInt(drR18.TourokuDay).ToString("0000/00/00")))
 
         If dr.Ism01mailNull Then dr.m01mail = ""
         If dr.Ishimo_bikouNull Then dr.himo_bikou = ""
