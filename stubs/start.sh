@@ -207,3 +207,54 @@ sqlserver_start() {
     echo "SQL Server stand-in: 127.0.0.1,$SQLSERVER_PORT (MariaDB $(mariadb -N -e 'SELECT VERSION()'))"
 }
 sqlserver_start
+
+# =====================================================================================
+# Section: printer (Debian's CUPS with the cups-pdf printer "PDF" as the default printer;
+#          printed pages land as PDF files in /var/spool/cups-pdf/ANONYMOUS or ~/PDF).
+# =====================================================================================
+printer_start() {
+    local need="" p
+    for p in cups printer-driver-cups-pdf ghostscript; do
+        dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"
+    done
+    if [ -n "$need" ]; then
+        apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y $need || return 1
+    fi
+    if ! lpstat -r 2>/dev/null | grep -q "is running"; then
+        (service cups start || /usr/sbin/cupsd) >/dev/null 2>&1
+        for p in $(seq 1 20); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 1; done
+    fi
+    lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd || return 1
+    lpadmin -d PDF
+    echo "printer: $(lpstat -d)"
+}
+printer_start
+
+# =====================================================================================
+# Section: browser (stand-in for Microsoft Edge, stubs/Browser): xdg-open hands
+#          microsoft-edge: URLs to stubs/Browser/microsoft-edge, which fetches the page from the
+#          web centre stand-in into /tmp/browser. The key that tells the program Edge is there
+#          is made in Mono's registry.
+# =====================================================================================
+browser_start() {
+    dpkg -s xdg-utils >/dev/null 2>&1 || DEBIAN_FRONTEND=noninteractive apt-get install -y xdg-utils || return 1
+    install -m 755 "$STUBS_ROOT/Browser/microsoft-edge" /usr/local/bin/microsoft-edge
+    mkdir -p ~/.local/share/applications
+    cp "$STUBS_ROOT/Browser/microsoft-edge.desktop" ~/.local/share/applications/
+    xdg-mime default microsoft-edge.desktop x-scheme-handler/microsoft-edge
+    mkdir -p ~/.mono/registry/CurrentUser/"software/classes/local settings/software/microsoft/windows/currentversion/appmodel/systemappdata/microsoft.microsoftedge_8wekyb3d8bbwe"
+    echo "browser: $(xdg-mime query default x-scheme-handler/microsoft-edge)"
+}
+browser_start
+
+# =====================================================================================
+# Section: Windows paths under Mono (stubs/WinPaths): builds the library that
+#          stubs/WinPaths/env.sh loads, and the folders the program expects under C:\Soft.
+# =====================================================================================
+winpaths_start() {
+    source "$STUBS_ROOT/WinPaths/env.sh" || return 1
+    mkdir -p "$WINPATHS_ROOT"/c/Soft/RALBETO/Dat/{Web,Setting,Log/Asp,Log/Sys}
+    unset LD_PRELOAD
+    echo "windows paths: C:\\ = $WINPATHS_ROOT/c"
+}
+winpaths_start
