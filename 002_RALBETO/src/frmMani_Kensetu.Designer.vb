@@ -26,9 +26,6 @@ Partial Class frmMani_Kensetu
         '
         'frmMani_Kensetu
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(703, 452)
         Me.Name = "frmMani_Kensetu"
         Me.Text = "マニフェスト入力（建設混合）"
         Me.ResumeLayout(False)

@@ -26,9 +26,6 @@ Partial Class frmMani_Tumikae
         '
         'frmMani_Tumikae
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(703, 452)
         Me.Name = "frmMani_Tumikae"
         Me.Text = "マニフェスト入力（積替保管）"
         Me.ResumeLayout(False)

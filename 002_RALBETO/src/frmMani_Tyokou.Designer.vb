@@ -26,9 +26,6 @@ Partial Class frmMani_Tyokou
         '
         'frmMani_Tyokou
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(703, 452)
         Me.Name = "frmMani_Tyokou"
         Me.Text = "マニフェスト入力（直行）"
         Me.ResumeLayout(False)

@@ -26,9 +26,6 @@ Partial Class frmMaster_M02
         '
         'frmMaster_M02
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(530, 266)
         Me.Name = "frmMaster_M02"
         Me.Text = "排出事業場マスタ"
         Me.ResumeLayout(False)

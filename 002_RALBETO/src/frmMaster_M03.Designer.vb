@@ -26,9 +26,6 @@ Partial Class frmMaster_M03
         '
         'frmMaster_M03
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(530, 266)
         Me.Name = "frmMaster_M03"
         Me.Text = "運搬受託者マスタ"
         Me.ResumeLayout(False)

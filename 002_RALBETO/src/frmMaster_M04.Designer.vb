@@ -26,9 +26,6 @@ Partial Class frmMaster_M04
         '
         'frmMaster_M04
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(530, 266)
         Me.Name = "frmMaster_M04"
         Me.Text = "積替保管場所マスタ"
         Me.ResumeLayout(False)

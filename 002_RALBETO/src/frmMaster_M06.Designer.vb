@@ -26,9 +26,6 @@ Partial Class frmMaster_M06
         '
         'frmMaster_M06
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(530, 266)
         Me.Name = "frmMaster_M06"
         Me.Text = "処分事業場マスタ"
         Me.ResumeLayout(False)
