@@ -249,9 +249,15 @@ browser_start
 
 # =====================================================================================
 # Section: Windows paths under Mono (stubs/WinPaths): builds the library that
-#          stubs/WinPaths/env.sh loads, and the folders the program expects under C:\Soft.
+#          stubs/WinPaths/env.sh loads, and the folders the program expects under C:\Soft;
+#          the Japanese locale that env.sh sets.
 # =====================================================================================
 winpaths_start() {
+    # The program's text handling (VB's Asc, Shift-JIS) expects a Japanese system: ja_JP.UTF-8.
+    if ! locale -a 2>/dev/null | grep -qi '^ja_JP.utf8$'; then
+        dpkg -s locales >/dev/null 2>&1 || DEBIAN_FRONTEND=noninteractive apt-get install -y locales || return 1
+        sed -i 's/^# *ja_JP.UTF-8 UTF-8/ja_JP.UTF-8 UTF-8/' /etc/locale.gen && locale-gen >/dev/null || return 1
+    fi
     source "$STUBS_ROOT/WinPaths/env.sh" || return 1
     mkdir -p "$WINPATHS_ROOT"/c/Soft/RALBETO/Dat/{Web,Setting,Log/Asp,Log/Sys}
     unset LD_PRELOAD

@@ -462,7 +462,7 @@ PROC_EXIT:
                     If m_datTime(1).Add(olspn).ToString("HHmmss") < "090000" OrElse m_datTime(1).Add(olspn).ToString("HHmmss") > "180000" Then
                         bRes = False
                         MessageBox.Show("接続時間外です。" & vbCrLf & _
-                                        "接続時間は、６：００～２０：５０です。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                                        "接続時間は、９：００～１８：００です。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 Case Else
                     bRes = False

@@ -8,3 +8,6 @@ if [ ! -f "$winpaths_lib" ] || [ "$winpaths_dir/winpaths.c" -nt "$winpaths_lib" 
 fi
 export LD_PRELOAD=$winpaths_lib MONO_IOMAP=all
 export WINPATHS_ROOT=${WINPATHS_ROOT:-/var/lib/winpaths}
+# The program was made for Japanese Windows (ANSI code page 932): VB's Asc, on which Cls_WebData's
+# character check relies, gives the Shift-JIS codes it tests only under a Japanese culture.
+export LANG=ja_JP.UTF-8

@@ -344,8 +344,8 @@ Namespace dsAspDataTableAdapters
                 "y1] = @money1, [money2] = @money2, [money3] = @money3, [spare1] = @spare1, [spare"& _ 
                 "2] = @spare2, [spare3] = @spare3, [sync_type] = @sync_type, [sync_code] = @sync_c"& _ 
                 "ode, [sync_number] = @sync_number, [shiro_number] = @shiro_number, [learn_cnt] = "& _ 
-                "@learn_cnt, [u_date] = @u_date, [u_tanto] = @u_tanto, [PASSWORD] = @PASSWORD, [SM"& _ 
-                "S_ID] = @RALBETO_ID, [EDI_NO] = @EDI_NO, [EDI_PASS] = @EDI_PASS, [EDI_FLG] = @EDI_FLG"& _ 
+                "@learn_cnt, [u_date] = @u_date, [u_tanto] = @u_tanto, [PASSWORD] = @PASSWORD, [RA"& _ 
+                "LBETO_ID] = @RALBETO_ID, [EDI_NO] = @EDI_NO, [EDI_PASS] = @EDI_PASS, [EDI_FLG] = @EDI_FLG"& _ 
                 ", [EDI_MAIL] = @EDI_MAIL, [WEB_KBN] = @WEB_KBN, [EDI_TOPENPASS] = @EDI_TOPENPASS,"& _ 
                 " [EDI_SOPENPASS] = @EDI_SOPENPASS, [DAIRI] = @DAIRI, [TYOKU] = @TYOKU, [COMP_H] ="& _ 
                 " @COMP_H, [l_no_n] = @l_no_n, [l_no_s] = @l_no_s, [r_kbn_new] = @r_kbn_new, [kuma"& _ 
