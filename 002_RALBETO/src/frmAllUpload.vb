@@ -500,6 +500,11 @@ Public Class frmAllUpload
                 ' ラベル表示
                 LblMain.Text = pgbMain.Value.ToString & " / " & m_iCheck.ToString
 
+                Application.DoEvents()
+
+                ' Edi_UpLoad呼び出し
+                m_cWeb.Edi_UpLoad()
+
                 Me.chkM101.BackColor = SystemColors.Control
             End If
 

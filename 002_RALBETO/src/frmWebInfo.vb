@@ -419,7 +419,8 @@ Public Class frmWebInfo
                 pDgvRow.Cells("memo").Value = pRow.MEMO
                 pDgvRow.Cells("u_date").Value = pRow.U_DATE
                 pDgvRow.Cells("u_tanto").Value = pRow.U_TANTO
-
+                ' The saved notice is now the current one, so a second 登録 changes it.
+                m_iKey = pRow.AUTO_NUM
 
                 MessageBox.Show("登録できました。" _
                     , WEBINFO_MSG_TITLE _
