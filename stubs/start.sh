@@ -264,3 +264,16 @@ winpaths_start() {
     echo "windows paths: C:\\ = $WINPATHS_ROOT/c"
 }
 winpaths_start
+
+# =====================================================================================
+# Section: fonts. The forms name Windows fonts (Microsoft Sans Serif, MS UI Gothic, メイリオ);
+#          stubs/Fonts maps them to IPA Gothic (Debian's fonts-ipafont-gothic) for Mono.
+# =====================================================================================
+fonts_start() {
+    dpkg -s fonts-ipafont-gothic >/dev/null 2>&1 || DEBIAN_FRONTEND=noninteractive apt-get install -y fonts-ipafont-gothic || return 1
+    if ! cmp -s "$STUBS_ROOT/Fonts/60-windows-fonts.conf" /etc/fonts/conf.d/60-windows-fonts.conf; then
+        cp "$STUBS_ROOT/Fonts/60-windows-fonts.conf" /etc/fonts/conf.d/ && fc-cache -f >/dev/null
+    fi
+    echo "fonts: Microsoft Sans Serif = $(fc-match -f '%{family}' 'Microsoft Sans Serif')"
+}
+fonts_start

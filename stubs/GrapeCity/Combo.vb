@@ -332,6 +332,23 @@ Namespace GrapeCity.Win.Input
             MyBase.OnDrawItem(e)
         End Sub
 
+        '''<summary>The list opens at least as wide as the box, whatever width is set.</summary>
+        Public Shadows Property DropDownWidth As Integer
+            Get
+                Return MyBase.DropDownWidth
+            End Get
+            Set(value As Integer)
+                m_iDropDownWidth = value
+                MyBase.DropDownWidth = Math.Max(value, Width)
+            End Set
+        End Property
+        Private m_iDropDownWidth As Integer
+
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            MyBase.DropDownWidth = Math.Max(m_iDropDownWidth, Width)
+        End Sub
+
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             If m_format IsNot Nothing AndAlso m_format.DigitsOnly AndAlso Not Char.IsControl(e.KeyChar) AndAlso
                Not Char.IsDigit(e.KeyChar) Then e.Handled = True
