@@ -226,24 +226,23 @@ printer_start() {
     fi
     lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd || return 1
     lpadmin -d PDF
+    # Mono names a paper A4 only at 827x1169 hundredths of an inch; cups-pdf's 595 pt gives 826,
+    # so the program's A4 lookup (frmPrintPreviewSO) would find none and print on a 0x0 page.
+    sed -i 's|^\*PaperDimension A4/A4: "595 842"|*PaperDimension A4/A4: "595.5 842"|' /etc/cups/ppd/PDF.ppd
     echo "printer: $(lpstat -d)"
 }
 printer_start
 
 # =====================================================================================
-# Section: browser (stand-in for Microsoft Edge, stubs/Browser): xdg-open hands
-#          microsoft-edge: URLs to stubs/Browser/microsoft-edge, which fetches the page from the
-#          web centre stand-in into /tmp/browser. The key that tells the program Edge is there
-#          is made in Mono's registry.
+# Section: browser (stand-in for Microsoft Edge, stubs/Browser): Process.Start("microsoft-edge:<url>")
+#          runs stubs/Browser/microsoft-edge (stubs/WinPaths hands the URL to it, as the Windows
+#          shell would), which fetches the page from the web centre stand-in into /tmp/browser.
+#          The key that tells the program Edge is there is made in Mono's registry.
 # =====================================================================================
 browser_start() {
-    dpkg -s xdg-utils >/dev/null 2>&1 || DEBIAN_FRONTEND=noninteractive apt-get install -y xdg-utils || return 1
     install -m 755 "$STUBS_ROOT/Browser/microsoft-edge" /usr/local/bin/microsoft-edge
-    mkdir -p ~/.local/share/applications
-    cp "$STUBS_ROOT/Browser/microsoft-edge.desktop" ~/.local/share/applications/
-    xdg-mime default microsoft-edge.desktop x-scheme-handler/microsoft-edge
     mkdir -p ~/.mono/registry/CurrentUser/"software/classes/local settings/software/microsoft/windows/currentversion/appmodel/systemappdata/microsoft.microsoftedge_8wekyb3d8bbwe"
-    echo "browser: $(xdg-mime query default x-scheme-handler/microsoft-edge)"
+    echo "browser: /usr/local/bin/microsoft-edge"
 }
 browser_start
 

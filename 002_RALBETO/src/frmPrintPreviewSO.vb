@@ -1573,6 +1573,9 @@ Public Class frmPrintPreviewSO
                     .PrinterSettings = dlPrint.PrinterSettings
                     .DefaultPageSettings.Margins.Left = CInt(.DefaultPageSettings.HardMarginX * 0.254F)
                     .DefaultPageSettings.Margins.Top = CInt(.DefaultPageSettings.HardMarginY * 0.254F)
+                    ' Mono's preview control leaves its PreviewPrintController on the document, so the
+                    ' printer's own controller is set back before printing.
+                    .PrintController = New StandardPrintController()
                     .Print()
                 End With
             End If

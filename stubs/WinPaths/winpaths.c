@@ -7,6 +7,9 @@
  * in case (SanpaiWEB.Exe / SanpaiWEB.exe) is found as Windows would find it. Paths without a
  * backslash or drive are only looked up without regard to case when they are not found. mkdir makes missing parent folders, as a Windows tree
  * under C:\ is expected to exist.
+ * A "microsoft-edge:<url>" that Process.Start hands to the shell (Mono 6.8 finds xdg-open for it
+ * but never runs it) is run as the browser stand-in $WINPATHS_EDGE (default
+ * /usr/local/bin/microsoft-edge, see ../Browser) with that URL, as the Windows shell would.
  */
 #define _GNU_SOURCE
 #include <dlfcn.h>
@@ -62,9 +65,15 @@ static void fixcase_(char *buf) {
     }
 }
 
+static const char *edge_(void) {
+    const char *e = getenv("WINPATHS_EDGE");
+    return e && *e ? e : "/usr/local/bin/microsoft-edge";
+}
+
 static const char *map_(const char *p, char *buf) {
     const char *drive = NULL, *q;
     if (p == NULL) return p;
+    if (strstr(p, "microsoft-edge:")) return edge_();
     for (q = p; *q; q++) {
         if ((q == p || q[-1] == '/') && isalpha((unsigned char)q[0]) && q[1] == ':' && (q[2] == '\\' || q[2] == '/' || q[2] == 0)) { drive = q; break; }
     }
@@ -127,3 +136,13 @@ int utimes(const char *p, const struct timeval t[2]) { char b[PATH_MAX]; REAL(ut
 char *realpath(const char *p, char *o) { char b[PATH_MAX]; REAL(realpath); return real_realpath(map_(p, b), o); }
 int statfs(const char *p, struct statfs *s) { char b[PATH_MAX]; REAL(statfs); return real_statfs(map_(p, b), s); }
 int statvfs(const char *p, struct statvfs *s) { char b[PATH_MAX]; REAL(statvfs); return real_statvfs(map_(p, b), s); }
+
+int execve(const char *p, char *const argv[], char *const envp[]) {
+    REAL(execve);
+    const char *u = p ? strstr(p, "microsoft-edge:") : NULL;
+    if (u) {
+        char *const a[] = { (char *)edge_(), (char *)u, NULL };
+        return real_execve(edge_(), a, envp);
+    }
+    return real_execve(p, argv, envp);
+}
