@@ -119,7 +119,7 @@ Public Class frmWebNotice
     End Sub
     ''' <summary>
     ''' The order matters: m_cWeb must exist before the title uses AspKbn, and the combo items must
-    ''' exist before DoDefaultValue_ looks up the saved entries by text.
+    ''' exist before DoDefaultValue_ looks up the saved entries.
     ''' </summary>
     Private Sub frmWebNotice_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         m_bOpen = False
@@ -585,10 +585,10 @@ Public Class frmWebNotice
     Private Sub DoDefaultValue_()
         Dim sTmp As String = ""
 
-        ' When the saved text is not found the index is -1 and DoInputCheck_ asks the user to
-        ' choose.
-        cmbInfo.SelectedIndex = cmbInfo.FindString(CSmsdb.GetRalbetoCode(1001, 6, 1))
-        cmbKind.SelectedIndex = cmbKind.FindString(CSmsdb.GetRalbetoCode(1001, 7, 1))
+        ' The item values were saved, so they are looked up by value. When the saved value is not
+        ' found the index is -1 and DoInputCheck_ asks the user to choose.
+        cmbInfo.SelectedIndex = cmbInfo.FindString(CSmsdb.GetRalbetoCode(1001, 6, 1), -1, TargetMember.Value)
+        cmbKind.SelectedIndex = cmbKind.FindString(CSmsdb.GetRalbetoCode(1001, 7, 1), -1, TargetMember.Value)
         sTmp = CSmsdb.GetRalbetoCode(1001, 8, 1)
         If sTmp <> "" Then dteFrom.Value = DateTimeEx.Parse(sTmp)
         sTmp = CSmsdb.GetRalbetoCode(1001, 8, 2)
