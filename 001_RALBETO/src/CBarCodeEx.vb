@@ -30,6 +30,15 @@ Public Class CBarCodeEx
 #End Region
 
 #Region " メソッド "
+    ''' <summary>
+    ''' The bitmap MakeBmp made (Nothing before), for a clipboard that holds no images (Mono's).
+    ''' </summary>
+    Public ReadOnly Property Image() As Bitmap
+        Get
+            Return m_oBmp
+        End Get
+    End Property
+
 
     Public Sub CopyToClipboard()
 

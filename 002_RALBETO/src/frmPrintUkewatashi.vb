@@ -497,7 +497,8 @@ Public Class frmPrintUkewatashi
         m_oBc.CopyToClipboard()
         ' The image is read back from the clipboard, so MakeBmp and CopyToClipboard must run
         ' first. It is stretched to 55 by 8 mm, to the left of the 引渡日 box that starts at x 62.
-        e.Graphics.DrawImage(Clipboard.GetImage, snXs, snYs + 31, 55, 8)
+        ' Mono's clipboard gives no image back; the bitmap itself is drawn then.
+        e.Graphics.DrawImage(If(Clipboard.GetImage, m_oBc.Image), snXs, snYs + 31, 55, 8)
 
         Call DoPrintDetail_(drR18, e, snXs, snYs)
 
@@ -1222,6 +1223,9 @@ Public Class frmPrintUkewatashi
                     ' are recalculated after PrinterSettings is replaced and before Print.
                     .DefaultPageSettings.Margins.Left = CInt(.DefaultPageSettings.HardMarginX * 0.254F)
                     .DefaultPageSettings.Margins.Top = CInt(.DefaultPageSettings.HardMarginY * 0.254F)
+                    ' Mono's preview control leaves its PreviewPrintController on the document, so the
+                    ' printer's own controller is set back before printing.
+                    .PrintController = New StandardPrintController()
                     .Print()
                 End With
             End If

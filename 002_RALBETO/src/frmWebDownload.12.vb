@@ -818,6 +818,7 @@ msgJump:
         Catch ex As Exception
             MessageBox.Show(ex.Message, WEBDOWN_MSG_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Error)               '2010/02/18 ADD 
             bErr = True                                                                                               '2010/02/18 ADD ※
+            sMsg = "取込みに失敗しました。"
         End Try
 
         Try
@@ -830,6 +831,8 @@ msgJump:
         Catch ex As Exception
             MessageBox.Show(ex.Message, WEBDOWN_MSG_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Error)               '2010/02/18 ADD 
             bErr = True                                                                                               '2010/02/18 ADD ※
+            ' An aborted scope took the rows back: the run is told as failed, not as the success set above.
+            sMsg = "取込みに失敗しました。"
         End Try
 
         ' Success sends the last part on, and any failure erases the downloaded CSV data. Parts

@@ -578,7 +578,8 @@ Partial Public Class frmWebDownload
         ' the date that is read back at the start.
         CSmsdb.SetRalbetoCode(1001, 1, Now.ToString("yyyy/MM/dd"), Now.ToString, My.Settings.UserID, "===　最終ダウンロード時刻　===")
         CSmsdb.SetRalbetoCode(1001, 2, If(rbnMdate.Checked, "1", If(rbnMno.Checked, "2", If(rbnNumber.Checked, "3", "0"))), "", My.Settings.UserID, "===　抽出条件設定　===")
-        CSmsdb.SetRalbetoCode(1001, 3, dteMdates.Value.ToString("yyyyMMdd"), dteMdatee.Value.ToString("yyyyMMdd"), My.Settings.UserID, "===　抽出日条件　===")
+        ' A number search may leave the dates empty: they are then saved as "" (Init_ reads that as no date).
+        CSmsdb.SetRalbetoCode(1001, 3, If(dteMdates.Value Is Nothing, "", dteMdates.Value.ToString("yyyyMMdd")), If(dteMdatee.Value Is Nothing, "", dteMdatee.Value.ToString("yyyyMMdd")), My.Settings.UserID, "===　抽出日条件　===")
         CSmsdb.SetRalbetoCode(1001, 4, CType(cmbFindItem.SelectedItem, ListItemBase).Value.ToString, "", My.Settings.UserID, "===　抽出日条件項目　===")
 
         CSmsdb.SetRalbetoCode(1001, 5, numMnos.Value.ToString, numMnoe.Value.ToString, My.Settings.UserID, "===　マニフェスト番号条件　===")

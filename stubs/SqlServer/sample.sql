@@ -80,3 +80,8 @@ GO
 INSERT INTO ralbeto.Bsec (b_code, name, learn_cnt, u_date, u_tanto, RALBETO_ID, WEB_KBN) VALUES (1, N'業務部', 0, '2024-04-01', 1, 900000001, 1)
 INSERT INTO ralbeto.Btanto (t_code, name, b_code, cnst, learn_cnt, u_date, u_tanto, RALBETO_ID, WEB_KBN, retire, e_mail) VALUES (1, N'担当 太郎', 1, 1, 0, '2024-04-01', 1, 900000001, 1, 0, 'tanto@example.com')
 GO
+
+-- Settings screen, トランザクション処理 (code 1001-16) off: under Mono, System.Transactions throws at the end of
+-- a scope whose connections have closed (mono/mono#16440), although the server committed.
+INSERT INTO ralbeto.RALBETO_CODE (CODE_ID, CODE_NO, CODE_NAME, CODE_YOBI, LEARN_CNT, MEMO, U_DATE, U_TANTO) VALUES (1001, 16, '0', '', 0, N'トランザクション処理', '2024-04-01', 1)
+GO
