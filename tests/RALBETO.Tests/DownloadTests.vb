@@ -281,6 +281,23 @@ Public Class DownloadTests
             CloseAll(f)
         End Try
     End Sub
+    <Fact>
+    Public Sub FilterOnTheFirstDischargerOfTheListKeepsItsCode()
+        ' The first entry of a combo list is the blank "no condition"; the first company follows it.
+        Using f As New RALBETO.frmFindDownload
+            Dim p As New RALBETO.CWebUtl.JwnetFindData
+            p.Init()
+            f.FindData = p
+            f.Show()
+            TestEnv.Pump()
+            Dim cmb As GrapeCity.Win.Input.Combo = Ctl(Of GrapeCity.Win.Input.Combo)(f, "cmbClient")
+            Assert.Equal("", cmb.Items(0).Text)
+            cmb.SelectedIndex = cmb.FindStringExact("1", -1, GrapeCity.Win.Input.TargetMember.Value)
+            Ctl(Of Button)(f, "cmdDo").PerformClick()
+            Assert.Equal(1, f.FindData.iHCode)
+        End Using
+    End Sub
+
     ''' <summary>Runs the step on the first visible form that matches, once, while the screen waits on it (a modal dialog).</summary>
     Friend Shared Function OnShown(ByVal fnMatch As Func(Of Form, Boolean), ByVal fnDo As Action(Of Form)) As Timer
         Dim t As New Timer With {.Interval = 200}

@@ -167,6 +167,7 @@ Namespace dsAspComboTableAdapters
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(CODE_ID,Integer)
             Dim dataTable As dsAspCombo.RALBETO_CODEDataTable = New dsAspCombo.RALBETO_CODEDataTable()
             Me.Adapter.Fill(dataTable)
+            ComboList.AddBlank(dataTable)
             Return dataTable
         End Function
     End Class

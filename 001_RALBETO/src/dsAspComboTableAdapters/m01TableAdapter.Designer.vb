@@ -178,6 +178,7 @@ Namespace dsAspComboTableAdapters
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Dim dataTable As dsAspCombo.m01DataTable = New dsAspCombo.m01DataTable()
             Me.Adapter.Fill(dataTable)
+            ComboList.AddBlank(dataTable)
             Return dataTable
         End Function
         
@@ -189,6 +190,7 @@ Namespace dsAspComboTableAdapters
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
             Dim dataTable As dsAspCombo.m01DataTable = New dsAspCombo.m01DataTable()
             Me.Adapter.Fill(dataTable)
+            ComboList.AddBlank(dataTable)
             Return dataTable
         End Function
     End Class

@@ -169,6 +169,7 @@ Namespace dsAspComboTableAdapters
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(t_code,Integer)
             Dim dataTable As dsAspCombo.m04DataTable = New dsAspCombo.m04DataTable()
             Me.Adapter.Fill(dataTable)
+            ComboList.AddBlank(dataTable)
             Return dataTable
         End Function
     End Class

@@ -165,6 +165,7 @@ Namespace dsAspComboTableAdapters
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Dim dataTable As dsAspCombo.m05EDIDataTable = New dsAspCombo.m05EDIDataTable()
             Me.Adapter.Fill(dataTable)
+            ComboList.AddBlank(dataTable)
             Return dataTable
         End Function
     End Class

@@ -169,6 +169,7 @@ Namespace dsAspComboTableAdapters
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(s_code,Integer)
             Dim dataTable As dsAspCombo.m06EDIDataTable = New dsAspCombo.m06EDIDataTable()
             Me.Adapter.Fill(dataTable)
+            ComboList.AddBlank(dataTable)
             Return dataTable
         End Function
     End Class

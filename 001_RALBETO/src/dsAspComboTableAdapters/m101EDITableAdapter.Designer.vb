@@ -165,6 +165,7 @@ Namespace dsAspComboTableAdapters
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Dim dataTable As dsAspCombo.m101EDIDataTable = New dsAspCombo.m101EDIDataTable()
             Me.Adapter.Fill(dataTable)
+            ComboList.AddBlank(dataTable)
             Return dataTable
         End Function
     End Class

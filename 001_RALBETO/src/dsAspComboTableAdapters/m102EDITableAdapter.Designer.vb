@@ -169,6 +169,7 @@ Namespace dsAspComboTableAdapters
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(kind_code,Integer)
             Dim dataTable As dsAspCombo.m102EDIDataTable = New dsAspCombo.m102EDIDataTable()
             Me.Adapter.Fill(dataTable)
+            ComboList.AddBlank(dataTable)
             Return dataTable
         End Function
     End Class

@@ -183,6 +183,7 @@ Namespace dsAspComboTableAdapters
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(kind_code,Integer)
             Dim dataTable As dsAspCombo.m102DataTable = New dsAspCombo.m102DataTable()
             Me.Adapter.Fill(dataTable)
+            ComboList.AddBlank(dataTable)
             Return dataTable
         End Function
         
@@ -195,6 +196,7 @@ Namespace dsAspComboTableAdapters
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(kind_code,Integer)
             Dim dataTable As dsAspCombo.m102DataTable = New dsAspCombo.m102DataTable()
             Me.Adapter.Fill(dataTable)
+            ComboList.AddBlank(dataTable)
             Return dataTable
         End Function
     End Class

@@ -170,6 +170,7 @@ Namespace dsAspComboTableAdapters
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(m_kbn,Integer)
             Dim dataTable As dsAspCombo.m10_inner_m101DataTable = New dsAspCombo.m10_inner_m101DataTable()
             Me.Adapter.Fill(dataTable)
+            ComboList.AddBlank(dataTable)
             Return dataTable
         End Function
     End Class

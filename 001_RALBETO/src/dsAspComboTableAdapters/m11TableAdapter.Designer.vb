@@ -163,6 +163,7 @@ Namespace dsAspComboTableAdapters
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Dim dataTable As dsAspCombo.m11DataTable = New dsAspCombo.m11DataTable()
             Me.Adapter.Fill(dataTable)
+            ComboList.AddBlank(dataTable)
             Return dataTable
         End Function
     End Class

@@ -167,6 +167,7 @@ Namespace dsAspComboTableAdapters
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(co_code,Integer)
             Dim dataTable As dsAspCombo.m131EDIDataTable = New dsAspCombo.m131EDIDataTable()
             Me.Adapter.Fill(dataTable)
+            ComboList.AddBlank(dataTable)
             Return dataTable
         End Function
     End Class
