@@ -9,11 +9,6 @@ Public Class DownloadTests
 
     Private Const BF As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
 
-    ''' <summary>A control of the form, by its name.</summary>
-    Friend Shared Function Ctl(Of T As Control)(ByVal f As Control, ByVal sName As String) As T
-        Return CType(f.Controls.Find(sName, True)(0), T)
-    End Function
-
     ''' <summary>A private field of the form (its tables, flags).</summary>
     Friend Shared Function Fld(ByVal f As Object, ByVal sName As String) As Object
         Dim t As Type = f.GetType()

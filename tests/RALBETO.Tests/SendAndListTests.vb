@@ -86,10 +86,6 @@ Public Class SendAndListTests
         Return sRet.Split(","c)
     End Function
 
-    Private Shared Function Find(Of T As Control)(ByVal f As Form, ByVal sName As String) As T
-        Return CType(f.Controls.Find(sName, True)(0), T)
-    End Function
-
     Private Shared Function RowOf(ByVal dgv As DataGridView, ByVal iKey As Integer) As DataGridViewRow
         Return dgv.Rows.Cast(Of DataGridViewRow).SingleOrDefault(Function(r) CInt(Val(r.Cells("key_num").Value & "")) = iKey)
     End Function
@@ -102,9 +98,9 @@ Public Class SendAndListTests
         Dim f As New RALBETO.frmRealtime With {.SetWebKbn = 9}
         f.Show()
         TestEnv.Pump()
-        Find(Of Button)(f, "btnFind").PerformClick()
+        Ctl(Of Button)(f, "btnFind").PerformClick()
         TestEnv.Pump()
-        Dim dgv As DataGridView = Find(Of DataGridView)(f, "dgvJwnetList")
+        Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvJwnetList")
         Dim rw As DataGridViewRow = RowOf(dgv, iKey)
         Assert.NotNull(rw)
         Assert.Equal("サンプル産業株式会社", rw.Cells("h_name").Value)
@@ -125,7 +121,7 @@ Public Class SendAndListTests
         dgv.ClearSelection()
         rw.Selected = True
         Using d As New Dialogs(DialogResult.Yes)
-            Find(Of Button)(f, "btnTrans").PerformClick()
+            Ctl(Of Button)(f, "btnTrans").PerformClick()
             TestEnv.Pump()
             Assert.Equal("確認: 送信が完了しました。", d.Messages.Last())
         End Using
@@ -144,13 +140,13 @@ Public Class SendAndListTests
         Dim f As New RALBETO.frmWebList With {.SetWebKbn = 9}
         f.Show()
         TestEnv.Pump()
-        CObj(Find(Of Control)(f, "cmbReport")).SelectedIndex = 1        ' 送信予約リスト
+        CObj(Ctl(Of Control)(f, "cmbReport")).SelectedIndex = 1        ' 送信予約リスト
         ' The preview is modal: once it has drawn, its index is read, it is printed (the print dialog answered with OK) and closed.
         Dim iStep As Integer = 0
         Using dlg As New ModalDriver(
                 Function(m As Form)
-                    If m.GetType().Name = "frmPrintPreviewSO" AndAlso iStep = 0 AndAlso Find(Of TreeView)(m, "treList").Nodes.Count > 0 Then
-                        oNodes.AddRange(Find(Of TreeView)(m, "treList").Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+                    If m.GetType().Name = "frmPrintPreviewSO" AndAlso iStep = 0 AndAlso Ctl(Of TreeView)(m, "treList").Nodes.Count > 0 Then
+                        oNodes.AddRange(Ctl(Of TreeView)(m, "treList").Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
                         Dim ts As ToolStrip = m.Controls.OfType(Of ToolStrip).First(Function(t) t.Items.ContainsKey("tsbPrint"))
                         iStep = 1
                         m.BeginInvoke(New MethodInvoker(AddressOf ts.Items("tsbPrint").PerformClick))
@@ -163,7 +159,7 @@ Public Class SendAndListTests
                     End If
                     Return False
                 End Function)
-            Find(Of Button)(f, "btnPrint").PerformClick()
+            Ctl(Of Button)(f, "btnPrint").PerformClick()
         End Using
         Assert.Contains("サンプル産業株式会社(" & iKey & "- )", oNodes)
         Dim dtEnd As Date = Now.AddSeconds(20)
@@ -181,16 +177,16 @@ Public Class SendAndListTests
         Dim f As New RALBETO.frmWebRemove With {.SetWebKbn = 9}
         f.Show()
         TestEnv.Pump()
-        Find(Of Button)(f, "btnFind").PerformClick()
+        Ctl(Of Button)(f, "btnFind").PerformClick()
         TestEnv.Pump()
-        Dim dgv As DataGridView = Find(Of DataGridView)(f, "dgvYoyaku")
+        Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvYoyaku")
         Dim rw As DataGridViewRow = RowOf(dgv, iKey)
         Assert.NotNull(rw)
         Assert.Equal("サンプル産業株式会社", rw.Cells("h_name").Value)
         dgv.ClearSelection()
         rw.Selected = True
         Using d As New Dialogs(DialogResult.Yes)
-            Find(Of Button)(f, "btnSend").PerformClick()
+            Ctl(Of Button)(f, "btnSend").PerformClick()
             TestEnv.Pump()
             Assert.Equal("ＡＳＰ印刷設定: 送信予約を取り消しました。", d.Messages.Last())
         End Using
@@ -209,16 +205,16 @@ Public Class SendAndListTests
         Dim f As New RALBETO.frmWebList With {.SetWebKbn = 9}
         f.Show()
         TestEnv.Pump()
-        CObj(Find(Of Control)(f, "cmbReport")).SelectedIndex = 1        ' 送信予約リスト
+        CObj(Ctl(Of Control)(f, "cmbReport")).SelectedIndex = 1        ' 送信予約リスト
         Using dlg As New ModalDriver(
                 Function(m As Form)
                     If m.GetType().Name <> "frmWebRemove" Then Return False
                     Assert.Equal("ＡＳＰチェックビュー", m.Text.Substring(0, 10))
-                    oKeys.AddRange(Find(Of DataGridView)(m, "dgvYoyaku").Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells("key_num").Value)))
+                    oKeys.AddRange(Ctl(Of DataGridView)(m, "dgvYoyaku").Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells("key_num").Value)))
                     m.Close()
                     Return True
                 End Function)
-            Find(Of Button)(f, "btnView").PerformClick()
+            Ctl(Of Button)(f, "btnView").PerformClick()
         End Using
         Assert.Contains(iKey, oKeys)
     End Sub
@@ -228,9 +224,9 @@ Public Class SendAndListTests
         Dim f As New RALBETO.frmWebList With {.SetWebKbn = 9}
         f.Show()
         TestEnv.Pump()
-        CObj(Find(Of Control)(f, "cmbReport")).SelectedIndex = 2        ' 送信済みリスト, no date given
+        CObj(Ctl(Of Control)(f, "cmbReport")).SelectedIndex = 2        ' 送信済みリスト, no date given
         Using d As New Dialogs()
-            Find(Of Button)(f, "btnPrint").PerformClick()
+            Ctl(Of Button)(f, "btnPrint").PerformClick()
             TestEnv.Pump()
             Assert.Equal({"ＡＳＰ印刷設定: 送信日が未入力です。"}, d.Messages)
         End Using

@@ -40,6 +40,11 @@ Public Module TestEnv
         File.WriteAllText("/var/lib/webcenter/clock.txt", dt.ToString("yyyy/MM/dd HH:mm:ss"))
     End Sub
 
+    ''' <summary>A control of the form, by its name.</summary>
+    Public Function Ctl(Of T As Control)(ByVal f As Control, ByVal sName As String) As T
+        Return CType(f.Controls.Find(sName, True)(0), T)
+    End Function
+
     ''' <summary>Lets the form's events run until nothing is left to do.</summary>
     Public Sub Pump(Optional ByVal iMs As Integer = 300)
         Dim dtEnd As Date = Now.AddMilliseconds(iMs)

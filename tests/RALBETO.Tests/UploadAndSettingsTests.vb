@@ -18,10 +18,6 @@ Public Class UploadAndSettingsTests
         TestEnv.SetCenterClock(Date.Today.AddHours(12))
     End Sub
 
-    Private Shared Function Ctl(Of T As Control)(ByVal f As Form, ByVal sName As String) As T
-        Return CType(f.Controls.Find(sName, True)(0), T)
-    End Function
-
     ''' <summary>The rows the centre holds for member 900000001 in table iTb.</summary>
     Private Shared Function CenterRows(ByVal iTb As Integer) As List(Of String())
         Dim sFile As String = CENTER & iTb & ".csv"
