@@ -106,8 +106,8 @@ Public Class CAsp
                     Else
                         sRet = rsAsp(0).mani_kbn.ToString
                     End If
-                Case CNS_M01.jw_news     ' 個別建廃フラグ（列がない場合は "0"）
-                    If rsAsp.Columns.Contains("jw_news") = False OrElse rsAsp(0).IsNull("jw_news") Then
+                Case CNS_M01.jw_news     ' 個別建廃フラグ
+                    If rsAsp(0).IsNull("jw_news") Then
                         sRet = "0"
                     Else
                         sRet = CInt(rsAsp(0)("jw_news")).ToString

@@ -6,7 +6,8 @@ Imports GrapeCity.Win.Input
 ''' </summary>
 ''' <remarks>
 ''' Each list is read from the program's database with its own query and loaded as ComboItems:
-''' the text and Value are the code, the Description is the name. Index 0 is always a blank item
+''' the text is the code (the name for 処理区分 and 単位, whose combos sit over name cells), the Value
+''' the code, the Description the name. Index 0 is always a blank item
 ''' (Value 0), which the forms treat as "nothing chosen". A filter value of 0 or less lists every
 ''' row (frmHimoFind fills its lists with 0 and -1 for "no narrowing").
 ''' </remarks>
@@ -55,7 +56,7 @@ Public Class SetComboKing
 
     ''' <summary>M13 処理区分</summary>
     Public Shared Sub m13(ByVal pCmb As Combo)
-        SetItems_(pCmb, "SELECT co_code, co_name FROM ralbeto.m13", "", "co_code", 0)
+        SetItems_(pCmb, "SELECT co_code, co_name FROM ralbeto.m13", "", "co_code", 0, True)
     End Sub
 
     ''' <summary>M102 廃棄物名称（種類コードで絞込み）</summary>
@@ -65,7 +66,7 @@ Public Class SetComboKing
 
     ''' <summary>M12 単位</summary>
     Public Shared Sub Unit(ByVal pCmb As Combo)
-        SetItems_(pCmb, "SELECT un_code, un_name FROM ralbeto.m12", "", "un_code", 0)
+        SetItems_(pCmb, "SELECT un_code, un_name FROM ralbeto.m12", "", "un_code", 0, True)
     End Sub
 
 #End Region
@@ -111,11 +112,12 @@ Public Class SetComboKing
 
     ''' <summary>
     ''' Runs sSelect (first column the code, second the name), narrowed by sKey = iKey when a key
-    ''' column is given and iKey is above 0, and loads the rows after a blank item. The rows are read
+    ''' column is given and iKey is above 0, and loads the rows after a blank item (with the name as text
+    ''' when bName is set). The rows are read
     ''' before the combo is touched, so a failed query leaves the old list in place.
     ''' </summary>
     Private Shared Sub SetItems_(ByVal pCmb As Combo, ByVal sSelect As String, ByVal sKey As String,
-                                 ByVal sOrder As String, ByVal iKey As Integer)
+                                 ByVal sOrder As String, ByVal iKey As Integer, Optional ByVal bName As Boolean = False)
         Dim lst As New List(Of KeyValuePair(Of Integer, String))
         Dim sSql As String = sSelect
 
@@ -145,7 +147,7 @@ Public Class SetComboKing
             .Items.Clear()
             .Items.Add(New ComboItem(0, Nothing, "", "", 0))
             For Each kv As KeyValuePair(Of Integer, String) In lst
-                .Items.Add(New ComboItem(0, Nothing, kv.Key.ToString, kv.Value, kv.Key))
+                .Items.Add(New ComboItem(0, Nothing, If(bName, kv.Value, kv.Key.ToString), kv.Value, kv.Key))
             Next
         End With
     End Sub

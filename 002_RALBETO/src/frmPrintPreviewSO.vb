@@ -461,9 +461,9 @@ Public Class frmPrintPreviewSO
                     Exit For
                 End If
             Next 'Dr
-            ' Once m_iRow reaches the last row index the document ends. In preview, the page count
-            ' becomes m_iMax, which bounds page stepping and the print dialog range.
-            If m_iRow >= m_oDgv.Rows.Count - 1 Then
+            ' Past the last row the document ends. In preview, the page count becomes m_iMax,
+            ' which bounds page stepping and the print dialog range.
+            If m_iRow > m_oDgv.Rows.Count - 1 Then
                 If oPrint.PrintController.IsPreview Then
                     ' m_iMax is set only while previewing, so a real print never changes the page
                     ' count offered in the dialog.
@@ -546,7 +546,7 @@ Public Class frmPrintPreviewSO
             Next 'Dr
             ' In preview, the page count becomes m_iMax, the upper bound for page stepping and the
             ' print dialog.
-            If m_iRow >= m_oDgv.Rows.Count - 1 Then
+            If m_iRow > m_oDgv.Rows.Count - 1 Then
                 If oPrint.PrintController.IsPreview Then
                     m_iMax = m_iPage
                 End If
@@ -696,14 +696,16 @@ Public Class frmPrintPreviewSO
                     If oPrint.PrintController.IsPreview Then
                         m_iMax = m_iPage
                     End If
-                    ' Send-reservation and sent lists go on to a further page when m_iRow stands
-                    ' on the last row index.
+                    ' The last row is still to print, so the list goes on to a further page; the
+                    ' other lists end here only when that row was a skipped duplicate.
                     Select Case m_iPrint
                         Case PRINT_LST_RESEV, PRINT_LST_TRANS
                             e.HasMorePages = True
                         Case Else
-                            m_iRow = 0
-                            m_iPage = 0
+                            If flg Then
+                                m_iRow = 0
+                                m_iPage = 0
+                            End If
                             e.HasMorePages = Not flg
                     End Select
 
@@ -715,7 +717,6 @@ Public Class frmPrintPreviewSO
                             m_iPage = 0
                             e.HasMorePages = False
                         Else
-                            m_iRow += 1
                             e.HasMorePages = True
                         End If
                     Else

@@ -78,6 +78,44 @@ Partial Public Class frmWebDownload
                                 , ByVal drR18 As dsSanpaiWEB.dtR18Row _
                                 , ByRef dtJwnet As dsAspData.msjwnetDataTable _
                                 , ByVal iYb As Integer)
+        Dim drJw As dsAspData.msjwnetRow = Nothing
+
+        'JWNET取込み行の確認
+        If dtJwnet.Count = 0 Then
+            drJw = dtJwnet.NewmsjwnetRow
+            drJw.key_num = dr.key_num
+            drJw.u_entry = dr.u_date
+            dtJwnet.AddmsjwnetRow(drJw)
+        Else
+            drJw = dtJwnet.Item(0)
+        End If
+
+        drJw.m_no = drR18.Mno
+        drJw.m_date = dr.m_date
+        drJw.h_edino = drR18.Hedino
+        drJw.h_name = drR18.Hname
+        drJw.j_name = drR18.Jname
+        drJw.kindl_code = drR18.Lkind
+        drJw.kindm_code = drR18.Mkind
+        drJw.kinds_code = drR18.Skind
+        drJw.kindt_code = drR18.Tkind
+        drJw.kind_code1 = dr.kind_code
+        drJw.kind_code2 = dr.name_code
+        drJw.h_quant = drR18.Quant
+        drJw.hun_code = drR18.UnCode
+        drJw.fg_code = drR18.FgCode
+        drJw.s_edino = drR18.SJedino
+        drJw.s_name = drR18.SJname
+        drJw.sh_code = drR18.ShCode
+        drJw("s_date") = dr("s_date")
+        drJw("l_date") = dr("last_date")
+        drJw.s_quant = drR18.Squant
+        drJw.sun_code = drR18.Suncode
+        drJw("ss_date") = dr("ss_date")
+        drJw.yb_code = iYb
+        drJw.u_last = dr.u_date
+        drJw.u_date = dr.u_date
+        drJw.u_tanto = dr.u_tanto
     End Sub
 
     ''' <summary>

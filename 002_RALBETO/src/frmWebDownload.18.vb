@@ -599,7 +599,7 @@ Partial Public Class frmWebDownload
         If rbnMno.Checked = True AndAlso numMnos.Value Is Nothing Then
             strMsg = "マニフェスト番号範囲が未設定です。"
         End If
-        If rbnMno.Checked = True AndAlso numMnos.Value Is Nothing Then
+        If rbnMno.Checked = True AndAlso numMnoe.Value Is Nothing Then
             strMsg = "マニフェスト番号範囲が未設定です。"
         End If
         ' An empty box also fails the length test below, because Split on "" yields one empty

@@ -375,6 +375,11 @@ Partial Public Class frmWebDownload
 
     End Sub
 
+    Private Sub dgvManiR18_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles dgvManiR18.MouseDoubleClick
+        'Monoは行ヘッダーのダブルクリックイベントを出さないので、ここで受ける
+        If dgvManiR18.HitTest(e.X, e.Y).Type = DataGridViewHitTestType.RowHeader Then dgvManiR18_RowHeaderMouseDoubleClick(sender, Nothing)
+    End Sub
+
     Private Sub dgvManiR18_Scroll(sender As Object, e As ScrollEventArgs) Handles dgvManiR18.Scroll
         'スクロールしてる時に、列幅の調整をする
         DataGridVeiwScroll_(dgvManiR18)

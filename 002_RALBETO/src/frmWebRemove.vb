@@ -137,7 +137,6 @@ Public Class frmWebRemove
 
         ' m_cWeb is created in Load, so this assumes Load has run.
         m_cWeb.Dispose()
-        Call Dispose()
     End Sub
     ''' <summary>
     ''' フォーム読込み時

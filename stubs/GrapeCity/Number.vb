@@ -1,6 +1,6 @@
 ' Stand-in for GrapeCity InputMan (a commercial control library that can't be had here):
-' Number, a numeric input box. Value is a Decimal?, Nothing while the box is empty, kept within
-' MinValue..MaxValue. Typed text is taken when the box is left.
+' Number, a numeric input box. Value is an Object holding a Decimal, Nothing while the box is empty
+' (so CDec of an empty box gives 0), kept within MinValue..MaxValue. Typed text is taken when the box is left.
 Imports System.ComponentModel
 
 Namespace GrapeCity.Win.Input
@@ -40,13 +40,14 @@ Namespace GrapeCity.Win.Input
             End Set
         End Property
 
-        ''' <summary>The number, or Nothing when empty. A number outside MinValue..MaxValue is refused with ArgumentOutOfRangeException.</summary>
+        ''' <summary>The number (a Decimal), or Nothing when empty. A number outside MinValue..MaxValue is refused with ArgumentOutOfRangeException.</summary>
         <Bindable(True)>
-        Public Property Value As Decimal?
+        Public Property Value As Object
             Get
                 Return m_value
             End Get
-            Set(value As Decimal?)
+            Set(o As Object)
+                Dim value As Decimal? = If(o Is Nothing, New Decimal?, CDec(o))
                 If value.HasValue AndAlso (value.Value < MinValue OrElse value.Value > MaxValue) Then
                     Throw New ArgumentOutOfRangeException(NameOf(value), value.Value, "The number is outside MinValue..MaxValue.")
                 End If

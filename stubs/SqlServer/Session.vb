@@ -118,8 +118,6 @@ Friend Class Session
                 Return Nothing
             End Try
             type = header(0)
-            ' RESETCONNECTION / RESETCONNECTIONSKIPTRAN: a pooled connection is handed to a new user.
-            If (header(1) And &H18) <> 0 AndAlso runner IsNot Nothing Then runner.NoCount = False
             Dim len As Integer = (CInt(header(2)) << 8) Or header(3)
             Dim body(len - 9) As Byte
             ReadFully(body, len - 8)
@@ -202,10 +200,8 @@ Friend Class Session
         Try
             runner = New Runner(Runner.Open(mariaDb, user, password)) With {.Verbose = verbose}
         Catch ex As MySqlException
-            Dim e = Runner.MapError(ex)
-            If e.Number <> 18456 Then e = New Runner.SqlError With {.Number = 18456, .Cls = 14, .Message = "Login failed for user '" & user & "'."}
             Console.WriteLine("login failed for " & user & ": " & ex.Message)
-            Tds.WriteError(o, e.Number, e.Cls, e.Message)
+            Tds.WriteError(o, 18456, 14, "Login failed for user '" & user & "'.")
             Tds.WriteDone(o, Tds.TOKEN_DONE, Tds.DONE_ERROR, 0, 0)
             Send(o.ToArray())
             Return False
@@ -303,28 +299,13 @@ Friend Class Session
                     If runner.TranId <> 0 Then runner.EndTran(New TdsBuf(), True)
                     runner.BeginTran(o)
                 Case 7, 8 ' TM_COMMIT_XACT, TM_ROLLBACK_XACT
-                    Dim name = If(r.AtEnd, "", r.BVarChar())
-                    Dim flags = If(r.AtEnd, 0, r.B())
-                    If request = 8 AndAlso name <> "" Then
-                        Using cmd As New MySqlCommand("ROLLBACK TO SAVEPOINT `" & name.Replace("`", "``") & "`", runner.Conn)
-                            cmd.ExecuteNonQuery()
-                        End Using
-                    Else
-                        runner.EndTran(o, request = 7)
-                        If (flags And 1) <> 0 Then runner.BeginTran(o)
-                    End If
-                Case 9 ' TM_SAVE_XACT
-                    Dim name = r.BVarChar()
-                    Using cmd As New MySqlCommand("SAVEPOINT `" & name.Replace("`", "``") & "`", runner.Conn)
-                        cmd.ExecuteNonQuery()
-                    End Using
+                    runner.EndTran(o, request = 7)
                 Case Else
                     Throw New NotSupportedException("Distributed transactions are not supported by this stand-in (TM request " & request & ").")
             End Select
             Tds.WriteDone(o, Tds.TOKEN_DONE, 0, 0, 0)
         Catch ex As Exception
-            Dim e = Runner.MapError(ex)
-            Tds.WriteError(o, e.Number, e.Cls, e.Message)
+            Tds.WriteError(o, 50000, 16, ex.Message)
             Tds.WriteDone(o, Tds.TOKEN_DONE, Tds.DONE_ERROR, 0, 0)
         End Try
         If verbose Then Console.WriteLine("session " & spid & " tm request " & request)

@@ -123,23 +123,14 @@ Friend Class TdsReader
     Public Function BVarChar() As String
         Return Uni(B())
     End Function
-
-    Public Function UsVarChar() As String
-        Return Uni(U16())
-    End Function
 End Class
 
 Friend Enum ColKind
     Bit
     Int
     Dec
-    Flt
     DateTime
-    DateTime2
-    DateOnly
-    Time
     NStr
-    Bin
 End Enum
 
 ''' <summary>One result column as described in COLMETADATA.</summary>
@@ -153,7 +144,7 @@ Friend Class ResultCol
     Public Nullable As Boolean = True
     Public Identity As Boolean
 
-    ''' <summary>The TDS type that matches a MariaDB column.</summary>
+    ''' <summary>The TDS type that matches a MariaDB column (of the types ralbeto.sql makes; others are sent as text).</summary>
     Public Shared Function FromMySql(c As MySqlDbColumn) As ResultCol
         Dim r As New ResultCol With {.Name = If(c.ColumnName, ""), .Nullable = c.AllowDBNull.GetValueOrDefault(True), .Identity = c.IsAutoIncrement.GetValueOrDefault(False)}
         Dim chars As Integer = c.ColumnSize.GetValueOrDefault(0)
@@ -162,33 +153,18 @@ Friend Class ResultCol
                 r.Kind = ColKind.Bit
             Case MySqlDbType.UByte
                 r.Kind = ColKind.Int : r.Size = 1
-            Case MySqlDbType.Byte, MySqlDbType.Int16
+            Case MySqlDbType.Int16
                 r.Kind = ColKind.Int : r.Size = 2
-            Case MySqlDbType.UInt16, MySqlDbType.Int24, MySqlDbType.UInt24, MySqlDbType.Int32, MySqlDbType.Year, MySqlDbType.Null
+            Case MySqlDbType.Int32
                 r.Kind = ColKind.Int : r.Size = 4
-            Case MySqlDbType.UInt32, MySqlDbType.Int64, MySqlDbType.UInt64
+            Case MySqlDbType.Int64, MySqlDbType.UInt64
                 r.Kind = ColKind.Int : r.Size = 8
-            Case MySqlDbType.Bit
-                If chars <= 1 Then r.Kind = ColKind.Bit Else r.Kind = ColKind.Int : r.Size = 8
-            Case MySqlDbType.Decimal, MySqlDbType.NewDecimal
+            Case MySqlDbType.NewDecimal
                 r.Kind = ColKind.Dec
                 r.Precision = Math.Min(38, Math.Max(1, c.NumericPrecision.GetValueOrDefault(18)))
                 r.Scale = Math.Min(r.Precision, Math.Max(0, c.NumericScale.GetValueOrDefault(0)))
-            Case MySqlDbType.Float
-                r.Kind = ColKind.Flt : r.Size = 4
-            Case MySqlDbType.Double
-                r.Kind = ColKind.Flt : r.Size = 8
-            Case MySqlDbType.DateTime, MySqlDbType.Timestamp
-                ' DATETIME(0..3) is what the schema makes of datetime; more fraction digits come from datetime2.
-                r.Kind = If(chars > 23, ColKind.DateTime2, ColKind.DateTime)
-            Case MySqlDbType.Date, MySqlDbType.Newdate
-                r.Kind = ColKind.DateOnly
-            Case MySqlDbType.Time
-                r.Kind = ColKind.Time
-            Case MySqlDbType.TinyBlob, MySqlDbType.Blob, MySqlDbType.MediumBlob, MySqlDbType.LongBlob, MySqlDbType.Binary, MySqlDbType.VarBinary, MySqlDbType.Geometry
-                r.Kind = ColKind.Bin
-                r.Size = Math.Max(1, chars)
-                r.Plp = chars <= 0 OrElse chars > 8000
+            Case MySqlDbType.DateTime
+                r.Kind = ColKind.DateTime
             Case Else
                 r.Kind = ColKind.NStr
                 r.Size = Math.Max(1, chars)
@@ -203,11 +179,10 @@ Friend Class ResultCol
         o.I32(0)
         o.U16(If(Nullable, 1, 0) Or &H8 Or If(Identity, &H10, 0))
         If Fixed Then
-            ' SQL Server describes NOT NULL bit/int/float/datetime columns with the fixed-length types.
+            ' SQL Server describes NOT NULL bit/int/datetime columns with the fixed-length types.
             Select Case Kind
                 Case ColKind.Bit : o.B(&H32)
                 Case ColKind.Int : o.B(If(Size = 1, &H30, If(Size = 2, &H34, If(Size = 4, &H38, &H7F))))
-                Case ColKind.Flt : o.B(If(Size = 4, &H3B, &H3E))
                 Case ColKind.DateTime : o.B(&H3D)
             End Select
             o.BVarChar(Name)
@@ -217,13 +192,8 @@ Friend Class ResultCol
             Case ColKind.Bit : o.B(&H68) : o.B(1)
             Case ColKind.Int : o.B(&H26) : o.B(Size)
             Case ColKind.Dec : o.B(&H6A) : o.B(17) : o.B(Precision) : o.B(Scale)
-            Case ColKind.Flt : o.B(&H6D) : o.B(Size)
             Case ColKind.DateTime : o.B(&H6F) : o.B(8)
-            Case ColKind.DateTime2 : o.B(&H2A) : o.B(7)
-            Case ColKind.DateOnly : o.B(&H28)
-            Case ColKind.Time : o.B(&H29) : o.B(7)
             Case ColKind.NStr : o.B(&HE7) : o.U16(If(Plp, &HFFFF, Size * 2)) : o.Bytes(Collation)
-            Case ColKind.Bin : o.B(&HA5) : o.U16(If(Plp, &HFFFF, Size))
         End Select
         o.BVarChar(Name)
     End Sub
@@ -231,7 +201,7 @@ Friend Class ResultCol
     ''' <summary>NOT NULL column of a type that has a fixed-length form (no length byte before values).</summary>
     Private ReadOnly Property Fixed As Boolean
         Get
-            Return Not Nullable AndAlso (Kind = ColKind.Bit OrElse Kind = ColKind.Int OrElse Kind = ColKind.Flt OrElse Kind = ColKind.DateTime)
+            Return Not Nullable AndAlso (Kind = ColKind.Bit OrElse Kind = ColKind.Int OrElse Kind = ColKind.DateTime)
         End Get
     End Property
 
@@ -243,7 +213,7 @@ Friend Class ResultCol
     Private Sub WriteValueN(o As TdsBuf, v As Object, withLen As Boolean)
         If v Is Nothing OrElse TypeOf v Is DBNull Then
             Select Case Kind
-                Case ColKind.NStr, ColKind.Bin
+                Case ColKind.NStr
                     If Plp Then o.I64(-1) Else o.U16(&HFFFF)
                 Case Else
                     o.B(0)
@@ -270,9 +240,6 @@ Friend Class ResultCol
                 For k = 0 To 15
                     o.B(If(k < mb.Length, mb(k), 0))
                 Next
-            Case ColKind.Flt
-                If withLen Then o.B(Size)
-                If Size = 4 Then o.Bytes(BitConverter.GetBytes(Convert.ToSingle(v))) Else o.Bytes(BitConverter.GetBytes(Convert.ToDouble(v)))
             Case ColKind.DateTime
                 If withLen Then o.B(8)
                 Dim dt As Date = Convert.ToDateTime(v)
@@ -280,33 +247,9 @@ Friend Class ResultCol
                 Dim t300 As Long = CLng(Math.Round(dt.TimeOfDay.Ticks * 300.0 / TimeSpan.TicksPerSecond))
                 If t300 >= 300L * 86400 Then days += 1 : t300 = 0
                 o.I32(days) : o.I32(CInt(t300))
-            Case ColKind.DateTime2
-                Dim dt As Date = Convert.ToDateTime(v)
-                o.B(8)
-                Dim tb = BitConverter.GetBytes(dt.TimeOfDay.Ticks)
-                For k = 0 To 4
-                    o.B(tb(k))
-                Next
-                Dim days As Integer = (dt.Date - Date.MinValue).Days
-                o.B(days) : o.B(days >> 8) : o.B(days >> 16)
-            Case ColKind.DateOnly
-                o.B(3)
-                Dim days As Integer = (Convert.ToDateTime(v).Date - Date.MinValue).Days
-                o.B(days) : o.B(days >> 8) : o.B(days >> 16)
-            Case ColKind.Time
-                Dim ts As TimeSpan = If(TypeOf v Is TimeSpan, CType(v, TimeSpan), Convert.ToDateTime(v).TimeOfDay)
-                Dim t As Long = ts.Ticks
-                o.B(5)
-                Dim tb = BitConverter.GetBytes(t)
-                For k = 0 To 4
-                    o.B(tb(k))
-                Next
             Case ColKind.NStr
                 Dim s As String = If(TypeOf v Is Byte(), Encoding.UTF8.GetString(CType(v, Byte())), Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))
                 WriteBytes(o, Encoding.Unicode.GetBytes(s))
-            Case ColKind.Bin
-                Dim bv As Byte() = If(TypeOf v Is Byte(), CType(v, Byte()), Encoding.UTF8.GetBytes(Convert.ToString(v)))
-                WriteBytes(o, bv)
         End Select
     End Sub
 
@@ -396,20 +339,7 @@ Friend Module Tds
     Public Function ReadParamValue(r As TdsReader) As Object
         Dim type As Integer = r.B()
         Select Case type
-            Case &H1F ' NULLTYPE
-                Return DBNull.Value
-            Case &H30 : Return CByte(r.B())
-            Case &H32 : Return r.B() <> 0
-            Case &H34 : Dim v = BitConverter.ToInt16(r.Data, r.Pos) : r.Pos += 2 : Return v
-            Case &H38 : Return r.I32()
-            Case &H7F : Return r.I64()
-            Case &H3B : Dim v = BitConverter.ToSingle(r.Data, r.Pos) : r.Pos += 4 : Return v
-            Case &H3E : Dim v = BitConverter.ToDouble(r.Data, r.Pos) : r.Pos += 8 : Return v
-            Case &H3C : Return ReadMoney(r, 8)
-            Case &H7A : Return ReadMoney(r, 4)
-            Case &H3D : Return ReadDateTime(r, 8)
-            Case &H3A : Return ReadDateTime(r, 4)
-            Case &H26, &H68, &H6D, &H6E, &H6F, &H24 ' INTN, BITN, FLTN, MONEYN, DATETIMN, GUID
+            Case &H26, &H68, &H6F ' INTN, BITN, DATETIMN
                 r.B() ' max length
                 Dim len = r.B()
                 If len = 0 Then Return DBNull.Value
@@ -422,16 +352,12 @@ Friend Module Tds
                             Case Else : Return r.I64()
                         End Select
                     Case &H68 : Return r.B() <> 0
-                    Case &H6D
-                        If len = 4 Then
-                            Dim v = BitConverter.ToSingle(r.Data, r.Pos) : r.Pos += 4 : Return v
-                        End If
-                        Dim dv = BitConverter.ToDouble(r.Data, r.Pos) : r.Pos += 8 : Return dv
-                    Case &H6E : Return ReadMoney(r, len)
-                    Case &H6F : Return ReadDateTime(r, len)
-                    Case Else : Return New Guid(r.Bytes(16)).ToString()
+                    Case Else
+                        Dim days = r.I32()
+                        Dim t300 As Long = CUInt(r.I32() And &HFFFFFFFFL)
+                        Return Base1900.AddDays(days).AddMilliseconds(Math.Round(t300 * 1000.0 / 300.0))
                 End Select
-            Case &H6A, &H6C ' DECIMALN, NUMERICN
+            Case &H6C ' NUMERICN
                 r.B()
                 r.B() ' precision
                 Dim scale = r.B()
@@ -442,90 +368,21 @@ Friend Module Tds
                 Dim m As New BigInteger(mag.Concat({CByte(0)}).ToArray())
                 Dim d As Decimal = ToDecimal(m, scale)
                 Return If(sign = 0, -d, d)
-            Case &H28 ' DATEN
-                Dim len = r.B()
-                If len = 0 Then Return DBNull.Value
-                Return Date.MinValue.AddDays(Read3(r))
-            Case &H29, &H2A, &H2B ' TIMEN, DATETIME2N, DATETIMEOFFSETN
-                Dim scale = r.B()
-                Dim len = r.B()
-                If len = 0 Then Return DBNull.Value
-                Dim tlen As Integer = len - If(type = &H29, 0, 3) - If(type = &H2B, 2, 0)
-                Dim tb = r.Bytes(tlen).Concat(New Byte(7 - tlen) {}).ToArray()
-                Dim ticks As Long = BitConverter.ToInt64(tb, 0) * CLng(Math.Pow(10, 7 - scale))
-                If type = &H29 Then Return New TimeSpan(ticks)
-                Dim dt = Date.MinValue.AddDays(Read3(r)).AddTicks(ticks)
-                If type = &H2B Then
-                    Dim off As Integer = BitConverter.ToInt16(r.Data, r.Pos) : r.Pos += 2
-                    dt = dt.AddMinutes(off)
-                End If
-                Return dt
-            Case &HA5, &HAD ' BIGVARBINARY, BIGBINARY
-                Dim max = r.U16()
-                If max = &HFFFF Then
-                    Dim p = ReadPlp(r)
-                    Return If(p Is Nothing, CObj(DBNull.Value), p)
-                End If
+            Case &HA7, &HE7, &HEF ' BIGVARCHAR, NVARCHAR, NCHAR
+                r.U16() ' max length
+                Dim coll = r.Bytes(5)
                 Dim len = r.U16()
                 If len = &HFFFF Then Return DBNull.Value
-                Return r.Bytes(len)
-            Case &HA7, &HAF, &HE7, &HEF ' BIGVARCHAR, BIGCHAR, NVARCHAR, NCHAR
-                Dim max = r.U16()
-                Dim coll = r.Bytes(5)
-                Dim data As Byte()
-                If max = &HFFFF Then
-                    data = ReadPlp(r)
-                Else
-                    Dim len = r.U16()
-                    data = If(len = &HFFFF, Nothing, r.Bytes(len))
-                End If
-                If data Is Nothing Then Return DBNull.Value
-                Return If(type = &HE7 OrElse type = &HEF, Encoding.Unicode.GetString(data), CodePage(coll).GetString(data))
-            Case &H23, &H63, &H22 ' TEXT, NTEXT, IMAGE
+                Dim data = r.Bytes(len)
+                Return If(type = &HA7, CodePage(coll).GetString(data), Encoding.Unicode.GetString(data))
+            Case &H63 ' NTEXT
                 r.I32()
-                Dim coll As Byte() = If(type = &H22, Nothing, r.Bytes(5))
+                r.Bytes(5)
                 Dim len = r.I32()
                 If len = -1 Then Return DBNull.Value
-                Dim data = r.Bytes(len)
-                If type = &H22 Then Return data
-                Return If(type = &H63, Encoding.Unicode.GetString(data), CodePage(coll).GetString(data))
+                Return Encoding.Unicode.GetString(r.Bytes(len))
         End Select
         Throw New NotSupportedException("TDS parameter type 0x" & type.ToString("X2") & " is not supported by this stand-in.")
-    End Function
-
-    Private Function Read3(r As TdsReader) As Integer
-        Return r.B() Or (r.B() << 8) Or (r.B() << 16)
-    End Function
-
-    Private Function ReadMoney(r As TdsReader, len As Integer) As Decimal
-        If len = 4 Then Return r.I32() / 10000D
-        Dim hi As Long = r.I32()
-        Dim lo As Long = CUInt(r.I32() And &HFFFFFFFFL)
-        Return ((hi << 32) Or lo) / 10000D
-    End Function
-
-    Private Function ReadDateTime(r As TdsReader, len As Integer) As Date
-        If len = 4 Then
-            Dim d = r.U16()
-            Dim m = r.U16()
-            Return Base1900.AddDays(d).AddMinutes(m)
-        End If
-        Dim days = r.I32()
-        Dim t300 As Long = CUInt(r.I32() And &HFFFFFFFFL)
-        Return Base1900.AddDays(days).AddMilliseconds(Math.Round(t300 * 1000.0 / 300.0))
-    End Function
-
-    Private Function ReadPlp(r As TdsReader) As Byte()
-        Dim total = r.I64()
-        If total = -1 Then Return Nothing
-        Dim ms As New MemoryStream()
-        Do
-            Dim chunk = r.I32()
-            If chunk = 0 Then Exit Do
-            ms.Write(r.Data, r.Pos, chunk)
-            r.Pos += chunk
-        Loop
-        Return ms.ToArray()
     End Function
 
     Private Function ToDecimal(m As BigInteger, scale As Integer) As Decimal

@@ -8,8 +8,8 @@ VALUES (1, N'サンプル産業株式会社', '100-0001', N'東京都千代田�
 GO
 
 -- m01 shippers / m02 their sites (h_code 1 is the company itself, EDI number 1234567)
-INSERT INTO ralbeto.m01 (h_code, kana, name, y_no, adr1, adr2, tel, fax, mani_kbn, jisha_kbn, hyouji_kbn, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_NO, EDI_PASS, EDI_FLG, WEB_KBN, DAIRI, TYOKU, COMP_H)
-VALUES (1, N'ｻﾝﾌﾟﾙｻﾝｷﾞｮｳ', N'サンプル産業株式会社', '100-0001', N'東京都千代田区千代田', N'1-1', '03-0000-0001', '03-0000-0002', 0, 1, 0, 0, '2024-04-01', 1, 900000001, '1234567', 'edipass1', 1, 1, 0, 0, 1)
+INSERT INTO ralbeto.m01 (h_code, kana, name, y_no, adr1, adr2, tel, fax, mani_kbn, jisha_kbn, hyouji_kbn, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_NO, EDI_PASS, EDI_FLG, WEB_KBN, DAIRI, TYOKU, COMP_H, jw_news)
+VALUES (1, N'ｻﾝﾌﾟﾙｻﾝｷﾞｮｳ', N'サンプル産業株式会社', '100-0001', N'東京都千代田区千代田', N'1-1', '03-0000-0001', '03-0000-0002', 0, 1, 0, 0, '2024-04-01', 1, 900000001, '1234567', 'edipass1', 1, 1, 0, 0, 1, 1)
 INSERT INTO ralbeto.m01 (h_code, kana, name, y_no, adr1, adr2, tel, fax, mani_kbn, jisha_kbn, hyouji_kbn, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_NO, EDI_PASS, EDI_FLG, WEB_KBN, DAIRI, TYOKU, COMP_H)
 VALUES (2, N'ﾆｼﾆﾎﾝｾｲｿﾞｳ', N'西日本製造株式会社', '530-0001', N'大阪府大阪市北区梅田', N'2-2', '06-0000-0001', '06-0000-0002', 0, 0, 0, 0, '2024-04-01', 1, 900000001, '2345678', '', 1, 1, 0, 0, 0)
 GO

@@ -368,7 +368,7 @@ Public Module Center
         If r Is Nothing Then
             oFld.AddRange({"", "", "", ""})
         Else
-            oFld.AddRange({r.yoyaku_id.ToString, r.yoyaku_kbn.ToString, r.jwnet_code, r.kukan.ToString})
+            oFld.AddRange({r.yoyaku_id.ToString, r.yoyaku_kbn.ToString, If(r.jwnet_kbn = 3, r.report_code, {"0501", "0601", "0800"}(r.yoyaku_kbn - 1)), r.kukan.ToString})
         End If
         oFld.Add(iNo.ToString)
         oFld.Add("f")

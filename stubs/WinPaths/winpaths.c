@@ -5,8 +5,7 @@
  * current directory that Path.GetFullPath puts in front) becomes $WINPATHS_ROOT/c/ (default
  * /var/lib/winpaths/c/), backslashes become slashes, and a file or folder name that differs only
  * in case (SanpaiWEB.Exe / SanpaiWEB.exe) is found as Windows would find it. Paths without a
- * backslash or drive are only looked up without regard to case when they are not found. mkdir makes missing parent folders, as a Windows tree
- * under C:\ is expected to exist.
+ * backslash or drive are only looked up without regard to case when they are not found.
  * A "microsoft-edge:<url>" that Process.Start hands to the shell (Mono 6.8 finds xdg-open for it
  * but never runs it) is run as the browser stand-in $WINPATHS_EDGE (default
  * /usr/local/bin/microsoft-edge, see ../Browser) with that URL, as the Windows shell would.
@@ -94,15 +93,6 @@ static const char *map_(const char *p, char *buf) {
     return buf;
 }
 
-static void mkparents_(const char *p) {
-    char tmp[PATH_MAX];
-    REAL(mkdir);
-    snprintf(tmp, sizeof tmp, "%s", p);
-    for (char *c = tmp + 1; *c; c++) {
-        if (*c == '/') { *c = 0; if (!exists_(tmp)) real_mkdir(tmp, 0777); *c = '/'; }
-    }
-}
-
 int open(const char *p, int flags, ...) {
     char b[PATH_MAX]; mode_t m = 0; REAL(open);
     if (flags & O_CREAT) { va_list a; va_start(a, flags); m = va_arg(a, int); va_end(a); }
@@ -117,11 +107,7 @@ FILE *fopen(const char *p, const char *mode) { char b[PATH_MAX]; REAL(fopen); re
 int stat(const char *p, struct stat *s) { char b[PATH_MAX]; REAL(stat); return real_stat(map_(p, b), s); }
 int lstat(const char *p, struct stat *s) { char b[PATH_MAX]; REAL(lstat); return real_lstat(map_(p, b), s); }
 int access(const char *p, int m) { char b[PATH_MAX]; REAL(access); return real_access(map_(p, b), m); }
-int mkdir(const char *p, mode_t m) {
-    char b[PATH_MAX]; const char *q = map_(p, b); REAL(mkdir);
-    if (q == b) mkparents_(q);
-    return real_mkdir(q, m);
-}
+int mkdir(const char *p, mode_t m) { char b[PATH_MAX]; REAL(mkdir); return real_mkdir(map_(p, b), m); }
 int rmdir(const char *p) { char b[PATH_MAX]; REAL(rmdir); return real_rmdir(map_(p, b)); }
 int unlink(const char *p) { char b[PATH_MAX]; REAL(unlink); return real_unlink(map_(p, b)); }
 int rename(const char *a, const char *n) { char b1[PATH_MAX], b2[PATH_MAX]; REAL(rename); return real_rename(map_(a, b1), map_(n, b2)); }

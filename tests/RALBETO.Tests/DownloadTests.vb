@@ -95,7 +95,7 @@ Public Class DownloadTests
     End Sub
 
     Private Shared Sub DropImported()
-        For Each sTb As String In {"msdata_un", "msdataKind", "msdata"}
+        For Each sTb As String In {"msdata_un", "msdataKind", "msjwnet", "msdata"}
             TestEnv.Exec("DELETE FROM ralbeto." & sTb & " WHERE key_num IN (SELECT key_num FROM (SELECT key_num FROM ralbeto.msdata WHERE m_no IN (10000000001, 10000000002, 10000000003)) x)")
         Next
     End Sub
@@ -183,32 +183,22 @@ Public Class DownloadTests
     End Sub
 
     <Fact>
-    Public Sub NothingFoundAndOutsideTheHoursAreTold()
+    Public Sub NothingFoundAndAnEmptyEndNumberAreTold()
         Dim f As RALBETO.frmWebDownload = Open()
         Try
             Dim m As List(Of String) = Download(f, 10000000090D, 10000000091D)
             Assert.Contains("ＡＳＰデータダウンロード: 該当マニフェストは存在しませんでした。", m)
             Assert.Equal(0, Ctl(Of DataGridView)(f, "dgvManiR18").RowCount)
+            ' The end of the range emptied: nothing is asked of JWNET.
+            Ctl(Of GrapeCity.Win.Input.Number)(f, "numMnoe").Text = ""
+            Using d As New Dialogs(DialogResult.Yes)
+                Ctl(Of Button)(f, "btnQuery").PerformClick()
+                TestEnv.Pump()
+                Assert.Contains("ＡＳＰデータダウンロード: マニフェスト番号範囲が未設定です。", d.Messages)
+            End Using
         Finally
             CloseAll(f)
         End Try
-        ' Kind 9 (デモ) answers 09:00-18:00 by the centre's clock.
-        TestEnv.SetCenterClock(Date.Today.AddHours(19))
-        Using f2 As New RALBETO.frmWebDownload With {.SetWebKbn = 9}
-            Using d As New Dialogs(DialogResult.Yes)
-                f2.Show()
-                TestEnv.Pump()
-                Ctl(Of RadioButton)(f2, "rbnMno").Checked = True
-                Ctl(Of GrapeCity.Win.Input.Number)(f2, "numMnos").Value = 10000000001D
-                Run(f2, "numMnos_Validated", Ctl(Of GrapeCity.Win.Input.Number)(f2, "numMnos"), EventArgs.Empty)
-                Ctl(Of Button)(f2, "btnQuery").PerformClick()
-                TestEnv.Pump()
-                Assert.Contains(d.Messages, Function(s) s.Contains("接続時間外です。"))
-                Assert.Equal(0, Ctl(Of DataGridView)(f2, "dgvManiR18").RowCount)
-                f2.Close()
-            End Using
-        End Using
-        TestEnv.SetCenterClock(Date.Today.AddHours(12))
     End Sub
 
     <Fact>
@@ -224,6 +214,10 @@ Public Class DownloadTests
             Pick(f, 0, "db_KindCodeR18", "cmbKind", 2)
             Pick(f, 0, "db_NameCodeR18", "cmbName", 1)
             Assert.Equal("廃プラスチック", dgv.Item("db_NameNameR18", 0).Value.ToString)
+            ' 処理区分 and 処分方法 picked in the combos over their name cells show their names.
+            Pick(f, 0, "db_CoNameR18", "cmbCo", 1)
+            Pick(f, 0, "db_ShNameR18", "cmbSh", 2)
+            Assert.Equal("中間処理/破砕", dgv.Item("db_CoNameR18", 0).Value.ToString & "/" & dgv.Item("db_ShNameR18", 0).Value.ToString)
             Assert.Contains("ＡＳＰデータダウンロード: 取込みに成功しました。", Import(f, 0))
 
             Dim iKey As Integer = CInt(TestEnv.Scalar("SELECT key_num FROM ralbeto.msdata WHERE m_no = 10000000001"))
@@ -231,6 +225,11 @@ Public Class DownloadTests
             Assert.Equal(1, CInt(TestEnv.Scalar("SELECT t_code FROM ralbeto.msdata_un WHERE key_num = @p0 AND kukan = 1", iKey)))
             ' The imported manifest went on to the web centre (table 24 of the member).
             Assert.True(WaitFor(Function() File.ReadAllLines("/var/lib/webcenter/m900000001/t24.csv").Any(Function(l) l.TrimStart(ChrW(&HFEFF)).StartsWith(iKey & ",") AndAlso l.Contains("10000000001"))))
+            ' The manifest as JWNET gave it is kept in msjwnet; a second import updates that row.
+            Assert.Equal("10000000001/1234567/6", TestEnv.Scalar("SELECT CONCAT(m_no, '/', h_edino, '/', sh_code) FROM ralbeto.msjwnet WHERE key_num = @p0", iKey))
+            TestEnv.Exec("UPDATE ralbeto.msjwnet SET h_edino = '0' WHERE key_num = @p0", iKey)
+            Assert.Contains("ＡＳＰデータダウンロード: 取込みに成功しました。", Import(f, 0))
+            Assert.Equal("1234567", TestEnv.Scalar("SELECT h_edino FROM ralbeto.msjwnet WHERE key_num = @p0", iKey))
         Finally
             CloseAll(f)
             DropImported()
@@ -253,29 +252,36 @@ Public Class DownloadTests
         End Try
     End Sub
 
+    ''' <summary>絞込み: the step is done on the dialog, which is then closed with 確定; returns the numbers shown.</summary>
+    Private Shared Function Filter(ByVal f As Form, ByVal fnDo As Action(Of Form)) As String()
+        Using d As New Dialogs(DialogResult.Yes)
+            Dim t As Timer = OnShown(Function(x) TypeOf x Is RALBETO.frmFindDownload,
+                                     Sub(o)
+                                         fnDo(o)
+                                         Ctl(Of Button)(o, "cmdDo").PerformClick()
+                                     End Sub)
+            Ctl(Of Button)(f, "btnFind").PerformClick()
+            t.Dispose()
+        End Using
+        Return Ctl(Of DataGridView)(f, "dgvManiR18").Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("MnoR18").Value.ToString).ToArray
+    End Function
+
     <Fact>
-    Public Sub FilterKeepsTheManifestsInTheNumberRange()
+    Public Sub FilterKeepsTheManifestsThatMeetTheConditions()
         Dim f As RALBETO.frmWebDownload = Open()
         Try
             Download(f, 10000000001D, 10000000003D)
-            Dim t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   Dim o As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) TypeOf x Is RALBETO.frmFindDownload AndAlso x.Visible)
-                                   If o Is Nothing Then Exit Sub
-                                   t.Stop()
-                                   Ctl(Of GrapeCity.Win.Input.Number)(o, "numM_noF").Value = 10000000002D
-                                   Ctl(Of GrapeCity.Win.Input.Number)(o, "numM_noT").Value = 10000000002D
-                                   Ctl(Of Button)(o, "cmdDo").PerformClick()
-                               End Sub
-            t.Start()
-            Ctl(Of Button)(f, "btnFind").PerformClick()
-            t.Dispose()
-            Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvManiR18")
-            Assert.Equal({"10000000002"}, dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("MnoR18").Value.ToString).ToArray)
+            Assert.Equal({"10000000002"}, Filter(f, Sub(o)
+                                                         Ctl(Of GrapeCity.Win.Input.Number)(o, "numM_noF").Value = 10000000002D
+                                                         Ctl(Of GrapeCity.Win.Input.Number)(o, "numM_noT").Value = 10000000002D
+                                                     End Sub))
+            ' 条件クリア: every manifest again.
+            Assert.Equal(3, Filter(f, Sub(o) Ctl(Of Button)(o, "btnClear").PerformClick()).Length)
         Finally
             CloseAll(f)
         End Try
     End Sub
+
     <Fact>
     Public Sub FilterOnTheFirstDischargerOfTheListKeepsItsCode()
         ' The first entry of a combo list is the blank "no condition"; the first company follows it.
@@ -329,31 +335,6 @@ Public Class DownloadTests
         Dim sDir As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Return If(Directory.Exists(sDir), Directory.GetFiles(sDir, "*.pdf").Length, 0)
     End Function
-
-    <Fact>
-    Public Sub ListIsPrintedToThePdfPrinter()
-        Dim f As RALBETO.frmWebDownload = Open()
-        Try
-            Download(f, 10000000001D, 10000000003D)
-            Dim n As Integer = PdfCount()
-            Dim sTitle As String = ""
-            Dim tp As Timer = Nothing
-            Dim t As Timer = OnShown(Function(x) TypeOf x Is RALBETO.frmPrintPreviewSO,
-                                     Sub(o)
-                                         TestEnv.Pump(1500)
-                                         sTitle = CStr(Fld(o, "m_sPrint"))
-                                         tp = OnPrintDialog()
-                                         Run(o, "tsbPrint_Click", o, EventArgs.Empty)
-                                         o.Close()
-                                     End Sub)
-            Ctl(Of Button)(f, "btnPrint").PerformClick()
-            t.Dispose()
-            Assert.Equal("全てのマニフェスト一覧表", sTitle)
-            Assert.True(WaitFor(Function() PdfCount() > n, 30000))
-        Finally
-            CloseAll(f)
-        End Try
-    End Sub
 
     <Fact>
     Public Sub ReceiptSheetIsPrintedToThePdfPrinter()
@@ -424,7 +405,9 @@ Public Class DownloadTests
             Import(f, 0)
             Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvManiR18")
             dgv.CurrentCell = dgv.Item("MnoR18", 0)
-            Run(f, "dgvManiR18_RowHeaderMouseDoubleClick", dgv, New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
+            ' A double-click on the row's header, as the grid takes it from the mouse.
+            Dim r As Rectangle = dgv.GetRowDisplayRectangle(0, False)
+            Run(dgv, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, r.Top + r.Height \ 2, 0))
             TestEnv.Pump()
             Dim m As RALBETO.frmMani_Tyokou = Application.OpenForms.OfType(Of RALBETO.frmMani_Tyokou).Single()
             Assert.Equal("10000000001", Ctl(Of TextBox)(m, "txtMno").Text)

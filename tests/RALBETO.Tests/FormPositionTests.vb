@@ -1,20 +1,24 @@
 ''' <summary>
-''' Window positions: CFormPos.Save stores them, CFormPosEx.Move (what the forms call) restores them.
+''' Window positions: a screen of the program opens where it was closed (CFormPos.Save on close,
+''' CFormPosEx.Move in Load).
 ''' </summary>
 Public Class FormPositionTests
+    Inherits ProgramTest
 
     <Fact>
-    Public Sub SavedPositionIsRestored()
-        Using f As New Form
-            f.Name = "frmPosTest"
-            f.StartPosition = FormStartPosition.Manual
-            f.Bounds = New Rectangle(123, 77, 410, 300)
-            Call (New RALBETO.CFormPos).Save(f)
+    Public Sub AMovedScreenReopensWhereItWasClosed()
+        Dim r As New Rectangle(100 + Now.Second, 77, 410, 300)     ' not where an earlier run left it
+        Using f As New RALBETO.frmWebDataDel With {.SetWebKbn = 9}
+            f.Show()
+            TestEnv.Pump()
+            f.Bounds = r
+            TestEnv.Pump()
+            f.Close()
         End Using
-        Using f As New Form
-            f.Name = "frmPosTest"
-            Assert.True((New RALBETO.CFormPosEx).Move(f))
-            Assert.Equal(New Rectangle(123, 77, 410, 300), f.Bounds)
+        Using f As New RALBETO.frmWebDataDel With {.SetWebKbn = 9}
+            f.Show()
+            TestEnv.Pump()
+            Assert.Equal(r, f.Bounds)
         End Using
     End Sub
 

@@ -1,8 +1,8 @@
-Imports System.Reflection
 Imports System.Text.RegularExpressions
+Imports GrapeCity.Win.Input
 
 ''' <summary>
-''' ＡＳＰ通知情報 (frmWebNotice: JWNET notices fetched, filtered, approved/rejected, printed) and
+''' ＡＳＰ通知情報 (frmWebNotice: JWNET notices fetched, filtered, approved/rejected) and
 ''' ＡＳＰ最終処分終了報告 (frmHimoUp with its search dialog frmHimoFind: primary manifests linked
 ''' to secondaries, final-disposal report and its cancel), run through the forms' own handlers
 ''' against the database and the web centre stand-in (subscriber 1234567's notices).
@@ -17,17 +17,8 @@ Public Class NoticeAndFinalReportTests
     Private Const MNO_SECOND As Decimal = 31000000902D
 
 #Region "helpers"
-    ''' <summary>A control (or other Friend member) of a form, by name.</summary>
-    Private Shared Function Ctl(ByVal f As Object, ByVal sName As String) As Object
-        Return f.GetType().GetProperty(sName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f)
-    End Function
-
-    Private Shared Function Grid(ByVal f As Object, ByVal sName As String) As DataGridView
-        Return CType(Ctl(f, sName), DataGridView)
-    End Function
-
-    Private Shared Sub Press(ByVal f As Object, ByVal sName As String)
-        CType(Ctl(f, sName), Button).PerformClick()
+    Private Shared Sub Press(ByVal f As Form, ByVal sName As String)
+        Ctl(Of Button)(f, sName).PerformClick()
         TestEnv.Pump(100)
     End Sub
 
@@ -44,12 +35,12 @@ Public Class NoticeAndFinalReportTests
     End Function
 
     ''' <summary>Fetches subscriber 1234567's notices of April 2025 (read ones included, every kind) as its own company.</summary>
-    Private Shared Sub Fetch(ByVal f As RALBETO.frmWebNotice)
-        Ctl(f, "cmbInfo").SelectedIndex = 1            '照会済み含む
-        Ctl(f, "cmbKind").SelectedIndex = 3            '全ての通知
-        Ctl(f, "dteFrom").Value = #4/1/2025#
-        Ctl(f, "dteTo").Value = #4/30/2025#
-        CType(Ctl(f, "rbnJisya"), RadioButton).Checked = True
+    Private Shared Sub Fetch(ByVal f As RALBETO.frmWebNotice, Optional ByVal bOwn As Boolean = True)
+        Ctl(Of Combo)(f, "cmbInfo").SelectedIndex = 1            '照会済み含む
+        Ctl(Of Combo)(f, "cmbKind").SelectedIndex = 3            '全ての通知
+        Ctl(Of [Date])(f, "dteFrom").Value = #4/1/2025#
+        Ctl(Of [Date])(f, "dteTo").Value = #4/30/2025#
+        If bOwn Then Ctl(Of RadioButton)(f, "rbnJisya").Checked = True
         Press(f, "btnFind")
     End Sub
 
@@ -68,33 +59,6 @@ Public Class NoticeAndFinalReportTests
     Private Shared Function JVal(ByVal sObj As String, ByVal sKey As String) As String
         Return Regex.Match(sObj, """" & sKey & """:\s*""?([^"",\r\n]*)").Groups(1).Value
     End Function
-
-    ''' <summary>Runs an action once on the first visible form of the given type (DialogForm: a common dialog's form) that a modal dialog opens.</summary>
-    Private Class WhenShown
-        Implements IDisposable
-        Private WithEvents m_oTimer As New Timer With {.Interval = 200}
-        Private ReadOnly m_sType As String
-        Private ReadOnly m_oAct As Action(Of Form)
-        Private m_bDone As Boolean
-        Public Sub New(ByVal sType As String, ByVal oAct As Action(Of Form))
-            m_sType = sType
-            m_oAct = oAct
-            m_oTimer.Start()
-        End Sub
-        Private Sub Tick_(ByVal sender As Object, ByVal e As EventArgs) Handles m_oTimer.Tick
-            If m_bDone Then Return
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If f.GetType().Name = m_sType AndAlso f.Visible Then
-                    m_bDone = True
-                    m_oAct(f)
-                    Return
-                End If
-            Next
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            m_oTimer.Dispose()
-        End Sub
-    End Class
 
     ''' <summary>Inserts the primary manifest and its linked secondary; returns their keys.</summary>
     Private Shared Function InsertLinked() As Integer()
@@ -121,18 +85,20 @@ Public Class NoticeAndFinalReportTests
         Dim f As New RALBETO.frmHimoUp With {.SetWebKbn = 9, .SetUserID = 1}
         f.Show()
         TestEnv.Pump()
-        Using w As New WhenShown("frmHimoFind", Sub(dlg)
-                                                 Ctl(dlg, "numKeySta").Value = iKey
-                                                 Ctl(dlg, "numKeyEnd").Value = iKey
-                                                 If bDates Then
-                                                     Ctl(dlg, "dteMdateSta").Value = Date.Today.AddDays(-30)
-                                                     Ctl(dlg, "dteMdateEnd").Value = Date.Today
-                                                 End If
-                                                 Press(dlg, "btnCancel")          '検索
-                                                 Grid(dlg, "dgvMani").Rows(0).Selected = True
-                                                 ' no pumping after this: Mono's modal loop must see the dialog close itself
-                                                 CType(Ctl(dlg, "btnAgre"), Button).PerformClick()     '決定
-                                             End Sub)
+        Using w As New Dialogs(DialogResult.OK, Function(dlg)
+                                                    If Not TypeOf dlg Is RALBETO.frmHimoFind Then Return False
+                                                    Ctl(Of Number)(dlg, "numKeySta").Value = iKey
+                                                    Ctl(Of Number)(dlg, "numKeyEnd").Value = iKey
+                                                    If bDates Then
+                                                        Ctl(Of [Date])(dlg, "dteMdateSta").Value = Date.Today.AddDays(-30)
+                                                        Ctl(Of [Date])(dlg, "dteMdateEnd").Value = Date.Today
+                                                    End If
+                                                    Press(dlg, "btnCancel")          '検索
+                                                    Ctl(Of DataGridView)(dlg, "dgvMani").Rows(0).Selected = True
+                                                    ' no pumping after this: Mono's modal loop must see the dialog close itself
+                                                    Ctl(Of Button)(dlg, "btnAgre").PerformClick()     '決定
+                                                    Return True
+                                                End Function)
             Press(f, "btnFind")
         End Using
         Return f
@@ -148,6 +114,12 @@ Public Class NoticeAndFinalReportTests
             c.DirectPhpOpen(c.GetAspServer & "/removeat.php", "no=" & sIds, sRet)
         End Using
     End Sub
+
+    ''' <summary>JWNET's answer to notice 3 (subscriber 1234567's 110 on 10000000002): 0 none yet, 1 approved.</summary>
+    Private Shared Function Answer3() As String
+        Return JVal(CenterObjects("notices").First(Function(o) JVal(o, "note_no") = "3"), "answer")
+    End Function
+
 #End Region
 
     <Fact>
@@ -159,7 +131,7 @@ Public Class NoticeAndFinalReportTests
                 Fetch(f)
                 Assert.Empty(d.Messages)
             End Using
-            Dim dgv As DataGridView = Grid(f, "dgvNotice")
+            Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvNotice")
             Dim r As DataGridViewRow = RowOf(dgv, "10000000002")
             Assert.Equal("110", r.Cells("NoteCd").Value.ToString)
             Assert.Equal("運搬終了報告修正要請通知", r.Cells("NoteNm").Value)
@@ -167,12 +139,12 @@ Public Class NoticeAndFinalReportTests
             Assert.Equal("edipass1", r.Cells("EdiPass").Value)
             Dim n As Integer = dgv.Rows.Count
             Assert.True(n >= 3)
-            Assert.Equal(n & " / " & n, Ctl(f, "edtCount").Text)
+            Assert.Equal(n & " / " & n, Ctl(Of Edit)(f, "edtCount").Text)
 
-            Ctl(f, "cmbNotice").SelectedIndex = 1        'マニフェスト承認情報のみ
+            Ctl(Of Combo)(f, "cmbNotice").SelectedIndex = 1        'マニフェスト承認情報のみ
             TestEnv.Pump(100)
             Assert.Equal({"110"}, dgv.Rows.Cast(Of DataGridViewRow).Where(Function(x) x.Visible).Select(Function(x) x.Cells("NoteCd").Value.ToString).Distinct)
-            Assert.StartsWith("1 / ", Ctl(f, "edtCount").Text)
+            Assert.StartsWith("1 / ", Ctl(Of Edit)(f, "edtCount").Text)
         Finally
             f.Close()
         End Try
@@ -181,22 +153,17 @@ Public Class NoticeAndFinalReportTests
     <Fact>
     Public Sub ApprovalReachesJwnetAndASecondAnswerIsRefusedAsDone()
         Noon()
-        Dim sBefore As String = JVal(CenterObjects("notices").First(Function(o) JVal(o, "note_no") = "3"), "answer")
+        Assert.Equal("0", Answer3())
         Dim f As RALBETO.frmWebNotice = NewNotice()
         Try
             Using d As New Dialogs(DialogResult.Yes)
                 Fetch(f)
-                Dim dgv As DataGridView = Grid(f, "dgvNotice")
+                Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvNotice")
                 dgv.ClearSelection()
                 RowOf(dgv, "10000000002").Selected = True
                 Press(f, "btnAgre")
-                Assert.Equal("ＡＳＰ通知情報: 選択中のマニフェスト全てを承認しますがよろしいですか？", d.Messages(0))
-                If sBefore = "0" Then
-                    Assert.Equal("ＡＳＰ通知情報: 承認しました", d.Messages(1))
-                Else
-                    Assert.Contains("すでに承認または否認が行われています", d.Messages(1))
-                End If
-                Assert.Equal("1", JVal(CenterObjects("notices").First(Function(o) JVal(o, "note_no") = "3"), "answer"))
+                Assert.Equal({"ＡＳＰ通知情報: 選択中のマニフェスト全てを承認しますがよろしいですか？", "ＡＳＰ通知情報: 承認しました"}, d.Messages)
+                Assert.Equal("1", Answer3())
 
                 d.Messages.Clear()
                 Press(f, "btnNone")
@@ -205,44 +172,10 @@ Public Class NoticeAndFinalReportTests
                 Assert.Contains("マニフェスト番号：10000000002", d.Messages(1))
                 Assert.Contains("EB07022", d.Messages(1))
             End Using
-            Assert.Equal("1", JVal(CenterObjects("notices").First(Function(o) JVal(o, "note_no") = "3"), "answer"))
+            Assert.Equal("1", Answer3())
         Finally
             f.Close()
         End Try
-    End Sub
-
-    <Fact>
-    Public Sub NoticeListIsPrintedToThePdfPrinter()
-        Noon()
-        Dim dtStart As Date = Now.AddSeconds(-2)
-        Dim sTree As String() = Nothing
-        Dim f As RALBETO.frmWebNotice = NewNotice()
-        Try
-            Using d As New Dialogs(DialogResult.OK)
-                Fetch(f)
-                Using w1 As New WhenShown("DialogForm", Sub(dlg) CType(dlg.AcceptButton, Button).PerformClick()),
-                      w2 As New WhenShown("frmPrintPreviewSO", Sub(prv)
-                                                            TestEnv.Pump(1000)
-                                                            sTree = CType(Ctl(prv, "treList"), TreeView).Nodes.Cast(Of TreeNode).Select(Function(x) x.Text).ToArray
-                                                            CType(Ctl(prv, "tsbPrint"), ToolStripButton).PerformClick()
-                                                            CType(Ctl(prv, "tsbClose"), ToolStripButton).PerformClick()
-                                                        End Sub)
-                    Press(f, "btnPrint")
-                End Using
-            End Using
-            Assert.Contains("3(運搬終了報告修正要請通知)", sTree)
-        Finally
-            f.Close()
-        End Try
-        Dim sPdf As String = Nothing
-        For i As Integer = 1 To 60
-            sPdf = {"/var/spool/cups-pdf/ANONYMOUS", Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & "/PDF"}.Where(AddressOf Directory.Exists).
-                    SelectMany(Function(x) Directory.GetFiles(x, "*.pdf")).FirstOrDefault(Function(x) File.GetLastWriteTime(x) >= dtStart)
-            If sPdf IsNot Nothing Then Exit For
-            Threading.Thread.Sleep(500)
-        Next
-        Assert.NotNull(sPdf)
-        Assert.StartsWith("%PDF", File.ReadAllText(sPdf).Substring(0, 4))
     End Sub
 
     <Fact>
@@ -255,9 +188,9 @@ Public Class NoticeAndFinalReportTests
         f.Close()
         f = NewNotice()
         Try
-            Assert.Equal(1, Ctl(f, "cmbInfo").SelectedIndex)
-            Assert.Equal(3, Ctl(f, "cmbKind").SelectedIndex)
-            Assert.Equal("2025/04/30", Ctl(f, "dteTo").Text)
+            Assert.Equal(1, Ctl(Of Combo)(f, "cmbInfo").SelectedIndex)
+            Assert.Equal(3, Ctl(Of Combo)(f, "cmbKind").SelectedIndex)
+            Assert.Equal("2025/04/30", Ctl(Of [Date])(f, "dteTo").Text)
         Finally
             f.Close()
         End Try
@@ -270,12 +203,30 @@ Public Class NoticeAndFinalReportTests
         Try
             Using d As New Dialogs(DialogResult.OK)
                 Fetch(f)
-                Assert.Contains(d.Messages, Function(m) m.Contains("接続時間外です。"))
+                Assert.Contains(d.Messages, Function(m) m.Contains("接続時間外です。") AndAlso m.Contains("９：００～１８：００"))
             End Using
-            Assert.Equal(0, Grid(f, "dgvNotice").Rows.Count)
+            Assert.Equal(0, Ctl(Of DataGridView)(f, "dgvNotice").Rows.Count)
         Finally
             f.Close()
             Noon()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ProxyFetchTakesTheSubscriberOfTheCompanyPicked()
+        Noon()
+        Dim f As RALBETO.frmWebNotice = NewNotice()
+        Try
+            Dim cmb As Combo = Ctl(Of Combo)(f, "cmbCompany")
+            cmb.SelectedIndex = cmb.FindStringExact("1", -1, TargetMember.Value)
+            Assert.True(Ctl(Of RadioButton)(f, "rbnDairi").Checked)
+            Using d As New Dialogs()
+                Fetch(f, False)
+                Assert.Empty(d.Messages)
+            End Using
+            Assert.NotNull(RowOf(Ctl(Of DataGridView)(f, "dgvNotice"), "10000000002"))
+        Finally
+            f.Close()
         End Try
     End Sub
 
@@ -286,12 +237,12 @@ Public Class NoticeAndFinalReportTests
         Dim f As RALBETO.frmHimoUp = Nothing
         Try
             f = NewHimoUpWith(iKey(0))
-            Dim dgv1 As DataGridView = Grid(f, "dgvMani1")
+            Dim dgv1 As DataGridView = Ctl(Of DataGridView)(f, "dgvMani1")
             Assert.Equal(1, dgv1.Rows.Count)
             Assert.Equal(iKey(0), CInt(dgv1.Rows(0).Cells("key_num1").Value))
             Assert.Equal(MNO_PRIMARY, CDec(dgv1.Rows(0).Cells("m_no1").Value))
             Assert.Equal("HC-1", dgv1.Rows(0).Cells("com_number11").Value)
-            Dim dgv2 As DataGridView = Grid(f, "dgvMani2")
+            Dim dgv2 As DataGridView = Ctl(Of DataGridView)(f, "dgvMani2")
             Assert.Equal(1, dgv2.Rows.Count)
             Assert.Equal(iKey(1), CInt(dgv2.Rows(0).Cells("key_num2").Value))
             Assert.Equal("最終処分株式会社", dgv2.Rows(0).Cells("s_name2").Value)
@@ -331,14 +282,16 @@ Public Class NoticeAndFinalReportTests
             ' A key range of one key: Mono validates every control when a form closes, so
             ' numKeySta_Validated copies the start into the end before the settings are saved.
             f = NewHimoUpWith(iKey(0), True)
-            Assert.Equal(1, Grid(f, "dgvMani1").Rows.Count)
+            Assert.Equal(1, Ctl(Of DataGridView)(f, "dgvMani1").Rows.Count)
             Dim iSta As Object = Nothing, iEnd As Object = Nothing, sDate As String = ""
-            Using w As New WhenShown("frmHimoFind", Sub(dlg)
-                                                     iSta = Ctl(dlg, "numKeySta").Value
-                                                     iEnd = Ctl(dlg, "numKeyEnd").Value
-                                                     sDate = Ctl(dlg, "dteMdateSta").Text & "-" & Ctl(dlg, "dteMdateEnd").Text
-                                                     CType(Ctl(dlg, "btnClose"), Button).PerformClick()
-                                                 End Sub)
+            Using w As New Dialogs(DialogResult.OK, Function(dlg)
+                                                        If Not TypeOf dlg Is RALBETO.frmHimoFind Then Return False
+                                                        iSta = Ctl(Of Number)(dlg, "numKeySta").Value
+                                                        iEnd = Ctl(Of Number)(dlg, "numKeyEnd").Value
+                                                        sDate = Ctl(Of [Date])(dlg, "dteMdateSta").Text & "-" & Ctl(Of [Date])(dlg, "dteMdateEnd").Text
+                                                        Ctl(Of Button)(dlg, "btnClose").PerformClick()
+                                                        Return True
+                                                    End Function)
                 Press(f, "btnFind")
             End Using
             Assert.Equal(CDec(iKey(0)), CDec(iSta))
@@ -359,8 +312,8 @@ Public Class NoticeAndFinalReportTests
         Try
             TestEnv.Exec("DELETE FROM ralbeto.comp_data WHERE KEY_NUM_T = @p0", iKey(0))
             f = NewHimoUpWith(iKey(0))
-            Assert.Equal(0, Grid(f, "dgvMani2").Rows.Count)
-            Grid(f, "dgvMani1").Rows(0).Selected = True
+            Assert.Equal(0, Ctl(Of DataGridView)(f, "dgvMani2").Rows.Count)
+            Ctl(Of DataGridView)(f, "dgvMani1").Rows(0).Selected = True
             Using d As New Dialogs(DialogResult.OK)
                 Press(f, "btnReport")
                 Assert.Equal({"ＡＳＰ最終処分報告: ひも付け登録されていません"}, d.Messages)

@@ -1,13 +1,19 @@
+Imports System.Text.RegularExpressions
+
 ''' <summary>
 ''' The real-time send (frmRealtime), the reservation/status lists (frmWebList with frmPrintPreviewSO)
-''' and the reservation cancel and check view (frmWebRemove), on a manifest of the sample company
-''' that each test inserts into msdata and reserves at the web centre as the program does.
+''' and the reservation cancel and check view (frmWebRemove), on manifests of the sample company
+''' that each test inserts into msdata and sends to the web centre through ＡＳＰアップロード (frmWebUpload).
 ''' </summary>
 Public Class SendAndListTests
     Inherits ProgramTest
     Implements IDisposable
 
+    ' The print test's manifests: handed over on a day of their own, numbered 39000000001 on.
+    Private Shared ReadOnly DAY As Date = #2/3/2001#
+    Private Const MNO As Long = 39000000000L
     Private ReadOnly m_oKeys As New List(Of Integer)
+    Private m_sPage As String
 
     Public Sub New()
         ' Inside the centre's service hours (uploads 4:00-23:50, JWNET in demo mode 9:00-18:00).
@@ -18,7 +24,8 @@ Public Class SendAndListTests
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
-        ' Reservations still open for these manifests are cancelled (removeat.php takes the yoyaku_id, field 50 of the list).
+        ' Reservations still open for these manifests are cancelled (removeat.php takes the yoyaku_id, field 50 of the list),
+        ' then their rows leave the centre (UseDataDel.php, tables 24 and 37) and the database.
         Using cWeb As New RALBETO.Cls_WebData(9)
             Dim sFile As String = cWeb.GetSanpaiLocalTextPath & "YoyakuList.dat"
             cWeb.EdiYoyakuList(1, "", "", "RALBETO_ASP_hA_YoyakuList.dat")
@@ -29,62 +36,56 @@ Public Class SendAndListTests
                 Next
                 File.Delete(sFile)
             End If
+            For Each iKey As Integer In m_oKeys
+                For Each iTb As Integer In {24, 37}
+                    cWeb.DirectPhpOpen("https://www4.datahost.example/UseDataDel.php", "ralbeto_id=900000001&pass=pass0001&table=" & iTb & "&key=" & iKey, "")
+                Next
+                TestEnv.Exec("DELETE FROM ralbeto.msdata_un WHERE key_num = @p0", iKey)
+                TestEnv.Exec("DELETE FROM ralbeto.msdata WHERE key_num = @p0", iKey)
+            Next
         End Using
-        For Each iKey As Integer In m_oKeys
-            TestEnv.Exec("DELETE FROM ralbeto.msdata_un WHERE key_num = @p0", iKey)
-            TestEnv.Exec("DELETE FROM ralbeto.msdata WHERE key_num = @p0", iKey)
-        Next
     End Sub
 
     ''' <summary>A manifest of the sample company (shipper 1/1, carrier 1, disposer 1/1) in msdata; returns its key_num.</summary>
-    Private Function NewManifest() As Integer
+    Private Function NewManifest(ByVal dtDate As Date, Optional ByVal oMno As Object = Nothing) As Integer
         Dim iKey As Integer = CInt(TestEnv.Scalar(
-            "INSERT INTO ralbeto.msdata (h_code, j_code, ord_no, m_kbn, mani_kbn, m_date, shimei, kind_code, name_code, quant, un_code, fg_code, co_code1, sh_code1, s_code, sj_code, u_date, u_tanto, ralbeto_id, web_kbn, Style) " &
-            "VALUES (1, 1, @p0, 1, 1, @p1, @p2, 1, 1, 2.5, 1, 2, 1, 1, 1, 1, @p1, 1, 900000001, 1, 1); SELECT SCOPE_IDENTITY()",
-            "hA-TEST", Today, "排出 一郎"))
+            "INSERT INTO ralbeto.msdata (h_code, j_code, ord_no, m_kbn, mani_kbn, m_date, m_no, shimei, kind_code, name_code, quant, un_code, fg_code, co_code1, sh_code1, s_code, sj_code, u_date, u_tanto, ralbeto_id, web_kbn, Style) " &
+            "VALUES (1, 1, @p0, 1, 1, @p1, @p2, @p3, 1, 1, 2.5, 1, 2, 1, 1, 1, 1, @p1, 1, 900000001, 1, 1); SELECT SCOPE_IDENTITY()",
+            "hA-TEST", dtDate, oMno, "排出 一郎"))
         m_oKeys.Add(iKey)
         TestEnv.Exec("INSERT INTO ralbeto.msdata_un (key_num, kukan, t_code, u_date, u_tanto) VALUES (@p0, 1, 1, @p1, 1)", iKey, Today)
         Return iKey
     End Function
 
-    ''' <summary>Sends the manifest, its parties and its transport rows to the web centre as a send reservation (as frmWebUpload does with 送信予約).</summary>
-    Private Sub Reserve(ByVal iKey As Integer)
-        Using cWeb As New RALBETO.Cls_WebData(9)
-            Using ta As New RALBETO.dsAspDataTableAdapters.m01TableAdapter
-                Assert.True(cWeb.Edi_UpDate(ta.GetDataByKey(1)(0), 1, 1))
+    ''' <summary>Sends the manifests through ＡＳＰアップロード (マニフェスト, 送信予約 ticked or not) and waits until the centre holds them.</summary>
+    Private Shared Sub Upload(ByVal bReserve As Boolean, ByVal ParamArray iKeys() As Integer)
+        Using f As New RALBETO.frmWebUpload With {.SetWebKbn = 9}
+            f.Show()
+            TestEnv.Pump()
+            Dim cmb As GrapeCity.Win.Input.Combo = Ctl(Of GrapeCity.Win.Input.Combo)(f, "cmbTable")
+            For i As Integer = 0 To cmb.Items.Count - 1
+                If CInt(CType(cmb.Items(i), GrapeCity.Win.Input.ComboItem).Value) = RALBETO.ClsMasterKey.EndKey.MSDATA Then cmb.SelectedIndex = i
+            Next
+            Ctl(Of Button)(f, "btnFind").PerformClick()
+            Ctl(Of CheckBox)(f, "chkReserv").Checked = bReserve
+            Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvTable")
+            dgv.ClearSelection()
+            For Each r As DataGridViewRow In dgv.Rows
+                r.Selected = iKeys.Contains(CInt(r.Cells("登録番号").Value))
+            Next
+            Using d As New Dialogs
+                Ctl(Of Button)(f, "btnUpdate").PerformClick()
+                TestEnv.Pump()
+                Assert.Equal({"ＡＳＰアップロード: 登録できました。"}, d.Messages)
             End Using
-            Using ta As New RALBETO.dsAspDataTableAdapters.m02TableAdapter
-                Assert.True(cWeb.Edi_UpDate(ta.GetDataByKey(1, 1)(0), 2, 1))
-            End Using
-            Using ta As New RALBETO.dsAspDataTableAdapters.m03TableAdapter
-                Assert.True(cWeb.Edi_UpDate(ta.GetDataByKey(1)(0), 3, 1))
-            End Using
-            Using ta As New RALBETO.dsAspDataTableAdapters.m06TableAdapter
-                Assert.True(cWeb.Edi_UpDate(ta.GetDataByKey(1, 1)(0), 8, 1))
-            End Using
-            Using ta As New RALBETO.dsAspDataTableAdapters.msdataTableAdapter
-                Assert.True(cWeb.Edi_UpDate(ta.GetDataByKey(iKey)(0), 24, 1))
-            End Using
-            Using ta As New RALBETO.dsAspDataTableAdapters.MsdataJoinMsdataunTableAdapter
-                For Each dr As DataRow In ta.GetDataByKeyNum(iKey)
-                    Assert.True(cWeb.Edi_UpDate(dr, 37, 1))
-                Next
-            End Using
-            cWeb.Edi_UpLoad()
-            ' The upload runs in the background; the centre lists the reservation once it has applied it.
-            Dim dtEnd As Date = Now.AddSeconds(60)
-            Do Until Reserved(cWeb).Contains(iKey.ToString) OrElse Now > dtEnd
-                Threading.Thread.Sleep(200)
-            Loop
         End Using
+        ' The upload runs in the background.
+        Dim sFile As String = "/var/lib/webcenter/m900000001/t24.csv"
+        Dim dtEnd As Date = Now.AddSeconds(60)
+        Do Until (File.Exists(sFile) AndAlso iKeys.All(Function(k) File.ReadAllLines(sFile).Any(Function(s) s.StartsWith(k & ",")))) OrElse Now > dtEnd
+            TestEnv.Pump(200)
+        Loop
     End Sub
-
-    ''' <summary>The manifests the centre holds open reservations for (what frmRealtime's マニ抽出 asks for).</summary>
-    Private Shared Function Reserved(ByVal cWeb As RALBETO.Cls_WebData) As String()
-        Dim sRet As String = ""
-        cWeb.DirectPhpOpen(cWeb.GetAspServer & "/manireport.php", "ralbeto_id=" & cWeb.Get_RalbetoID & "&pc=" & My.Computer.Name, sRet)
-        Return sRet.Split(","c)
-    End Function
 
     Private Shared Function RowOf(ByVal dgv As DataGridView, ByVal iKey As Integer) As DataGridViewRow
         Return dgv.Rows.Cast(Of DataGridViewRow).SingleOrDefault(Function(r) CInt(Val(r.Cells("key_num").Value & "")) = iKey)
@@ -92,15 +93,28 @@ Public Class SendAndListTests
 
     <Fact>
     Public Sub RealtimeListsTheReservedManifestAndSendsItToJwnet()
-        Dim iKey As Integer = NewManifest()
-        Reserve(iKey)
+        Dim iKey As Integer = NewManifest(Today)
+        ' JWNET takes the parties from the masters at the centre (ＡＳＰ一括アップロード).
+        Using f As New RALBETO.frmAllUpload With {.SetWebKbn = 9}
+            f.Show()
+            TestEnv.Pump()
+            Ctl(Of Button)(f, "btnAlloff").PerformClick()
+            For Each s As String In {"chkM01", "chkM02", "chkM03", "chkM06"}
+                Ctl(Of CheckBox)(f, s).Checked = True
+            Next
+            Using d As New Dialogs(DialogResult.Yes)
+                Ctl(Of Button)(f, "btnRun").PerformClick()
+                TestEnv.Pump()
+            End Using
+        End Using
+        Upload(True, iKey)
 
-        Dim f As New RALBETO.frmRealtime With {.SetWebKbn = 9}
-        f.Show()
+        Dim fRt As New RALBETO.frmRealtime With {.SetWebKbn = 9}
+        fRt.Show()
         TestEnv.Pump()
-        Ctl(Of Button)(f, "btnFind").PerformClick()
+        Ctl(Of Button)(fRt, "btnFind").PerformClick()
         TestEnv.Pump()
-        Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvJwnetList")
+        Dim dgv As DataGridView = Ctl(Of DataGridView)(fRt, "dgvJwnetList")
         Dim rw As DataGridViewRow = RowOf(dgv, iKey)
         Assert.NotNull(rw)
         Assert.Equal("サンプル産業株式会社", rw.Cells("h_name").Value)
@@ -121,58 +135,72 @@ Public Class SendAndListTests
         dgv.ClearSelection()
         rw.Selected = True
         Using d As New Dialogs(DialogResult.Yes)
-            Ctl(Of Button)(f, "btnTrans").PerformClick()
+            Ctl(Of Button)(fRt, "btnTrans").PerformClick()
             TestEnv.Pump()
             Assert.Equal("確認: 送信が完了しました。", d.Messages.Last())
         End Using
         Assert.Equal(0, dgv.RowCount)
-        Using cWeb As New RALBETO.Cls_WebData(9)
-            Assert.DoesNotContain(iKey.ToString, Reserved(cWeb))
-        End Using
+        ' Sent, it is no longer among the reservations マニ抽出 lists.
+        Ctl(Of Button)(fRt, "btnFind").PerformClick()
+        TestEnv.Pump()
+        Assert.Null(RowOf(dgv, iKey))
     End Sub
-    <Fact>
-    Public Sub WebListPrintsTheReservationListOnThePrinter()
-        Dim iKey As Integer = NewManifest()
-        Reserve(iKey)
-        Dim dtStart As Date = Now
-        Dim oNodes As New List(Of String)
 
+    ''' <summary>印刷 of the list, its preview answered: stepped to page 2 (the page counter then in m_sPage), printed (the pages given, or all) and closed. Returns the PDF's text.</summary>
+    Private Function PrintList(ByVal f As Form, Optional ByVal iPages() As Integer = Nothing) As String
+        Dim iStep As Integer = 0
+        Return TestEnv.PrintedText(
+            Sub()
+                Using d As New Dialogs(DialogResult.OK,
+                        Function(m As Form)
+                            Dim ts As ToolStrip = m.Controls.OfType(Of ToolStrip).FirstOrDefault(Function(t) t.Items.ContainsKey("tsbPrint"))
+                            If iStep = 0 AndAlso ts IsNot Nothing AndAlso Ctl(Of TreeView)(m, "treList").Nodes.Count > 0 Then
+                                ts.Items("tsbNext").PerformClick()
+                                m_sPage = ts.Items("tstPage").Text
+                                iStep = 1
+                                m.BeginInvoke(New MethodInvoker(AddressOf ts.Items("tsbPrint").PerformClick))
+                            ElseIf iStep = 1 AndAlso m.GetType().Name = "DialogForm" Then
+                                If iPages IsNot Nothing Then        ' Mono's print dialog: Pages, from, to
+                                    Dim g As GroupBox = m.Controls.OfType(Of GroupBox).Single(Function(x) x.Text = "Print range")
+                                    g.Controls.OfType(Of RadioButton).Single(Function(r) r.Text = "Pa&ges").Checked = True
+                                    g.Controls.OfType(Of TextBox).First.Text = iPages(0).ToString
+                                    g.Controls.OfType(Of TextBox).Last.Text = iPages(1).ToString
+                                End If
+                                iStep = 2
+                                CType(m.AcceptButton, Button).PerformClick()
+                            ElseIf iStep = 2 AndAlso ts IsNot Nothing Then
+                                m.Close()
+                                Return True
+                            End If
+                            Return False
+                        End Function)
+                    Ctl(Of Button)(f, "btnPrint").PerformClick()
+                End Using
+            End Sub)
+    End Function
+
+    <Fact>
+    Public Sub WebListPrintsTheUnsentListPageByPage()
+        ' Twelve manifests of one day: 11 rows fill page 1, the 12th goes on page 2. A 13th on the next day.
+        Dim iKeys As Integer() = Enumerable.Range(1, 13).Select(Function(i) NewManifest(DAY.AddDays(i \ 13), MNO + i)).ToArray
+        Upload(False, iKeys)
         Dim f As New RALBETO.frmWebList With {.SetWebKbn = 9}
         f.Show()
         TestEnv.Pump()
-        CObj(Ctl(Of Control)(f, "cmbReport")).SelectedIndex = 1        ' 送信予約リスト
-        ' The preview is modal: once it has drawn, its index is read, it is printed (the print dialog answered with OK) and closed.
-        Dim iStep As Integer = 0
-        Using dlg As New ModalDriver(
-                Function(m As Form)
-                    If m.GetType().Name = "frmPrintPreviewSO" AndAlso iStep = 0 AndAlso Ctl(Of TreeView)(m, "treList").Nodes.Count > 0 Then
-                        oNodes.AddRange(Ctl(Of TreeView)(m, "treList").Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
-                        Dim ts As ToolStrip = m.Controls.OfType(Of ToolStrip).First(Function(t) t.Items.ContainsKey("tsbPrint"))
-                        iStep = 1
-                        m.BeginInvoke(New MethodInvoker(AddressOf ts.Items("tsbPrint").PerformClick))
-                    ElseIf iStep = 1 AndAlso m.GetType().Name <> "frmPrintPreviewSO" AndAlso m.GetType().Name <> "frmWebList" Then
-                        iStep = 2
-                        CType(m.AcceptButton, Button).PerformClick()
-                    ElseIf iStep = 2 AndAlso m.GetType().Name = "frmPrintPreviewSO" Then
-                        m.Close()
-                        Return True
-                    End If
-                    Return False
-                End Function)
-            Ctl(Of Button)(f, "btnPrint").PerformClick()
-        End Using
-        Assert.Contains("サンプル産業株式会社(" & iKey & "- )", oNodes)
-        Dim dtEnd As Date = Now.AddSeconds(20)
-        Do Until NewPdfs(dtStart).Any() OrElse Now > dtEnd
-            Threading.Thread.Sleep(200)
-        Loop
-        Assert.NotEmpty(NewPdfs(dtStart))
+        CObj(Ctl(Of Control)(f, "cmbReport")).SelectedIndex = 6        ' 未送信リスト
+        Ctl(Of GrapeCity.Win.Input.Date)(f, "dteMdateSta").Value = DAY  ' 交付日 DAY～DAY
+        Dim oRows As New Regex("\b" & MNO \ 100 & "\d\d\b")
+        Assert.Equal(12, oRows.Matches(PrintList(f)).Count)
+        Assert.Equal("2/2", m_sPage)
+        ' Pages 1-2 of the 13 rows (DAY～DAY+1): page 2 starts with the 12th.
+        Ctl(Of GrapeCity.Win.Input.Date)(f, "dteMdateEnd").Value = DAY.AddDays(1)
+        Assert.Equal(13, oRows.Matches(PrintList(f, {1, 2})).Count)
     End Sub
 
     <Fact>
     Public Sub WebRemoveCancelsTheSelectedReservation()
-        Dim iKey As Integer = NewManifest()
-        Reserve(iKey)
+        Dim iKey As Integer = NewManifest(Today)
+        Upload(True, iKey)
 
         Dim f As New RALBETO.frmWebRemove With {.SetWebKbn = 9}
         f.Show()
@@ -183,6 +211,7 @@ Public Class SendAndListTests
         Dim rw As DataGridViewRow = RowOf(dgv, iKey)
         Assert.NotNull(rw)
         Assert.Equal("サンプル産業株式会社", rw.Cells("h_name").Value)
+        Assert.Equal("排出新規登録", rw.Cells("jwnet_code_name").Value)
         dgv.ClearSelection()
         rw.Selected = True
         Using d As New Dialogs(DialogResult.Yes)
@@ -190,23 +219,21 @@ Public Class SendAndListTests
             TestEnv.Pump()
             Assert.Equal("ＡＳＰ印刷設定: 送信予約を取り消しました。", d.Messages.Last())
         End Using
+        ' The list is read again from the centre.
         Assert.Null(RowOf(dgv, iKey))
-        Using cWeb As New RALBETO.Cls_WebData(9)
-            Assert.DoesNotContain(iKey.ToString, Reserved(cWeb))
-        End Using
     End Sub
 
     <Fact>
     Public Sub WebListViewOpensTheCheckViewOfTheReservations()
-        Dim iKey As Integer = NewManifest()
-        Reserve(iKey)
+        Dim iKey As Integer = NewManifest(Today)
+        Upload(True, iKey)
         Dim oKeys As New List(Of Integer)
 
         Dim f As New RALBETO.frmWebList With {.SetWebKbn = 9}
         f.Show()
         TestEnv.Pump()
         CObj(Ctl(Of Control)(f, "cmbReport")).SelectedIndex = 1        ' 送信予約リスト
-        Using dlg As New ModalDriver(
+        Using d As New Dialogs(DialogResult.OK,
                 Function(m As Form)
                     If m.GetType().Name <> "frmWebRemove" Then Return False
                     Assert.Equal("ＡＳＰチェックビュー", m.Text.Substring(0, 10))
@@ -220,6 +247,21 @@ Public Class SendAndListTests
     End Sub
 
     <Fact>
+    Public Sub WebListViewWithNothingFoundStaysOnTheList()
+        Dim f As New RALBETO.frmWebList With {.SetWebKbn = 9}
+        f.Show()
+        TestEnv.Pump()
+        CObj(Ctl(Of Control)(f, "cmbReport")).SelectedIndex = 2        ' 送信済みリスト
+        Ctl(Of GrapeCity.Win.Input.Date)(f, "dteTrans").Value = DAY   ' a day with no sends
+        Using d As New Dialogs()
+            Ctl(Of Button)(f, "btnView").PerformClick()
+            TestEnv.Pump()
+            Assert.Equal({"ＡＳＰ印刷設定: 抽出対象データがありませんでした。"}, d.Messages)
+        End Using
+        Assert.True(f.Visible)
+    End Sub
+
+    <Fact>
     Public Sub WebListAsksForTheSendDateOfTheSentList()
         Dim f As New RALBETO.frmWebList With {.SetWebKbn = 9}
         f.Show()
@@ -230,36 +272,5 @@ Public Class SendAndListTests
             TestEnv.Pump()
             Assert.Equal({"ＡＳＰ印刷設定: 送信日が未入力です。"}, d.Messages)
         End Using
-    End Sub
-
-    Private Shared Function NewPdfs(ByVal dtSince As Date) As IEnumerable(Of String)
-        Dim sDir As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        If Not Directory.Exists(sDir) Then Return {}
-        Return Directory.GetFiles(sDir, "*.pdf").Where(Function(x) File.GetLastWriteTime(x) >= dtSince.AddSeconds(-1))
-    End Function
-End Class
-
-''' <summary>Acts on the modal forms a handler opens (a timer runs inside their message loop) until the action returns True.</summary>
-Public Class ModalDriver
-    Implements IDisposable
-    Private ReadOnly m_oAct As Func(Of Form, Boolean)
-    Private m_bDone As Boolean
-    Private WithEvents m_oTimer As New Timer With {.Interval = 300}
-
-    Public Sub New(ByVal oAct As Func(Of Form, Boolean))
-        m_oAct = oAct
-        m_oTimer.Start()
-    End Sub
-
-    Private Sub Tick_(ByVal sender As Object, ByVal e As EventArgs) Handles m_oTimer.Tick
-        If m_bDone Then Return
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.Visible AndAlso m_oAct(f) Then m_bDone = True : Exit For
-        Next
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        m_oTimer.Stop()
-        m_oTimer.Dispose()
     End Sub
 End Class

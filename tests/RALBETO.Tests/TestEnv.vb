@@ -45,6 +45,25 @@ Public Module TestEnv
         Return CType(f.Controls.Find(sName, True)(0), T)
     End Function
 
+    ''' <summary>The text (pdftotext) of the PDFs that the PDF printer (cups-pdf, into ~/PDF) writes while the action runs.</summary>
+    Public Function PrintedText(ByVal oAct As Action) As String
+        Dim sDir As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim oOld As String() = If(Directory.Exists(sDir), Directory.GetFiles(sDir), {})
+        Dim oNew = Function() If(Directory.Exists(sDir), Directory.GetFiles(sDir, "*.pdf"), {}).Except(oOld)
+        oAct()
+        Dim dtEnd As Date = Now.AddSeconds(60)
+        Do Until (oNew().Any() AndAlso Run_("lpstat", "-o") = "") OrElse Now > dtEnd
+            Pump(500)
+        Loop
+        Return String.Concat(oNew().Select(Function(x) Run_("pdftotext", "-raw """ & x & """ -")))
+    End Function
+
+    Private Function Run_(ByVal sCmd As String, ByVal sArgs As String) As String
+        Using p As Process = Process.Start(New ProcessStartInfo(sCmd, sArgs) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return p.StandardOutput.ReadToEnd()
+        End Using
+    End Function
+
     ''' <summary>Lets the form's events run until nothing is left to do.</summary>
     Public Sub Pump(Optional ByVal iMs As Integer = 300)
         Dim dtEnd As Date = Now.AddMilliseconds(iMs)
@@ -69,17 +88,20 @@ Public MustInherit Class ProgramTest
 End Class
 
 ''' <summary>
-''' Records every message box shown while it runs ("title: text") and answers it.
+''' Records every message box shown while it runs ("title: text") and answers it; any other visible
+''' form (the modal forms a handler opens) goes to the given action until that returns True.
 ''' </summary>
 Public Class Dialogs
     Implements IDisposable
 
     Public ReadOnly Messages As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
+    Private m_oOnForm As Func(Of Form, Boolean)
     Private WithEvents m_oTimer As New Timer With {.Interval = 100}
 
-    Public Sub New(Optional ByVal eAnswer As DialogResult = DialogResult.OK)
+    Public Sub New(Optional ByVal eAnswer As DialogResult = DialogResult.OK, Optional ByVal oOnForm As Func(Of Form, Boolean) = Nothing)
         Answer = eAnswer
+        m_oOnForm = oOnForm
         m_oTimer.Start()
     End Sub
 
@@ -92,6 +114,8 @@ Public Class Dialogs
                 Next
                 Messages.Add(f.Text & ": " & sText)
                 f.DialogResult = Answer
+            ElseIf f.Visible AndAlso m_oOnForm IsNot Nothing AndAlso m_oOnForm(f) Then
+                m_oOnForm = Nothing
             End If
         Next
     End Sub

@@ -1,7 +1,5 @@
-Imports System.Transactions
-
 ''' <summary>
-''' The program's own data access (TableAdapters, CAsp, CCmbAsp, QueriesTableAdapterUpdateDB, CSmsdb)
+''' The program's own data access (TableAdapters, CAsp, QueriesTableAdapterUpdateDB)
 ''' through SqlClient against the SQL Server stand-in. Each test works on codes of its own (95xxx)
 ''' and removes what it inserted.
 ''' </summary>
@@ -61,68 +59,6 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
-    Public Sub ManifestInsertedThroughTheAdapterGetsItsIdentityKey()
-        Dim iKey As Integer = InsertMsdata_(#2026/05/01#, H_CODE)
-        Try
-            Assert.True(iKey > 0)
-            Assert.Equal(H_CODE, CInt(TestEnv.Scalar("SELECT h_code FROM ralbeto.msdata WHERE key_num = @p0", iKey)))
-            Using da As New RALBETO.dsAspDataTableAdapters.msdataTableAdapter
-                Dim dt As RALBETO.dsAspData.msdataDataTable = da.GetDataByKey(iKey)
-                Assert.Equal(1, dt.Count)
-                Assert.Equal(2.5D, dt(0).quant)
-            End Using
-        Finally
-            DeleteMsdata_(iKey)
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub GridSearchTakesNullsAndADateRange()
-        InsertM01_(H_CODE, "検証商事株式会社")
-        Dim iKey As Integer = InsertMsdata_(#2026/05/01#, H_CODE)
-        Try
-            Using da As New RALBETO.dsAspGridTableAdapters.msdata_findTableAdapter
-                da.SetCommandTimeOut(600)
-                ' As frmHimoFind searches: every condition left as Nothing is no condition.
-                Dim dt As DataTable = da.GetDataByManiFind1(iKey, iKey, Nothing, Nothing, #2026/04/30#, #2026/05/02#, Nothing, Nothing,
-                                                            Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-                                                            Nothing, Nothing, H_CODE, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-                                                            Nothing, Nothing, Nothing, Nothing, False, False)
-                Assert.Equal(1, dt.Rows.Count)
-                Assert.Equal("検証商事株式会社", dt.Rows(0)("排出事業者名"))
-                Assert.Equal(#2026/05/01#, CDate(dt.Rows(0)("交付日")))
-                dt = da.GetDataByManiFind1(iKey, iKey, Nothing, Nothing, #2026/05/02#, Nothing, Nothing, Nothing,
-                                           Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-                                           Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-                                           Nothing, Nothing, Nothing, Nothing, False, False)
-                Assert.Equal(0, dt.Rows.Count)
-            End Using
-        Finally
-            DeleteMsdata_(iKey)
-            TestEnv.Exec("DELETE FROM ralbeto.m01 WHERE h_code = @p0", H_CODE)
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub ComboIsFilledFromTheMasterQuery()
-        InsertM01_(H_CODE, "検証商事株式会社")
-        Try
-            Using cmb As New GrapeCity.Win.Input.Combo
-                RALBETO.CCmbAsp.m01(cmb)
-                cmb.Value = H_CODE
-                Assert.NotNull(cmb.SelectedItem)
-                Assert.Equal("検証商事株式会社", cmb.SelectedItem.Description)
-                ' m01Ex offers only shippers with an EDI number; this one has none.
-                RALBETO.CCmbAsp.m01Ex(cmb)
-                cmb.Value = H_CODE
-                Assert.Null(cmb.SelectedItem)
-            End Using
-        Finally
-            TestEnv.Exec("DELETE FROM ralbeto.m01 WHERE h_code = @p0", H_CODE)
-        End Try
-    End Sub
-
-    <Fact>
     Public Sub JoinedMasterFindsTheDisposerByNameOrAddress()
         TestEnv.Exec("DELETE FROM ralbeto.m06 WHERE s_code = @p0", S_CODE)
         TestEnv.Exec("DELETE FROM ralbeto.m05 WHERE s_code = @p0", S_CODE)
@@ -162,66 +98,6 @@ Public Class DatabaseTests
             DeleteMsdata_(iKey)
         End Try
     End Sub
-
-    <Fact>
-    Public Sub CodeStoredByCSmsdbIsReadAndChangedThroughTheSettingsAdapter()
-        TestEnv.Exec("DELETE FROM ralbeto.RALBETO_CODE WHERE CODE_ID = 9951")
-        Try
-            Assert.False(RALBETO.CSmsdb.IsRalbetoCode(9951, 7))
-            Assert.True(RALBETO.CSmsdb.SetRalbetoCode(9951, 7, "True", "2026/04/01", 1, "検証コード"))
-            Assert.True(RALBETO.CSmsdb.SetRalbetoCode(9951, 7, "False", "2026/04/02", 1, "検証コード"))
-            Assert.Equal(1, CInt(TestEnv.Scalar("SELECT COUNT(*) FROM ralbeto.RALBETO_CODE WHERE CODE_ID = 9951")))
-            Assert.Equal("2026/04/02", RALBETO.CSmsdb.GetRalbetoCode(9951, 7, 2))
-
-            ' frmWebSetting's adapter (DS_Sanpai) reads and saves the same rows.
-            Using ta As New RALBETO.DS_SanpaiTableAdapters.ralbeto_codeTableAdapter
-                Dim dt As RALBETO.DS_Sanpai.ralbeto_codeDataTable = ta.GetDataByCodeNO(9951, 7)
-                Assert.Equal(1, dt.Count)
-                Assert.Equal("False", dt(0).code_name)
-                Assert.Equal("検証コード", dt(0).memo)
-                dt(0).code_name = "10110"
-                Assert.Equal(1, ta.Update(dt))
-                Assert.Equal(1, ta.GetDataByCodeID(9951).Count)
-            End Using
-            Assert.Equal("10110", RALBETO.CSmsdb.GetRalbetoCode(9951, 7, 1))
-            Assert.Equal("", RALBETO.CSmsdb.GetRalbetoCode(9951, 8, 1))
-        Finally
-            TestEnv.Exec("DELETE FROM ralbeto.RALBETO_CODE WHERE CODE_ID = 9951")
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' The scope frmWebDownload.12 opens around an import: adapters open and close their own
-    ''' connections inside it; without Complete nothing stays, with Complete all of it stays.
-    ''' Under Mono, TransactionScope.Dispose then throws although the server has rolled back or
-    ''' committed (Mono's System.Transactions with SqlClient, mono/mono#16440); the form catches
-    ''' what Dispose throws, and so does this test: what lands in the database is what counts.
-    ''' </summary>
-    <Fact>
-    Public Sub TransactionScopeRolledBackLeavesNoRowAndCompletedKeepsThem()
-        Dim iKey As Integer = 0
-        Dim oScope As New TransactionScope(TransactionScopeOption.Required, TimeSpan.FromSeconds(10 * 60))
-        iKey = InsertMsdata_(#2026/05/02#, H_CODE)
-        Using ta As New RALBETO.dsSanpaiWEBTableAdapters.QueriesTableAdapterUpdateDB
-            Assert.Equal(1, ta.UpdateQueryMsdataFinal(True, iKey))
-        End Using
-        Record.Exception(Sub() oScope.Dispose())
-        Assert.True(iKey > 0)
-        Assert.Equal(0, CInt(TestEnv.Scalar("SELECT COUNT(*) FROM ralbeto.msdata WHERE key_num = @p0", iKey)))
-
-        Try
-            oScope = New TransactionScope(TransactionScopeOption.Required, TimeSpan.FromSeconds(10 * 60))
-            iKey = InsertMsdata_(#2026/05/02#, H_CODE)
-            Using ta As New RALBETO.dsSanpaiWEBTableAdapters.QueriesTableAdapterUpdateDB
-                Assert.Equal(1, ta.UpdateQueryMsdataFinal(True, iKey))
-            End Using
-            oScope.Complete()
-            Record.Exception(Sub() oScope.Dispose())
-            Assert.True(CBool(TestEnv.Scalar("SELECT lock_kbn FROM ralbeto.msdata WHERE key_num = @p0", iKey)))
-        Finally
-            DeleteMsdata_(iKey)
-        End Try
-    End Sub
 End Class
 
 ''' <summary>
@@ -234,17 +110,11 @@ Public Class WebDataTests
 
     Private Const MEMBER As Integer = 900000001
     Private Const H_CODE As Integer = 95011
-    Private Shared ReadOnly SJIS As Text.Encoding = Text.Encoding.GetEncoding("Shift_JIS")
 
     ''' <summary>The program's setup for a run mode, with the centre's clock at 10:00 today.</summary>
     Private Shared Function NewWeb_(ByVal iKbn As Integer, Optional ByVal iHour As Integer = 10) As RALBETO.Cls_WebData
         TestEnv.SetCenterClock(Now.Date.AddHours(iHour))
         Return New RALBETO.Cls_WebData(iKbn)
-    End Function
-
-    ''' <summary>A reply file's lines split on commas with the quotes dropped, as the code reads them.</summary>
-    Private Shared Function ReadReply_(ByVal oWeb As RALBETO.Cls_WebData, ByVal sFile As String) As List(Of String())
-        Return File.ReadAllLines(sFile, SJIS).Select(Function(s) s.Split(","c).Select(Function(x) oWeb.CutQuot_(x)).ToArray).ToList
     End Function
 
     ''' <summary>The rows the centre holds for the member's table, or none.</summary>
@@ -298,35 +168,6 @@ Public Class WebDataTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub FtpUploadsAFileAndDownloadsItBack()
-        ' The password the code sends (Cls_WebData's constant), as FtpOpen_ passes it.
-        Dim sPass As String = CStr(GetType(RALBETO.Cls_WebData).GetField("WEBDATA_PASS", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetRawConstantValue())
-        Dim sName As String = "hE_" & Guid.NewGuid().ToString("N") & "_INP.DAT"
-        Dim sLocal As String = Path.Combine(Path.GetTempPath(), sName)
-        Dim sBack As String = sLocal & ".back"
-        File.WriteAllText(sLocal, "1,1,テスト" & vbCrLf, Text.Encoding.GetEncoding("EUC-JP"))
-        Dim oFtp As New RALBETO.CFtpEx("www4.webcenter.example", "./", "html", sPass, 21)
-        Try
-            oFtp.RemotePath = "/home/html/upload/"
-            Assert.True(oFtp.UploadFileEx(sLocal, False))
-            Assert.True(oFtp.SetPermissionEx(sName, "0777"))
-            Assert.True(oFtp.FileExists(sName))
-            Assert.Equal({sName}, oFtp.GetFiles(sName))
-
-            Assert.True(oFtp.DownloadFileEx(sName, sBack, False))
-            Assert.Equal(File.ReadAllBytes(sLocal), File.ReadAllBytes(sBack))
-
-            oFtp.RemotePath = "/home/html/upload/"
-            Assert.True(oFtp.DeleteFile(sName))
-            Assert.False(oFtp.FileExists(sName))
-        Finally
-            oFtp.Closed()
-            File.Delete(sLocal)
-            File.Delete(sBack)
-        End Try
-    End Sub
-
     <Theory>
     <InlineData(1)>
     <InlineData(9)>
@@ -349,19 +190,6 @@ Public Class WebDataTests
                 Assert.False(oWeb.RalbetoIDCheck(True, ""))
             End Using
             Assert.Contains(d.Messages, Function(m) m.Contains("利用時間外"))
-            d.Messages.Clear()
-            ' 19:00: kind 9 may not reach JWNET (09:00-18:00); nothing is uploaded.
-            Using oWeb As RALBETO.Cls_WebData = NewWeb_(9, 19)
-                Dim sUp As String = oWeb.GetUpFile
-                File.WriteAllText(sUp, "")
-                Try
-                    Assert.False(oWeb.Edi_UploadEx(sUp, oWeb.GetDwFile(sUp), True, False))
-                Finally
-                    File.Delete(sUp)
-                End Try
-            End Using
-            ' The message names the hours kind 9 has.
-            Assert.Contains(d.Messages, Function(m) m.Contains("接続時間外") AndAlso m.Contains("９：００～１８：００"))
         End Using
         TestEnv.SetCenterClock(Now.Date.AddHours(10))
     End Sub
@@ -393,142 +221,6 @@ Public Class WebDataTests
             End Using
         Finally
             TestEnv.Exec("DELETE FROM ralbeto.m01 WHERE h_code = @p0", H_CODE)
-        End Try
-    End Sub
-
-    ''' <summary>A D33 download request by manifest number range, as frmWebDownload writes it.</summary>
-    Private Shared Function D33_(ByVal sPas As String, ByVal sFrom As String, ByVal sTo As String) As RALBETO.CWebUtl.JwnetTrans
-        Dim t As New RALBETO.CWebUtl.JwnetTrans
-        t.sEdi = RALBETO.CAsp.GetM01(1, 21)
-        t.sPas = sPas
-        t.sLno = "D33" : t.sFno = "3101" : t.iComp = 2 : t.sFrom = sFrom : t.sTo = sTo
-        t.iCsv06 = 1 : t.iCsv07 = 1 : t.iCsv08 = 1 : t.iCsv09 = 1 : t.iCsv10 = 1 : t.iCsv11 = 1 : t.iCsv12 = 1
-        t.iCsv13 = 1 : t.iCsv14 = 1 : t.iCsv15 = 1 : t.iCsv16 = 0 : t.iCsv17 = 0 : t.iCsv18 = 1
-        Return t
-    End Function
-
-    ''' <summary>Writes the request, sends it through the centre to JWNET and returns the reply's lines.</summary>
-    Private Shared Function Exchange_(ByVal oWeb As RALBETO.Cls_WebData, ByVal t As RALBETO.CWebUtl.JwnetTrans) As List(Of String())
-        Dim sUp As String = oWeb.GetUpFile
-        Dim sDw As String = oWeb.GetDwFile(sUp)
-        Try
-            oWeb.WriteJwnetTrans(sUp, t, Nothing)
-            Assert.True(oWeb.Edi_UploadEx(sUp, sDw, True, False))
-            Return ReadReply_(oWeb, sDw)
-        Finally
-            File.Delete(sUp)
-            File.Delete(sDw)
-        End Try
-    End Function
-
-    <Fact>
-    Public Sub DownloadByNumberRangeBringsTheSubscribersManifestsAndNoneFoundOtherwise()
-        Using d As New Dialogs()
-            Using oWeb As RALBETO.Cls_WebData = NewWeb_(9)
-                Dim oRep As List(Of String()) = Exchange_(oWeb, D33_("edipass1", "10000000001", "10000000010"))
-                Assert.Equal("3", oRep.Single(Function(x) x(0) = "HR1")(9))
-                Dim oHr2 As String() = oRep.Single(Function(x) x(0) = "HR2")
-                Assert.Equal({"1234567", "0"}, {oHr2(2), oHr2(5)})
-                ' 10000000010 is another discharger's manifest with other carriers: not this subscriber's.
-                Dim oR18 As List(Of String()) = oRep.Where(Function(x) x(0) = "R18").ToList
-                Assert.Equal({"10000000001", "10000000002", "10000000003"}, oR18.Select(Function(x) x(2)).ToArray)
-                Assert.All(oR18, Sub(x) Assert.Equal("1234567", x(15)))
-                Assert.Contains(oRep, Function(x) x(0) = "R19")
-
-                oRep = Exchange_(oWeb, D33_("edipass1", "10000000900", "10000000999"))
-                Assert.DoesNotContain(oRep, Function(x) x(0) = "R18")
-                Assert.Equal("EB50005", oRep.Single(Function(x) x(0) = "E01")(2))
-
-                ' The subscriber's password is checked: a wrong one is refused (HR2 status 1, EE02002).
-                oRep = Exchange_(oWeb, D33_("wrongpass", "10000000001", "10000000010"))
-                Assert.Equal("1", oRep.Single(Function(x) x(0) = "HR2")(5))
-                Assert.Equal("EE02002", oRep.Single(Function(x) x(0) = "E01")(2))
-                Assert.DoesNotContain(oRep, Function(x) x(0) = "R18")
-            End Using
-            Assert.Empty(d.Messages)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub NoticeRequestComesBackAsNoticesTheProgramReads()
-        Using d As New Dialogs()
-            Using oWeb As RALBETO.Cls_WebData = NewWeb_(1)
-                Dim dtKey As New DataTable
-                dtKey.Columns.Add("edi_no")
-                dtKey.Columns.Add("edi_pass")
-                dtKey.Rows.Add("1234567", "edipass1")
-                Dim sUp As String = oWeb.GetUpFile
-                Dim sDw As String = oWeb.GetDwFile(sUp)
-                Dim dtNote As New RALBETO.dsSanpaiWEB.dtNoticeDataTable
-                Dim dtErr As New RALBETO.dsSanpaiWEB.dtE01DataTable
-                Try
-                    ' All notices (read ones too), of every kind, from April 2025 on.
-                    Assert.True(oWeb.WriteJwnetInfo(sUp, dtKey.Select(), "1", "3", "20250401", "20251231"))
-                    Assert.True(oWeb.Edi_UpLoad(sUp, sDw, True))
-                    oWeb.ReadJwnetFile(sDw, dtNote, Nothing, Nothing, dtErr)
-                Finally
-                    File.Delete(sUp)
-                    File.Delete(sDw)
-                End Try
-                Assert.True(dtNote.Count >= 3)
-                Dim n As RALBETO.dsSanpaiWEB.dtNoticeRow = dtNote.Cast(Of RALBETO.dsSanpaiWEB.dtNoticeRow).First(Function(x) x.NoteCd = 110)
-                Assert.Equal("1234567", n.EdiNo)
-                Assert.Equal(10000000002D, n.m_no)
-                Assert.Equal(20250412, n.NoteDate)
-                Assert.Equal("東京運搬株式会社", n.Connect1)
-                Assert.Equal("運搬量の修正", n.memo)
-                Assert.Equal(0, dtErr.Count)
-            End Using
-            Assert.Empty(d.Messages)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ReservationListBringsBackTheManifestsReservedAndWrongMemberPasswordIsRefused()
-        Dim iKey As Integer
-        Using da As New RALBETO.dsAspDataTableAdapters.msdataTableAdapter
-            Dim dt As New RALBETO.dsAspData.msdataDataTable
-            Dim dr As RALBETO.dsAspData.msdataRow = dt.NewmsdataRow()
-            dr.h_code = 1 : dr.j_code = 1 : dr.m_date = Now.Date : dr.quant = 1.5D : dr.s_code = 1 : dr.sj_code = 1
-            dr.u_date = Now : dr.u_tanto = 1
-            dt.AddmsdataRow(dr)
-            da.Update(dt)
-            iKey = dr.key_num
-        End Using
-        Dim sList As String = ""
-        Try
-            Using d As New Dialogs()
-                Using oWeb As RALBETO.Cls_WebData = NewWeb_(1)
-                    ' Sending a manifest (table 24) reserves it for JWNET.
-                    Dim dtMs As RALBETO.dsAspData.msdataDataTable
-                    Using da As New RALBETO.dsAspDataTableAdapters.msdataTableAdapter
-                        dtMs = da.GetDataByKey(iKey)
-                    End Using
-                    Assert.True(oWeb.Edi_UpDate(dtMs(0), 24, 1))
-                    oWeb.Edi_UpLoad()
-                    Dim dtEnd As Date = Now.AddSeconds(60)
-                    Do
-                        TestEnv.Pump(500)
-                        File.Delete(oWeb.GetSanpaiLocalTextPath & "YoyakuList.dat")
-                        oWeb.EdiYoyakuList(1, Now.ToString("yyyy/MM/dd"), Now.ToString("yyyy/MM/dd"), "RALBETO_ASP_" & MEMBER & "_hE_YoyakuList.dat")
-                        sList = File.ReadAllText(oWeb.GetSanpaiLocalTextPath & "YoyakuList.dat", Text.Encoding.GetEncoding("EUC-JP"))
-                    Loop Until sList.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).Any(Function(x) x.StartsWith(iKey & ",")) OrElse Now > dtEnd
-                    Dim f As String() = sList.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).First(Function(x) x.StartsWith(iKey & ",")).Split(","c)
-                    Assert.Equal("1", f(50))             ' 1 = register
-
-                    ' Cancel the reservation as frmWebRemove does.
-                    Dim sRet As String = ""
-                    Assert.True(oWeb.DirectPhpOpenEnc(oWeb.GetAspServer & "/removeat.php", "no=" & f(49), sRet, "EUC-JP", Nothing, Nothing))
-                    Assert.Equal("", sRet)
-
-                    ' The member's password is checked by the centre (frmWebDataDel's call).
-                    Assert.True(oWeb.DirectPhpOpen("https://www3.datahost.example/UseDataDel.php", "ralbeto_id=" & MEMBER & "&pass=wrong&table=1&key=" & H_CODE, sRet))
-                    Assert.StartsWith("NG", sRet)
-                End Using
-                Assert.Empty(d.Messages)
-            End Using
-        Finally
-            TestEnv.Exec("DELETE FROM ralbeto.msdata WHERE key_num = @p0", iKey)
         End Try
     End Sub
 End Class

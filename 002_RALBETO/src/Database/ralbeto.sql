@@ -62,6 +62,7 @@ CREATE TABLE ralbeto.m01 (
     l_no_s varchar(11) NULL,
     r_kbn_new int NULL,
     kuma_h_code varchar(7) NULL,
+    jw_news bit NULL,
     PRIMARY KEY (h_code)
 )
 GO
