@@ -5,6 +5,10 @@ set -u
 root=$(cd "$(dirname "$0")/.." && pwd)
 cd "$root"
 dotnet build tests/RALBETO.Tests/RALBETO.Tests.vbproj -nologo -v q || { echo "0 passed, 1 failed"; exit 1; }
+# Each run starts the web centre from its sample state (stubs/WebCenter/sample.json), so that the
+# tests find what they answer unanswered.
+if [ -f /tmp/webcenter.pid ]; then kill "$(cat /tmp/webcenter.pid)" 2>/dev/null && sleep 1; fi
+rm -rf /var/lib/webcenter
 if [ -f stubs/start.sh ]; then
     bash stubs/start.sh || { echo "0 passed, 1 failed"; exit 1; }
 fi
