@@ -63,9 +63,7 @@ Public Class SendAndListTests
             f.Show()
             TestEnv.Pump()
             Dim cmb As GrapeCity.Win.Input.Combo = Ctl(Of GrapeCity.Win.Input.Combo)(f, "cmbTable")
-            For i As Integer = 0 To cmb.Items.Count - 1
-                If CInt(CType(cmb.Items(i), GrapeCity.Win.Input.ComboItem).Value) = RALBETO.ClsMasterKey.EndKey.MSDATA Then cmb.SelectedIndex = i
-            Next
+            cmb.SelectedIndex = cmb.FindStringExact(CInt(RALBETO.ClsMasterKey.EndKey.MSDATA).ToString, -1, GrapeCity.Win.Input.TargetMember.Value)
             Ctl(Of Button)(f, "btnFind").PerformClick()
             Ctl(Of CheckBox)(f, "chkReserv").Checked = bReserve
             Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvTable")

@@ -84,9 +84,7 @@ Public Class UploadAndSettingsTests
                 f.Show()
                 TestEnv.Pump()
                 Dim cmb As GrapeCity.Win.Input.Combo = Ctl(Of GrapeCity.Win.Input.Combo)(f, "cmbTable")
-                For i As Integer = 0 To cmb.Items.Count - 1
-                    If CInt(CType(cmb.Items(i), GrapeCity.Win.Input.ComboItem).Value) = RALBETO.ClsMasterKey.EndKey.M101 Then cmb.SelectedIndex = i
-                Next
+                cmb.SelectedIndex = cmb.FindStringExact(CInt(RALBETO.ClsMasterKey.EndKey.M101).ToString, -1, GrapeCity.Win.Input.TargetMember.Value)
                 Ctl(Of Button)(f, "btnFind").PerformClick()
                 TestEnv.Pump()
                 Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvTable")
