@@ -67,9 +67,9 @@ GO
 INSERT INTO ralbeto.m13 (co_code, co_name, learn_cnt, u_date, u_tanto, RALBETO_ID, WEB_KBN) VALUES (1, N'中間処理', 0, '2024-04-01', 1, 900000001, 1)
 INSERT INTO ralbeto.m13 (co_code, co_name, learn_cnt, u_date, u_tanto, RALBETO_ID, WEB_KBN) VALUES (2, N'最終処分', 0, '2024-04-01', 1, 900000001, 1)
 GO
-INSERT INTO ralbeto.m131 (co_code, sh_code, sh_name, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_SH, WEB_KBN) VALUES (1, 1, N'焼却', 0, '2024-04-01', 1, 900000001, 1, 1)
-INSERT INTO ralbeto.m131 (co_code, sh_code, sh_name, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_SH, WEB_KBN) VALUES (1, 2, N'破砕', 0, '2024-04-01', 1, 900000001, 2, 1)
-INSERT INTO ralbeto.m131 (co_code, sh_code, sh_name, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_SH, WEB_KBN) VALUES (2, 1, N'埋立', 0, '2024-04-01', 1, 900000001, 11, 1)
+INSERT INTO ralbeto.m131 (co_code, sh_code, sh_name, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_SH, WEB_KBN) VALUES (1, 1, N'焼却', 0, '2024-04-01', 1, 900000001, 101, 1)
+INSERT INTO ralbeto.m131 (co_code, sh_code, sh_name, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_SH, WEB_KBN) VALUES (1, 2, N'破砕', 0, '2024-04-01', 1, 900000001, 102, 1)
+INSERT INTO ralbeto.m131 (co_code, sh_code, sh_name, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_SH, WEB_KBN) VALUES (2, 1, N'埋立', 0, '2024-04-01', 1, 900000001, 201, 1)
 GO
 INSERT INTO ralbeto.m17 (yb_code, yb_name, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_YB, WEB_KBN) VALUES (1, N'バラ', 0, '2024-04-01', 1, 900000001, 1, 1)
 INSERT INTO ralbeto.m17 (yb_code, yb_name, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_YB, WEB_KBN) VALUES (2, N'ドラム缶', 0, '2024-04-01', 1, 900000001, 3, 1)

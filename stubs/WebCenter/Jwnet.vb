@@ -312,7 +312,8 @@ Public Module Jwnet
         r("Quant") = V(ms, "quant") : r("UnCode") = V(ms, "un_code") : r("FgCode") = V(ms, "fg_code") : r("FgName") = V(ms, "fg_name")
         r("SJname") = V(m06, "name") : r("SJyno") = V(m06, "y_no") : r("SJadr1") = V(m06, "adr1") : r("SJadr2") = V(m06, "adr2")
         r("SJtel") = V(m06, "tel") : r("SJfax") = V(m06, "fax")
-        r("ShCode") = V(ms, "sh_code1")
+        ' The JWNET 処分方法 code of the row's treatment method, from the uploaded m131 (table 17).
+        r("ShCode") = V(Store.FindRows(iId, 17, V(ms, "co_code1"), V(ms, "sh_code1")).FirstOrDefault, "edi_sh")
         r("Sdate") = Store.Ymd(V(ms, "s_date")) : r("Stanto") = V(ms, "s_tanto") : r("Squant") = V(ms, "s_quant") : r("Suncode") = V(ms, "s_un_code")
         r("SSdate") = Store.Ymd(V(ms, "ss_date"))
         r("SyobunEndFlg") = If(r("Sdate") <> "", "1", "0")

@@ -79,13 +79,13 @@ Public Class DownloadTests
 
     ''' <summary>
     ''' Masters of these tests (codes 91) that carry the JWNET codes the sample manifests use for the shape
-    ''' (荷姿 "1") and the method (処分方法 6), so that the download matches them; DropMasters removes them.
+    ''' (荷姿 "1") and the method (処分方法 106), so that the download matches them; DropMasters removes them.
     ''' </summary>
     Friend Shared Sub AddMasters()
         DropMasters()
         TestEnv.Exec("INSERT INTO ralbeto.m11 (fg_code, fg_name, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_FG, WEB_KBN) VALUES (91, @p0, 0, GETDATE(), 1, 900000001, '1', 1)", "hB荷姿")
         TestEnv.Exec("INSERT INTO ralbeto.m13 (co_code, co_name, learn_cnt, u_date, u_tanto, RALBETO_ID, WEB_KBN) VALUES (91, @p0, 0, GETDATE(), 1, 900000001, 1)", "hB処理")
-        TestEnv.Exec("INSERT INTO ralbeto.m131 (co_code, sh_code, sh_name, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_SH, WEB_KBN) VALUES (91, 91, @p0, 0, GETDATE(), 1, 900000001, 6, 1)", "hB破砕")
+        TestEnv.Exec("INSERT INTO ralbeto.m131 (co_code, sh_code, sh_name, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_SH, WEB_KBN) VALUES (91, 91, @p0, 0, GETDATE(), 1, 900000001, 106, 1)", "hB破砕")
     End Sub
 
     Friend Shared Sub DropMasters()
@@ -226,7 +226,7 @@ Public Class DownloadTests
             ' The imported manifest went on to the web centre (table 24 of the member).
             Assert.True(WaitFor(Function() File.ReadAllLines("/var/lib/webcenter/m900000001/t24.csv").Any(Function(l) l.TrimStart(ChrW(&HFEFF)).StartsWith(iKey & ",") AndAlso l.Contains("10000000001"))))
             ' The manifest as JWNET gave it is kept in msjwnet; a second import updates that row.
-            Assert.Equal("10000000001/1234567/6", TestEnv.Scalar("SELECT CONCAT(m_no, '/', h_edino, '/', sh_code) FROM ralbeto.msjwnet WHERE key_num = @p0", iKey))
+            Assert.Equal("10000000001/1234567/106", TestEnv.Scalar("SELECT CONCAT(m_no, '/', h_edino, '/', sh_code) FROM ralbeto.msjwnet WHERE key_num = @p0", iKey))
             TestEnv.Exec("UPDATE ralbeto.msjwnet SET h_edino = '0' WHERE key_num = @p0", iKey)
             Assert.Contains("ＡＳＰデータダウンロード: 取込みに成功しました。", Import(f, 0))
             Assert.Equal("1234567", TestEnv.Scalar("SELECT h_edino FROM ralbeto.msjwnet WHERE key_num = @p0", iKey))
@@ -268,6 +268,7 @@ Public Class DownloadTests
 
     <Fact>
     Public Sub FilterKeepsTheManifestsThatMeetTheConditions()
+        AddMasters()
         Dim f As RALBETO.frmWebDownload = Open()
         Try
             Download(f, 10000000001D, 10000000003D)
@@ -277,8 +278,16 @@ Public Class DownloadTests
                                                      End Sub))
             ' 条件クリア: every manifest again.
             Assert.Equal(3, Filter(f, Sub(o) Ctl(Of Button)(o, "btnClear").PerformClick()).Length)
+            ' 処理区分 + 処分方法: the method whose JWNET code (106) the three manifests carry.
+            Assert.Equal(3, Filter(f, Sub(o)
+                                          For Each sCmb As String In {"cmbShori", "cmbShobun"}
+                                              Dim cmb As GrapeCity.Win.Input.Combo = Ctl(Of GrapeCity.Win.Input.Combo)(o, sCmb)
+                                              cmb.SelectedIndex = cmb.FindStringExact("91", -1, GrapeCity.Win.Input.TargetMember.Value)
+                                          Next
+                                      End Sub).Length)
         Finally
             CloseAll(f)
+            DropMasters()
         End Try
     End Sub
 
