@@ -309,10 +309,11 @@ Public Module Jwnet
         r("Htel") = V(m01, "tel") : r("Hfax") = V(m01, "fax")
         r("Jname") = V(m02, "name") : r("Jyno") = V(m02, "y_no") : r("Jadr1") = V(m02, "adr1") : r("Jadr2") = V(m02, "adr2") : r("Jtel") = V(m02, "tel")
         r("Touroku") = V(ms, "shozoku") : r("Hikiwata") = V(ms, "shimei")
-        r("Quant") = V(ms, "quant") : r("UnCode") = V(ms, "un_code") : r("FgCode") = V(ms, "fg_code") : r("FgName") = V(ms, "fg_name")
+        ' 荷姿 and 処分方法 go to JWNET as the EDI codes of the uploaded m11 (table 14) and m131 (table 17) rows.
+        r("Quant") = V(ms, "quant") : r("UnCode") = V(ms, "un_code") : r("FgName") = V(ms, "fg_name")
+        r("FgCode") = V(Store.FindRows(iId, 14, V(ms, "fg_code")).FirstOrDefault, "edi_fg")
         r("SJname") = V(m06, "name") : r("SJyno") = V(m06, "y_no") : r("SJadr1") = V(m06, "adr1") : r("SJadr2") = V(m06, "adr2")
         r("SJtel") = V(m06, "tel") : r("SJfax") = V(m06, "fax")
-        ' The JWNET 処分方法 code of the row's treatment method, from the uploaded m131 (table 17).
         r("ShCode") = V(Store.FindRows(iId, 17, V(ms, "co_code1"), V(ms, "sh_code1")).FirstOrDefault, "edi_sh")
         r("Sdate") = Store.Ymd(V(ms, "s_date")) : r("Stanto") = V(ms, "s_tanto") : r("Squant") = V(ms, "s_quant") : r("Suncode") = V(ms, "s_un_code")
         r("SSdate") = Store.Ymd(V(ms, "ss_date"))

@@ -77,23 +77,6 @@ Public Class DownloadTests
         TestEnv.Pump()
     End Sub
 
-    ''' <summary>
-    ''' Masters of these tests (codes 91) that carry the JWNET codes the sample manifests use for the shape
-    ''' (荷姿 "1") and the method (処分方法 106), so that the download matches them; DropMasters removes them.
-    ''' </summary>
-    Friend Shared Sub AddMasters()
-        DropMasters()
-        TestEnv.Exec("INSERT INTO ralbeto.m11 (fg_code, fg_name, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_FG, WEB_KBN) VALUES (91, @p0, 0, GETDATE(), 1, 900000001, '1', 1)", "hB荷姿")
-        TestEnv.Exec("INSERT INTO ralbeto.m13 (co_code, co_name, learn_cnt, u_date, u_tanto, RALBETO_ID, WEB_KBN) VALUES (91, @p0, 0, GETDATE(), 1, 900000001, 1)", "hB処理")
-        TestEnv.Exec("INSERT INTO ralbeto.m131 (co_code, sh_code, sh_name, learn_cnt, u_date, u_tanto, RALBETO_ID, EDI_SH, WEB_KBN) VALUES (91, 91, @p0, 0, GETDATE(), 1, 900000001, 106, 1)", "hB破砕")
-    End Sub
-
-    Friend Shared Sub DropMasters()
-        TestEnv.Exec("DELETE FROM ralbeto.m11 WHERE fg_code = 91")
-        TestEnv.Exec("DELETE FROM ralbeto.m13 WHERE co_code = 91")
-        TestEnv.Exec("DELETE FROM ralbeto.m131 WHERE co_code = 91")
-    End Sub
-
     Private Shared Sub DropImported()
         For Each sTb As String In {"msdata_un", "msdataKind", "msjwnet", "msdata"}
             TestEnv.Exec("DELETE FROM ralbeto." & sTb & " WHERE key_num IN (SELECT key_num FROM (SELECT key_num FROM ralbeto.msdata WHERE m_no IN (10000000001, 10000000002, 10000000003)) x)")
@@ -204,36 +187,34 @@ Public Class DownloadTests
     <Fact>
     Public Sub ImportTakesTheCorrectedManifestIntoTheDatabaseAndUploadsIt()
         DropImported()
-        AddMasters()
         Dim f As RALBETO.frmWebDownload = Open()
         Try
             Download(f, 10000000001D, 10000000001D)
             Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvManiR18")
-            Assert.Equal("91", dgv.Item("db_FgCodeR18", 0).Value.ToString)      ' 荷姿 matched by its JWNET code
+            Assert.Equal("1", dgv.Item("db_FgCodeR18", 0).Value.ToString)       ' 荷姿 matched by its JWNET code "01"
             ' The sample's waste kind has no EDI match in the masters: the user picks kind and name.
             Pick(f, 0, "db_KindCodeR18", "cmbKind", 2)
             Pick(f, 0, "db_NameCodeR18", "cmbName", 1)
             Assert.Equal("廃プラスチック", dgv.Item("db_NameNameR18", 0).Value.ToString)
             ' 処理区分 and 処分方法 picked in the combos over their name cells show their names.
-            Pick(f, 0, "db_CoNameR18", "cmbCo", 1)
-            Pick(f, 0, "db_ShNameR18", "cmbSh", 2)
-            Assert.Equal("中間処理/破砕", dgv.Item("db_CoNameR18", 0).Value.ToString & "/" & dgv.Item("db_ShNameR18", 0).Value.ToString)
+            Pick(f, 0, "db_CoNameR18", "cmbCo", 2)
+            Pick(f, 0, "db_ShNameR18", "cmbSh", 1)
+            Assert.Equal("最終処分/埋立", dgv.Item("db_CoNameR18", 0).Value.ToString & "/" & dgv.Item("db_ShNameR18", 0).Value.ToString)
             Assert.Contains("ＡＳＰデータダウンロード: 取込みに成功しました。", Import(f, 0))
 
             Dim iKey As Integer = CInt(TestEnv.Scalar("SELECT key_num FROM ralbeto.msdata WHERE m_no = 10000000001"))
-            Assert.Equal("1/1/1/2/1/91", TestEnv.Scalar("SELECT CONCAT(h_code, '/', s_code, '/', m_kbn, '/', kind_code, '/', name_code, '/', fg_code) FROM ralbeto.msdata WHERE key_num = @p0", iKey))
+            Assert.Equal("1/1/1/2/1/1", TestEnv.Scalar("SELECT CONCAT(h_code, '/', s_code, '/', m_kbn, '/', kind_code, '/', name_code, '/', fg_code) FROM ralbeto.msdata WHERE key_num = @p0", iKey))
             Assert.Equal(1, CInt(TestEnv.Scalar("SELECT t_code FROM ralbeto.msdata_un WHERE key_num = @p0 AND kukan = 1", iKey)))
             ' The imported manifest went on to the web centre (table 24 of the member).
             Assert.True(WaitFor(Function() File.ReadAllLines("/var/lib/webcenter/m900000001/t24.csv").Any(Function(l) l.TrimStart(ChrW(&HFEFF)).StartsWith(iKey & ",") AndAlso l.Contains("10000000001"))))
             ' The manifest as JWNET gave it is kept in msjwnet; a second import updates that row.
-            Assert.Equal("10000000001/1234567/106", TestEnv.Scalar("SELECT CONCAT(m_no, '/', h_edino, '/', sh_code) FROM ralbeto.msjwnet WHERE key_num = @p0", iKey))
+            Assert.Equal("10000000001/1234567/102", TestEnv.Scalar("SELECT CONCAT(m_no, '/', h_edino, '/', sh_code) FROM ralbeto.msjwnet WHERE key_num = @p0", iKey))
             TestEnv.Exec("UPDATE ralbeto.msjwnet SET h_edino = '0' WHERE key_num = @p0", iKey)
             Assert.Contains("ＡＳＰデータダウンロード: 取込みに成功しました。", Import(f, 0))
             Assert.Equal("1234567", TestEnv.Scalar("SELECT h_edino FROM ralbeto.msjwnet WHERE key_num = @p0", iKey))
         Finally
             CloseAll(f)
             DropImported()
-            DropMasters()
         End Try
     End Sub
 
@@ -268,7 +249,6 @@ Public Class DownloadTests
 
     <Fact>
     Public Sub FilterKeepsTheManifestsThatMeetTheConditions()
-        AddMasters()
         Dim f As RALBETO.frmWebDownload = Open()
         Try
             Download(f, 10000000001D, 10000000003D)
@@ -278,16 +258,18 @@ Public Class DownloadTests
                                                      End Sub))
             ' 条件クリア: every manifest again.
             Assert.Equal(3, Filter(f, Sub(o) Ctl(Of Button)(o, "btnClear").PerformClick()).Length)
-            ' 処理区分 + 処分方法: the method whose JWNET code (106) the three manifests carry.
-            Assert.Equal(3, Filter(f, Sub(o)
-                                          For Each sCmb As String In {"cmbShori", "cmbShobun"}
-                                              Dim cmb As GrapeCity.Win.Input.Combo = Ctl(Of GrapeCity.Win.Input.Combo)(o, sCmb)
-                                              cmb.SelectedIndex = cmb.FindStringExact("91", -1, GrapeCity.Win.Input.TargetMember.Value)
-                                          Next
-                                      End Sub).Length)
+            ' 処理区分 + 処分方法: 中間処理 (1) + 破砕 (2), whose JWNET code (102) the three manifests carry,
+            ' keeps them; 中間処理 + 焼却 (1) keeps none.
+            Dim fnMethod = Function(sSh As String) Filter(f, Sub(o)
+                                                                  Dim cmb As GrapeCity.Win.Input.Combo = Ctl(Of GrapeCity.Win.Input.Combo)(o, "cmbShori")
+                                                                  cmb.SelectedIndex = cmb.FindStringExact("1", -1, GrapeCity.Win.Input.TargetMember.Value)
+                                                                  cmb = Ctl(Of GrapeCity.Win.Input.Combo)(o, "cmbShobun")
+                                                                  cmb.SelectedIndex = cmb.FindStringExact(sSh, -1, GrapeCity.Win.Input.TargetMember.Value)
+                                                              End Sub).Length
+            Assert.Equal(3, fnMethod("2"))
+            Assert.Equal(0, fnMethod("1"))
         Finally
             CloseAll(f)
-            DropMasters()
         End Try
     End Sub
 
@@ -405,7 +387,6 @@ Public Class DownloadTests
     <Fact>
     Public Sub RowHeaderDoubleClickOpensTheImportedManifest()
         DropImported()
-        AddMasters()
         Dim f As RALBETO.frmWebDownload = Open()
         Try
             Download(f, 10000000001D, 10000000001D)
@@ -423,7 +404,6 @@ Public Class DownloadTests
         Finally
             CloseAll(f)
             DropImported()
-            DropMasters()
         End Try
     End Sub
 
@@ -479,7 +459,6 @@ Public Class DownloadTests
     <Fact>
     Public Sub VariantImportsWithItsOwnTitleAndMapping()
         DropImported()
-        AddMasters()
         Dim f As RALBETO.frmWebDownload = Open(True)
         Try
             Assert.Contains("大本紙料様向け", f.Text)
@@ -492,7 +471,6 @@ Public Class DownloadTests
         Finally
             CloseAll(f)
             DropImported()
-            DropMasters()
         End Try
     End Sub
 
