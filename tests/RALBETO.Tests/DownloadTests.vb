@@ -321,12 +321,6 @@ Public Class DownloadTests
         Next
     End Function
 
-    Friend Shared Function PdfCount() As Integer
-        ' cups-pdf writes to ~/PDF of the user who printed.
-        Dim sDir As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Return If(Directory.Exists(sDir), Directory.GetFiles(sDir, "*.pdf").Length, 0)
-    End Function
-
     <Fact>
     Public Sub ReceiptSheetIsPrintedToThePdfPrinter()
         Dim f As RALBETO.frmWebDownload = Open()
@@ -336,7 +330,6 @@ Public Class DownloadTests
             Assert.True(btn.Visible AndAlso btn.Enabled)          ' member 900000001 has the receipt sheet
             Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvManiR18")
             dgv.Rows(0).Selected = True
-            Dim n As Integer = PdfCount()
             Dim iPages As Integer = -1
             Dim tp As Timer = Nothing
             Dim t As Timer = OnShown(Function(x) TypeOf x Is RALBETO.frmPrintUkewatashi,
@@ -347,10 +340,10 @@ Public Class DownloadTests
                                          Run(o, "tsbPrint_Click", o, EventArgs.Empty)
                                          o.Close()
                                      End Sub)
-            btn.PerformClick()
+            Dim sText As String = TestEnv.PrintedText(AddressOf btn.PerformClick)
             t.Dispose()
             Assert.Equal(1, iPages)
-            Assert.True(WaitFor(Function() PdfCount() > n, 30000))
+            Assert.Contains("確 認 票", sText)
         Finally
             CloseAll(f)
         End Try

@@ -59,12 +59,7 @@ Public Class SendAndListTests
 
     ''' <summary>Sends the manifests through ＡＳＰアップロード (マニフェスト, 送信予約 ticked or not) and waits until the centre holds them.</summary>
     Private Shared Sub Upload(ByVal bReserve As Boolean, ByVal ParamArray iKeys() As Integer)
-        Using f As New RALBETO.frmWebUpload With {.SetWebKbn = 9}
-            f.Show()
-            TestEnv.Pump()
-            Dim cmb As GrapeCity.Win.Input.Combo = Ctl(Of GrapeCity.Win.Input.Combo)(f, "cmbTable")
-            cmb.SelectedIndex = cmb.FindStringExact(CInt(RALBETO.ClsMasterKey.EndKey.MSDATA).ToString, -1, GrapeCity.Win.Input.TargetMember.Value)
-            Ctl(Of Button)(f, "btnFind").PerformClick()
+        Using f As RALBETO.frmWebUpload = TestEnv.OpenWebUpload(RALBETO.ClsMasterKey.EndKey.MSDATA)
             Ctl(Of CheckBox)(f, "chkReserv").Checked = bReserve
             Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvTable")
             dgv.ClearSelection()

@@ -64,6 +64,18 @@ Public Module TestEnv
         End Using
     End Function
 
+    ''' <summary>Opens ＡＳＰアップロード as the start does and lists the table of the key picked in its combo.</summary>
+    Public Function OpenWebUpload(ByVal eKey As RALBETO.ClsMasterKey.EndKey) As RALBETO.frmWebUpload
+        Dim f As New RALBETO.frmWebUpload With {.SetWebKbn = 9}
+        f.Show()
+        Pump()
+        Dim cmb As GrapeCity.Win.Input.Combo = Ctl(Of GrapeCity.Win.Input.Combo)(f, "cmbTable")
+        cmb.SelectedIndex = cmb.FindStringExact(CInt(eKey).ToString, -1, GrapeCity.Win.Input.TargetMember.Value)
+        Ctl(Of Button)(f, "btnFind").PerformClick()
+        Pump()
+        Return f
+    End Function
+
     ''' <summary>Lets the form's events run until nothing is left to do.</summary>
     Public Sub Pump(Optional ByVal iMs As Integer = 300)
         Dim dtEnd As Date = Now.AddMilliseconds(iMs)

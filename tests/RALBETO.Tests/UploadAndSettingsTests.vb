@@ -80,13 +80,7 @@ Public Class UploadAndSettingsTests
     Public Sub WebUploadListsATableAndSendsTheSelectedRow()
         InsertKind("試験くず乙")
         Try
-            Using f As New RALBETO.frmWebUpload With {.SetWebKbn = 9}
-                f.Show()
-                TestEnv.Pump()
-                Dim cmb As GrapeCity.Win.Input.Combo = Ctl(Of GrapeCity.Win.Input.Combo)(f, "cmbTable")
-                cmb.SelectedIndex = cmb.FindStringExact(CInt(RALBETO.ClsMasterKey.EndKey.M101).ToString, -1, GrapeCity.Win.Input.TargetMember.Value)
-                Ctl(Of Button)(f, "btnFind").PerformClick()
-                TestEnv.Pump()
+            Using f As RALBETO.frmWebUpload = TestEnv.OpenWebUpload(RALBETO.ClsMasterKey.EndKey.M101)
                 Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvTable")
                 Dim oRow As DataGridViewRow = dgv.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells("コード").Value) = KIND)
                 Assert.Equal("試験くず乙", oRow.Cells("名称").Value)
