@@ -420,6 +420,7 @@ Public Class frmPrintPreviewSO
 
             ' The header takes 23 mm: two label rows, the rule at +20 mm, then a 3 mm gap.
             snY += 23.0F
+            If oPrint.PrintController.IsPreview Then Call SetPageRow_() 'プレビュー表示の場合はページ毎の開始行を記録
             'snXの座標にテキストを描画
             For iRow = m_iRow To m_oDgv.Rows.Count - 1
                 dr = m_oDgv.Rows(iRow)
@@ -481,7 +482,6 @@ Public Class frmPrintPreviewSO
                         m_iPage = 0
                         e.HasMorePages = False
                     Else
-                        m_iRow += 1
                         e.HasMorePages = True
                     End If
                 Else
@@ -527,6 +527,7 @@ Public Class frmPrintPreviewSO
 
             ' The header takes 18 mm: one label row at +10 mm and the rule at +15 mm.
             snY += 18.0F
+            If oPrint.PrintController.IsPreview Then Call SetPageRow_() 'プレビュー表示の場合はページ毎の開始行を記録
             'snXの座標にテキストを描画
             For iRow = m_iRow To m_oDgv.Rows.Count - 1
                 dr = m_oDgv.Rows(iRow)
@@ -561,7 +562,6 @@ Public Class frmPrintPreviewSO
                         m_iPage = 0
                         e.HasMorePages = False
                     Else
-                        m_iRow += 1
                         e.HasMorePages = True
                     End If
                 Else
@@ -572,6 +572,16 @@ Public Class frmPrintPreviewSO
                 Call SetTreeViewAgre_(Nothing, m_iPage)
             End If
         End With
+    End Sub
+
+    ''' <summary>Records m_iRow as the first row of page m_iPage, for a page-range print.</summary>
+    Private Sub SetPageRow_()
+        ' The array is grown so that each index equals the page number. Preserve keeps the entries
+        ' of the pages already rendered.
+        If m_iRang Is Nothing Then ReDim m_iRang(0)
+        ReDim Preserve m_iRang(m_iPage)
+        m_iRang(m_iPage).iRow = m_iRow
+        m_iRang(m_iPage).iKey = 0
     End Sub
 
     ' 帳票印刷データ作成
@@ -622,16 +632,7 @@ Public Class frmPrintPreviewSO
             ' The header takes 22 mm: title and date rows, two label rows 5 mm apart, then the
             ' rule.
             snY = PRINT_TOP - fTop + 22
-            If oPrint.PrintController.IsPreview Then     'プレビュー表示の場合はページ毎の開始行を記録
-                If m_iRang Is Nothing Then
-                    ' The array is grown so that each index equals the page number. Preserve keeps
-                    ' the entries of the pages already rendered.
-                    ReDim m_iRang(0)
-                End If
-                ReDim Preserve m_iRang(m_iPage)
-                m_iRang(m_iPage).iRow = m_iRow
-                m_iRang(m_iPage).iKey = 0
-            End If
+            If oPrint.PrintController.IsPreview Then Call SetPageRow_() 'プレビュー表示の場合はページ毎の開始行を記録
             For iRow As Integer = m_iRow To m_oDt.Rows.Count - 1                           'データの行数だけ繰り返し
                 Dt = m_oDt(iRow)
                 ' Send-reservation and sent lists print every row with no key grouping.

@@ -85,7 +85,7 @@ Public Class frmWebDataDel
         sMessage = "RALBETO_ID ＝ " & mskId.Text & " " & CWebUtl.SystemKbn(m_cWeb.AspKbn) & vbCrLf
         If iTbl > 0 Then
             sMessage &= "TABLE ＝ " & ItbNm & " " & vbCrLf
-            sMessage &= "KEY ＝ " & numKey.Value.ToString & " " & vbCrLf
+            sMessage &= "KEY ＝ " & numKey.Text & " " & vbCrLf
         End If
 
         sMessage &= vbCrLf

@@ -465,8 +465,8 @@ Partial Public Class frmWebDownload
             ' A number range uses iComp 2, and an explicit list switches it to 1 with empty From
             ' and To values.
             m_tagTrans.iComp = 2
-            m_tagTrans.sFrom = numMnos.Value.ToString
-            m_tagTrans.sTo = numMnoe.Value.ToString
+            m_tagTrans.sFrom = Convert.ToString(numMnos.Value)
+            m_tagTrans.sTo = Convert.ToString(numMnoe.Value)
             m_tagTrans.iCsv06 = 1
             m_tagTrans.iCsv07 = 1
             m_tagTrans.iCsv08 = 1
@@ -582,7 +582,7 @@ Partial Public Class frmWebDownload
         CSmsdb.SetRalbetoCode(1001, 3, If(dteMdates.Value Is Nothing, "", dteMdates.Value.ToString("yyyyMMdd")), If(dteMdatee.Value Is Nothing, "", dteMdatee.Value.ToString("yyyyMMdd")), My.Settings.UserID, "===　抽出日条件　===")
         CSmsdb.SetRalbetoCode(1001, 4, CType(cmbFindItem.SelectedItem, ListItemBase).Value.ToString, "", My.Settings.UserID, "===　抽出日条件項目　===")
 
-        CSmsdb.SetRalbetoCode(1001, 5, numMnos.Value.ToString, numMnoe.Value.ToString, My.Settings.UserID, "===　マニフェスト番号条件　===")
+        CSmsdb.SetRalbetoCode(1001, 5, Convert.ToString(numMnos.Value), Convert.ToString(numMnoe.Value), My.Settings.UserID, "===　マニフェスト番号条件　===")
         CSmsdb.SetRalbetoCode(1001, 9, CType(cmbEdiCode.SelectedItem, ListItemBase).Value.ToString, edtEdiName.Text, My.Settings.UserID, "===　ダウンロード事業者　===")
 
         ' Index 0 is treated as no choice and is saved as "0".

@@ -376,8 +376,12 @@ Partial Public Class frmWebDownload
     End Sub
 
     Private Sub dgvManiR18_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles dgvManiR18.MouseDoubleClick
-        'Monoは行ヘッダーのダブルクリックイベントを出さないので、ここで受ける
-        If dgvManiR18.HitTest(e.X, e.Y).Type = DataGridViewHitTestType.RowHeader Then dgvManiR18_RowHeaderMouseDoubleClick(sender, Nothing)
+        'Monoは行ヘッダーのダブルクリックイベントを出さず、行も移さないので、ここで受ける（.NETでは行ヘッダーのイベントが受ける）
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        Dim hit As DataGridView.HitTestInfo = dgvManiR18.HitTest(e.X, e.Y)
+        If hit.Type <> DataGridViewHitTestType.RowHeader Then Exit Sub
+        dgvManiR18.CurrentCell = dgvManiR18.Item(If(dgvManiR18.CurrentCell Is Nothing, dgvManiR18.FirstDisplayedScrollingColumnIndex, dgvManiR18.CurrentCell.ColumnIndex), hit.RowIndex)
+        dgvManiR18_RowHeaderMouseDoubleClick(sender, Nothing)
     End Sub
 
     Private Sub dgvManiR18_Scroll(sender As Object, e As ScrollEventArgs) Handles dgvManiR18.Scroll

@@ -305,14 +305,14 @@ Public Module Jwnet
 
         Dim r As New Dictionary(Of String, String)
         r("ManiKbn") = "1"
-        r("Hname") = V(m01, "name") : r("Hyno") = V(m01, "y_no") : r("Hadr1") = V(m01, "adr1") : r("Hadr2") = V(m01, "adr2")
+        r("Hname") = V(m01, "name") : r("Hyno") = V(m01, "y_no") : Adr_(m01, r, "Hadr")
         r("Htel") = V(m01, "tel") : r("Hfax") = V(m01, "fax")
-        r("Jname") = V(m02, "name") : r("Jyno") = V(m02, "y_no") : r("Jadr1") = V(m02, "adr1") : r("Jadr2") = V(m02, "adr2") : r("Jtel") = V(m02, "tel")
+        r("Jname") = V(m02, "name") : r("Jyno") = V(m02, "y_no") : Adr_(m02, r, "Jadr") : r("Jtel") = V(m02, "tel")
         r("Touroku") = V(ms, "shozoku") : r("Hikiwata") = V(ms, "shimei")
         ' 荷姿 and 処分方法 go to JWNET as the EDI codes of the uploaded m11 (table 14) and m131 (table 17) rows.
         r("Quant") = V(ms, "quant") : r("UnCode") = V(ms, "un_code") : r("FgName") = V(ms, "fg_name")
         r("FgCode") = V(Store.FindRows(iId, 14, V(ms, "fg_code")).FirstOrDefault, "edi_fg")
-        r("SJname") = V(m06, "name") : r("SJyno") = V(m06, "y_no") : r("SJadr1") = V(m06, "adr1") : r("SJadr2") = V(m06, "adr2")
+        r("SJname") = V(m06, "name") : r("SJyno") = V(m06, "y_no") : Adr_(m06, r, "SJadr")
         r("SJtel") = V(m06, "tel") : r("SJfax") = V(m06, "fax")
         r("ShCode") = V(Store.FindRows(iId, 17, V(ms, "co_code1"), V(ms, "sh_code1")).FirstOrDefault, "edi_sh")
         r("Sdate") = Store.Ymd(V(ms, "s_date")) : r("Stanto") = V(ms, "s_tanto") : r("Squant") = V(ms, "s_quant") : r("Suncode") = V(ms, "s_un_code")
@@ -340,9 +340,11 @@ Public Module Jwnet
             If Store.Ymd(V(un, "t_date")) = "" Then bAllEnd = False
             Dim d As New List(Of String)(Enumerable.Repeat("", 53))
             d(0) = "R19" : d(2) = m.mno : d(3) = V(un, "kukan")
-            d(4) = V(m03, "edi_no") : d(5) = V(m03, "name") : d(6) = V(m03, "y_no") : d(7) = V(m03, "adr1") : d(8) = V(m03, "adr2")
+            Dim a As New Dictionary(Of String, String)
+            Adr_(m03, a, "T") : Adr_(m02, a, "U")
+            d(4) = V(m03, "edi_no") : d(5) = V(m03, "name") : d(6) = V(m03, "y_no") : d(7) = a("T1") : d(8) = a("T2") : d(9) = a("T3")
             d(11) = V(m03, "tel") : d(12) = V(m03, "fax")
-            d(31) = V(m02, "name") : d(32) = V(m02, "y_no") : d(33) = V(m02, "adr1") : d(34) = V(m02, "adr2") : d(37) = V(m02, "tel")
+            d(31) = V(m02, "name") : d(32) = V(m02, "y_no") : d(33) = a("U1") : d(34) = a("U2") : d(35) = a("U3") : d(37) = V(m02, "tel")
             d(39) = Store.Ymd(V(un, "t_date")) : d(40) = V(un, "t_tanto") : d(41) = V(un, "t_sharyou")
             d(42) = V(un, "t_quant") : d(43) = V(un, "t_un_code") : d(48) = "0" : d(49) = iKey.ToString : d(50) = m.mno : d(51) = V(un, "t_un_code")
             m.details.Add(d)
@@ -360,6 +362,16 @@ Public Module Jwnet
         End If
         Return ""
     End Function
+
+    ''' <summary>
+    ''' A master's address in JWNET's parts, under sName & 1..3: the prefecture (part 1, 8 characters
+    ''' at most), the rest of the local adr1 (part 2) and the local adr2 (part 3).
+    ''' </summary>
+    Private Sub Adr_(o As Dictionary(Of String, String), r As Dictionary(Of String, String), sName As String)
+        Dim sAdr As String = Store.V(o, "adr1")
+        Dim sPref As String = RegularExpressions.Regex.Match(sAdr, "^(北海道|東京都|京都府|大阪府|.{2,3}?県)").Value
+        r(sName & "1") = sPref : r(sName & "2") = sAdr.Substring(sPref.Length) : r(sName & "3") = Store.V(o, "adr2")
+    End Sub
 
     Private Sub AddNotice_(sEdi As String, iCd As Integer, m As JwManifest, dtNow As DateTime)
         Store.State.notices.Add(New JwNotice With {.note_no = Store.State.next_note_no, .edi_no = sEdi, .note_cd = iCd, .kind = 2,

@@ -60,6 +60,23 @@ Public Class DownloadTests
         End Using
     End Function
 
+    ''' <summary>照会 by handed-over date (抽出日で取得, 引渡日) with the number range left empty, every question answered Yes.</summary>
+    Friend Shared Sub DownloadByDate(ByVal f As Form, ByVal dtFrom As Date, ByVal dtTo As Date)
+        Ctl(Of RadioButton)(f, "rbnMdate").Checked = True
+        Ctl(Of GrapeCity.Win.Input.Number)(f, "numMnos").Value = Nothing
+        Ctl(Of GrapeCity.Win.Input.Number)(f, "numMnoe").Value = Nothing
+        Dim cmb As GrapeCity.Win.Input.Combo = Ctl(Of GrapeCity.Win.Input.Combo)(f, "cmbFindItem")
+        cmb.SelectedIndex = cmb.FindStringExact("1", -1, GrapeCity.Win.Input.TargetMember.Value)
+        Dim dtS As GrapeCity.Win.Input.Date = Ctl(Of GrapeCity.Win.Input.Date)(f, "dteMdates")
+        dtS.Value = New GrapeCity.Win.Input.DateTimeEx(dtFrom)
+        Run(f, "dteMdates_Validated", dtS, EventArgs.Empty)
+        Ctl(Of GrapeCity.Win.Input.Date)(f, "dteMdatee").Value = New GrapeCity.Win.Input.DateTimeEx(dtTo)
+        Using d As New Dialogs(DialogResult.Yes)
+            Ctl(Of Button)(f, "btnQuery").PerformClick()
+            TestEnv.Pump()
+        End Using
+    End Sub
+
     ''' <summary>Clicks a code cell of the R18 grid and picks the entry of that code in the combo it shows.</summary>
     Friend Shared Sub Pick(ByVal f As Form, ByVal iRow As Integer, ByVal sCol As String, ByVal sCombo As String, ByVal iCode As Integer)
         Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvManiR18")
@@ -141,17 +158,11 @@ Public Class DownloadTests
         Try
             Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvManiR18")
             ' 抽出日で取得: handed over (引渡日) 2025/04/05..04/30.
-            Ctl(Of RadioButton)(f, "rbnMdate").Checked = True
-            Dim cmb As GrapeCity.Win.Input.Combo = Ctl(Of GrapeCity.Win.Input.Combo)(f, "cmbFindItem")
-            cmb.SelectedIndex = cmb.FindStringExact("1", -1, GrapeCity.Win.Input.TargetMember.Value)
-            Dim dtS As GrapeCity.Win.Input.Date = Ctl(Of GrapeCity.Win.Input.Date)(f, "dteMdates")
-            dtS.Value = New GrapeCity.Win.Input.DateTimeEx(#4/5/2025#)
-            Run(f, "dteMdates_Validated", dtS, EventArgs.Empty)
-            Ctl(Of GrapeCity.Win.Input.Date)(f, "dteMdatee").Value = New GrapeCity.Win.Input.DateTimeEx(#4/30/2025#)
-            Using d As New Dialogs(DialogResult.Yes)
-                Ctl(Of Button)(f, "btnQuery").PerformClick()
-            End Using
+            DownloadByDate(f, #4/5/2025#, #4/30/2025#)
             Assert.Equal({"10000000002", "10000000003"}, dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("MnoR18").Value.ToString).ToArray)
+            ' The empty number range is kept as such, and the screen takes its function keys again.
+            Assert.Equal("", RALBETO.CSmsdb.GetRalbetoCode(1001, 5, 1))
+            Assert.True(Ctl(Of Control)(f, "funcKey").Enabled)
 
             ' マニ番号指定: a list of numbers.
             Ctl(Of RadioButton)(f, "rbnNumber").Checked = True
@@ -382,13 +393,13 @@ Public Class DownloadTests
         DropImported()
         Dim f As RALBETO.frmWebDownload = Open()
         Try
-            Download(f, 10000000001D, 10000000001D)
+            Download(f, 10000000001D, 10000000002D)
             Pick(f, 0, "db_KindCodeR18", "cmbKind", 2)
             Pick(f, 0, "db_NameCodeR18", "cmbName", 1)
             Import(f, 0)
             Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvManiR18")
-            dgv.CurrentCell = dgv.Item("MnoR18", 0)
-            ' A double-click on the row's header, as the grid takes it from the mouse.
+            dgv.CurrentCell = dgv.Item("MnoR18", 1)
+            ' A double-click on the first row's header (the second row current), as the grid takes it from the mouse.
             Dim r As Rectangle = dgv.GetRowDisplayRectangle(0, False)
             Run(dgv, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, r.Top + r.Height \ 2, 0))
             TestEnv.Pump()

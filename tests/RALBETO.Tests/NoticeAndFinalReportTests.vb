@@ -140,6 +140,8 @@ Public Class NoticeAndFinalReportTests
             Dim n As Integer = dgv.Rows.Count
             Assert.True(n >= 3)
             Assert.Equal(n & " / " & n, Ctl(Of Edit)(f, "edtCount").Text)
+            ' 印刷, page 1 of the list as a page range.
+            Assert.Contains("10000000002", TestEnv.PrintList(Ctl(Of Button)(f, "btnPrint"), {1, 1}))
 
             Ctl(Of Combo)(f, "cmbNotice").SelectedIndex = 1        'マニフェスト承認情報のみ
             TestEnv.Pump(100)

@@ -12,8 +12,9 @@ Public Class SendAndListTests
     ' The print test's manifests: handed over on a day of their own, numbered 39000000001 on.
     Private Shared ReadOnly DAY As Date = #2/3/2001#
     Private Const MNO As Long = 39000000000L
+    ' The real-time send test's manifests: handed over on a day of their own, numbered by JWNET.
+    Private Shared ReadOnly SENT_DAY As Date = #2/6/2001#
     Private ReadOnly m_oKeys As New List(Of Integer)
-    Private m_sPage As String
 
     Public Sub New()
         ' Inside the centre's service hours (uploads 4:00-23:50, JWNET in demo mode 9:00-18:00).
@@ -86,7 +87,8 @@ Public Class SendAndListTests
 
     <Fact>
     Public Sub RealtimeListsTheReservedManifestAndSendsItToJwnet()
-        Dim iKey As Integer = NewManifest(Today)
+        Dim iKeys As Integer() = Enumerable.Range(1, 12).Select(Function(i) NewManifest(SENT_DAY)).ToArray
+        Dim iKey As Integer = iKeys(0)
         ' JWNET takes the parties from the masters at the centre (ＡＳＰ一括アップロード).
         Using f As New RALBETO.frmAllUpload With {.SetWebKbn = 9}
             f.Show()
@@ -100,7 +102,7 @@ Public Class SendAndListTests
                 TestEnv.Pump()
             End Using
         End Using
-        Upload(True, iKey)
+        Upload(True, iKeys)
 
         Dim fRt As New RALBETO.frmRealtime With {.SetWebKbn = 9}
         fRt.Show()
@@ -126,7 +128,9 @@ Public Class SendAndListTests
         Assert.Contains(File.ReadAllLines(sLog).Skip(iSeen), Function(x) x.Contains("/manifest/manifest_0.php?mani=1&key=" & iKey & "&"))
 
         dgv.ClearSelection()
-        rw.Selected = True
+        For Each k As Integer In iKeys
+            RowOf(dgv, k).Selected = True
+        Next
         Using d As New Dialogs(DialogResult.Yes)
             Ctl(Of Button)(fRt, "btnTrans").PerformClick()
             TestEnv.Pump()
@@ -137,40 +141,21 @@ Public Class SendAndListTests
         Ctl(Of Button)(fRt, "btnFind").PerformClick()
         TestEnv.Pump()
         Assert.Null(RowOf(dgv, iKey))
-    End Sub
 
-    ''' <summary>印刷 of the list, its preview answered: stepped to page 2 (the page counter then in m_sPage), printed (the pages given, or all) and closed. Returns the PDF's text.</summary>
-    Private Function PrintList(ByVal f As Form, Optional ByVal iPages() As Integer = Nothing) As String
-        Dim iStep As Integer = 0
-        Return TestEnv.PrintedText(
-            Sub()
-                Using d As New Dialogs(DialogResult.OK,
-                        Function(m As Form)
-                            Dim ts As ToolStrip = m.Controls.OfType(Of ToolStrip).FirstOrDefault(Function(t) t.Items.ContainsKey("tsbPrint"))
-                            If iStep = 0 AndAlso ts IsNot Nothing AndAlso Ctl(Of TreeView)(m, "treList").Nodes.Count > 0 Then
-                                ts.Items("tsbNext").PerformClick()
-                                m_sPage = ts.Items("tstPage").Text
-                                iStep = 1
-                                m.BeginInvoke(New MethodInvoker(AddressOf ts.Items("tsbPrint").PerformClick))
-                            ElseIf iStep = 1 AndAlso m.GetType().Name = "DialogForm" Then
-                                If iPages IsNot Nothing Then        ' Mono's print dialog: Pages, from, to
-                                    Dim g As GroupBox = m.Controls.OfType(Of GroupBox).Single(Function(x) x.Text = "Print range")
-                                    g.Controls.OfType(Of RadioButton).Single(Function(r) r.Text = "Pa&ges").Checked = True
-                                    g.Controls.OfType(Of TextBox).First.Text = iPages(0).ToString
-                                    g.Controls.OfType(Of TextBox).Last.Text = iPages(1).ToString
-                                End If
-                                iStep = 2
-                                CType(m.AcceptButton, Button).PerformClick()
-                            ElseIf iStep = 2 AndAlso ts IsNot Nothing Then
-                                m.Close()
-                                Return True
-                            End If
-                            Return False
-                        End Function)
-                    Ctl(Of Button)(f, "btnPrint").PerformClick()
-                End Using
-            End Sub)
-    End Function
+        ' The download gets them back from JWNET (by their handed-over day), the addresses in JWNET's parts.
+        Dim fd As RALBETO.frmWebDownload = DownloadTests.Open()
+        Try
+            DownloadTests.DownloadByDate(fd, SENT_DAY, SENT_DAY)
+            Dim dgvD As DataGridView = Ctl(Of DataGridView)(fd, "dgvManiR18")
+            Assert.Equal(12, dgvD.RowCount)
+            Assert.Equal({"東京都", "千代田区千代田", "1-1"}, {"Hadr1R18", "Hadr2R18", "Hadr3R18"}.Select(Function(c) dgvD.Item(c, 0).Value.ToString))
+            ' 印刷 of pages 1-2: 11 rows on page 1, the 12th on page 2.
+            Dim sText As String = TestEnv.PrintList(Ctl(Of Button)(fd, "btnPrint"), {1, 2})
+            Assert.Equal(12, dgvD.Rows.Cast(Of DataGridViewRow).Count(Function(r) sText.Contains(r.Cells("MnoR18").Value.ToString)))
+        Finally
+            DownloadTests.CloseAll(fd)
+        End Try
+    End Sub
 
     <Fact>
     Public Sub WebListPrintsTheUnsentListPageByPage()
@@ -183,11 +168,11 @@ Public Class SendAndListTests
         CObj(Ctl(Of Control)(f, "cmbReport")).SelectedIndex = 6        ' 未送信リスト
         Ctl(Of GrapeCity.Win.Input.Date)(f, "dteMdateSta").Value = DAY  ' 交付日 DAY～DAY
         Dim oRows As New Regex("\b" & MNO \ 100 & "\d\d\b")
-        Assert.Equal(12, oRows.Matches(PrintList(f)).Count)
-        Assert.Equal("2/2", m_sPage)
+        Assert.Equal(12, oRows.Matches(TestEnv.PrintList(Ctl(Of Button)(f, "btnPrint"))).Count)
+        Assert.Equal("2/2", TestEnv.PreviewPage)
         ' Pages 1-2 of the 13 rows (DAY～DAY+1): page 2 starts with the 12th.
         Ctl(Of GrapeCity.Win.Input.Date)(f, "dteMdateEnd").Value = DAY.AddDays(1)
-        Assert.Equal(13, oRows.Matches(PrintList(f, {1, 2})).Count)
+        Assert.Equal(13, oRows.Matches(TestEnv.PrintList(Ctl(Of Button)(f, "btnPrint"), {1, 2})).Count)
     End Sub
 
     <Fact>

@@ -64,6 +64,42 @@ Public Module TestEnv
         End Using
     End Function
 
+    ''' <summary>The page counter of the preview that PrintList stepped to.</summary>
+    Public PreviewPage As String
+
+    ''' <summary>印刷 (the button) of a list (frmPrintPreviewSO), its preview answered: stepped to page 2 (the page counter then in PreviewPage), printed (the pages given, or all) and closed. Returns the PDF's text.</summary>
+    Public Function PrintList(ByVal btn As Button, Optional ByVal iPages() As Integer = Nothing) As String
+        Dim iStep As Integer = 0
+        Return TestEnv.PrintedText(
+            Sub()
+                Using d As New Dialogs(DialogResult.OK,
+                        Function(m As Form)
+                            Dim ts As ToolStrip = m.Controls.OfType(Of ToolStrip).FirstOrDefault(Function(t) t.Items.ContainsKey("tsbPrint"))
+                            If iStep = 0 AndAlso ts IsNot Nothing AndAlso Ctl(Of TreeView)(m, "treList").Nodes.Count > 0 Then
+                                ts.Items("tsbNext").PerformClick()
+                                PreviewPage = ts.Items("tstPage").Text
+                                iStep = 1
+                                m.BeginInvoke(New MethodInvoker(AddressOf ts.Items("tsbPrint").PerformClick))
+                            ElseIf iStep = 1 AndAlso m.GetType().Name = "DialogForm" Then
+                                If iPages IsNot Nothing Then        ' Mono's print dialog: Pages, from, to
+                                    Dim g As GroupBox = m.Controls.OfType(Of GroupBox).Single(Function(x) x.Text = "Print range")
+                                    g.Controls.OfType(Of RadioButton).Single(Function(r) r.Text = "Pa&ges").Checked = True
+                                    g.Controls.OfType(Of TextBox).First.Text = iPages(0).ToString
+                                    g.Controls.OfType(Of TextBox).Last.Text = iPages(1).ToString
+                                End If
+                                iStep = 2
+                                CType(m.AcceptButton, Button).PerformClick()
+                            ElseIf iStep = 2 AndAlso ts IsNot Nothing Then
+                                m.Close()
+                                Return True
+                            End If
+                            Return False
+                        End Function)
+                    btn.PerformClick()
+                End Using
+            End Sub)
+    End Function
+
     ''' <summary>Opens ＡＳＰアップロード as the start does and lists the table of the key picked in its combo.</summary>
     Public Function OpenWebUpload(ByVal eKey As RALBETO.ClsMasterKey.EndKey) As RALBETO.frmWebUpload
         Dim f As New RALBETO.frmWebUpload With {.SetWebKbn = 9}

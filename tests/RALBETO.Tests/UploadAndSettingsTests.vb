@@ -215,6 +215,12 @@ Public Class UploadAndSettingsTests
                 Ctl(Of Control)(f, "mskId").Text = "900000001"
                 Ctl(Of Control)(f, "edtPass").Text = "wrongpass"
                 Ctl(Of GrapeCity.Win.Input.Combo)(f, "cmbTable").SelectedIndex = 1
+                ' With the key left empty the confirm still shows (answered No).
+                Using d As New Dialogs(DialogResult.No)
+                    Ctl(Of Button)(f, "btnUpdate").PerformClick()
+                    TestEnv.Pump()
+                    Assert.Contains("KEY ＝  " & vbCrLf, Assert.Single(d.Messages))
+                End Using
                 Ctl(Of GrapeCity.Win.Input.Number)(f, "numKey").Value = KEY
                 Using d As New Dialogs(DialogResult.Yes)
                     Ctl(Of Button)(f, "btnUpdate").PerformClick()
