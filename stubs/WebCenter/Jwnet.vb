@@ -314,7 +314,13 @@ Public Module Jwnet
         r("FgCode") = V(Store.FindRows(iId, 14, V(ms, "fg_code")).FirstOrDefault, "edi_fg")
         r("SJname") = V(m06, "name") : r("SJyno") = V(m06, "y_no") : Adr_(m06, r, "SJadr")
         r("SJtel") = V(m06, "tel") : r("SJfax") = V(m06, "fax")
-        r("ShCode") = V(Store.FindRows(iId, 17, V(ms, "co_code1"), V(ms, "sh_code1")).FirstOrDefault, "edi_sh")
+        Dim m131 As Dictionary(Of String, String) = Store.FindRows(iId, 17, V(ms, "co_code1"), V(ms, "sh_code1")).FirstOrDefault
+        r("ShCode") = V(m131, "edi_sh") : r("ShName") = V(m131, "sh_name")
+        ' 廃棄物の種類 goes as the EDI code of the uploaded m102 row (table 13), split 2 + 1 + 1, with the m101 and m102 names.
+        Dim m102 As Dictionary(Of String, String) = Store.FindRows(iId, 13, V(ms, "kind_code"), V(ms, "name_code")).FirstOrDefault
+        Dim sKind As String = V(m102, "edi_name")
+        If sKind.Length = 4 Then r("Lkind") = sKind.Substring(0, 2) : r("Mkind") = sKind.Substring(2, 1) : r("Skind") = sKind.Substring(3, 1) : r("Tkind") = "0"
+        r("KindName") = V(Store.FindRows(iId, 12, V(ms, "kind_code")).FirstOrDefault, "name") : r("NameName") = V(m102, "name")
         r("Sdate") = Store.Ymd(V(ms, "s_date")) : r("Stanto") = V(ms, "s_tanto") : r("Squant") = V(ms, "s_quant") : r("Suncode") = V(ms, "s_un_code")
         r("SSdate") = Store.Ymd(V(ms, "ss_date"))
         r("SyobunEndFlg") = If(r("Sdate") <> "", "1", "0")

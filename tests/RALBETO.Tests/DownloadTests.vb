@@ -203,10 +203,8 @@ Public Class DownloadTests
             Download(f, 10000000001D, 10000000001D)
             Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvManiR18")
             Assert.Equal("1", dgv.Item("db_FgCodeR18", 0).Value.ToString)       ' 荷姿 matched by its JWNET code "01"
-            ' The sample's waste kind has no EDI match in the masters: the user picks kind and name.
-            Pick(f, 0, "db_KindCodeR18", "cmbKind", 2)
-            Pick(f, 0, "db_NameCodeR18", "cmbName", 1)
-            Assert.Equal("廃プラスチック", dgv.Item("db_NameNameR18", 0).Value.ToString)
+            ' The waste kind is matched by its JWNET code (0601): 廃プラスチック類 / 廃プラスチック.
+            Assert.Equal("2/1/廃プラスチック", dgv.Item("db_KindCodeR18", 0).Value.ToString & "/" & dgv.Item("db_NameCodeR18", 0).Value.ToString & "/" & dgv.Item("db_NameNameR18", 0).Value.ToString)
             ' 処理区分 and 処分方法 picked in the combos over their name cells show their names.
             Pick(f, 0, "db_CoNameR18", "cmbCo", 2)
             Pick(f, 0, "db_ShNameR18", "cmbSh", 1)
@@ -219,7 +217,7 @@ Public Class DownloadTests
             ' The imported manifest went on to the web centre (table 24 of the member).
             Assert.True(WaitFor(Function() File.ReadAllLines("/var/lib/webcenter/m900000001/t24.csv").Any(Function(l) l.TrimStart(ChrW(&HFEFF)).StartsWith(iKey & ",") AndAlso l.Contains("10000000001"))))
             ' The manifest as JWNET gave it is kept in msjwnet; a second import updates that row.
-            Assert.Equal("10000000001/1234567/102", TestEnv.Scalar("SELECT CONCAT(m_no, '/', h_edino, '/', sh_code) FROM ralbeto.msjwnet WHERE key_num = @p0", iKey))
+            Assert.Equal("10000000001/1234567/102/6/0/1/0", TestEnv.Scalar("SELECT CONCAT(m_no, '/', h_edino, '/', sh_code, '/', kindl_code, '/', kindm_code, '/', kinds_code, '/', kindt_code) FROM ralbeto.msjwnet WHERE key_num = @p0", iKey))
             TestEnv.Exec("UPDATE ralbeto.msjwnet SET h_edino = '0' WHERE key_num = @p0", iKey)
             Assert.Contains("ＡＳＰデータダウンロード: 取込みに成功しました。", Import(f, 0))
             Assert.Equal("1234567", TestEnv.Scalar("SELECT h_edino FROM ralbeto.msjwnet WHERE key_num = @p0", iKey))
@@ -234,10 +232,10 @@ Public Class DownloadTests
         DropImported()
         Dim f As RALBETO.frmWebDownload = Open()
         Try
-            Download(f, 10000000002D, 10000000002D)
+            Download(f, 10000000003D, 10000000003D)
             Assert.Equal(Color.Red, Ctl(Of DataGridView)(f, "dgvManiR18").Rows(0).HeaderCell.Style.BackColor)
             Assert.Contains("ＡＳＰデータダウンロード: 取込みできないマニフェストが含まれます。", Import(f, 0))
-            Assert.Equal(0, CInt(TestEnv.Scalar("SELECT COUNT(*) FROM ralbeto.msdata WHERE m_no = 10000000002")))
+            Assert.Equal(0, CInt(TestEnv.Scalar("SELECT COUNT(*) FROM ralbeto.msdata WHERE m_no = 10000000003")))
         Finally
             CloseAll(f)
             DropImported()
@@ -256,6 +254,15 @@ Public Class DownloadTests
             t.Dispose()
         End Using
         Return Ctl(Of DataGridView)(f, "dgvManiR18").Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("MnoR18").Value.ToString).ToArray
+    End Function
+
+    ''' <summary>絞込み on 廃棄物種類 alone (the other conditions cleared).</summary>
+    Friend Shared Function FilterByKind(ByVal f As Form, ByVal iKind As Integer) As String()
+        Return Filter(f, Sub(o)
+                             Ctl(Of Button)(o, "btnClear").PerformClick()
+                             Dim cmb As GrapeCity.Win.Input.Combo = Ctl(Of GrapeCity.Win.Input.Combo)(o, "cmbKind")
+                             cmb.SelectedIndex = cmb.FindStringExact(iKind.ToString, -1, GrapeCity.Win.Input.TargetMember.Value)
+                         End Sub)
     End Function
 
     <Fact>
@@ -279,6 +286,9 @@ Public Class DownloadTests
                                                               End Sub).Length
             Assert.Equal(3, fnMethod("2"))
             Assert.Equal(0, fnMethod("1"))
+            ' 廃棄物種類: 廃プラスチック類 (2, JWNET 0601) keeps 10000000001, 金属くず (3, 1301) keeps 10000000002 only.
+            Assert.Equal({"10000000001"}, FilterByKind(f, 2))
+            Assert.Equal({"10000000002"}, FilterByKind(f, 3))
         Finally
             CloseAll(f)
         End Try

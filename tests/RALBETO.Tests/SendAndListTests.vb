@@ -89,12 +89,16 @@ Public Class SendAndListTests
     Public Sub RealtimeListsTheReservedManifestAndSendsItToJwnet()
         Dim iKeys As Integer() = Enumerable.Range(1, 12).Select(Function(i) NewManifest(SENT_DAY)).ToArray
         Dim iKey As Integer = iKeys(0)
-        ' JWNET takes the parties from the masters at the centre (ＡＳＰ一括アップロード).
+        ' Every third is 廃プラスチック類 (2/1, JWNET 0601), the others 汚泥 (1/1, 0201).
+        For i As Integer = 1 To 11 Step 3
+            TestEnv.Exec("UPDATE ralbeto.msdata SET kind_code = 2 WHERE key_num = @p0", iKeys(i))
+        Next
+        ' JWNET takes the parties, waste kinds and treatment methods from the masters at the centre (ＡＳＰ一括アップロード).
         Using f As New RALBETO.frmAllUpload With {.SetWebKbn = 9}
             f.Show()
             TestEnv.Pump()
             Ctl(Of Button)(f, "btnAlloff").PerformClick()
-            For Each s As String In {"chkM01", "chkM02", "chkM03", "chkM06"}
+            For Each s As String In {"chkM01", "chkM02", "chkM03", "chkM06", "chkM101", "chkM102", "chkM131"}
                 Ctl(Of CheckBox)(f, s).Checked = True
             Next
             Using d As New Dialogs(DialogResult.Yes)
@@ -152,6 +156,10 @@ Public Class SendAndListTests
             ' 印刷 of pages 1-2: 11 rows on page 1, the 12th on page 2.
             Dim sText As String = TestEnv.PrintList(Ctl(Of Button)(fd, "btnPrint"), {1, 2})
             Assert.Equal(12, dgvD.Rows.Cast(Of DataGridViewRow).Count(Function(r) sText.Contains(r.Cells("MnoR18").Value.ToString)))
+            ' JWNET's names of kind, name and method; 絞込み by 廃棄物種類 keeps the four of 廃プラスチック類.
+            Assert.Equal({"汚泥", "有機性汚泥", "焼却"}, {"KindNameR18", "NameNameR18", "ShNameR18"}.Select(Function(c) dgvD.Item(c, 0).Value.ToString))
+            Assert.Equal(4, DownloadTests.FilterByKind(fd, 2).Length)
+            Assert.All(dgvD.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.Equal("廃プラスチック", r.Cells("NameNameR18").Value.ToString))
         Finally
             DownloadTests.CloseAll(fd)
         End Try
