@@ -1515,10 +1515,10 @@ S_Exit:
             End Select
 
             Select Case rsAsp.Count
-                ' No row: unless iKbn is 2, the query with iTp 2 is tried first. If that returns
-                ' nothing, the query with iTp 3 decides the result.
+                ' No row with iTp 1: unless iKbn is 2, the query with iTp 2 is tried first. If that
+                ' returns nothing, the query with iTp 3 decides the result.
                 Case 0
-                    If iKbn <> 2 Then
+                    If iKbn <> 2 AndAlso iTp = 1 Then
                         iRet = GetM05OnM06ToDataEx(sName, sAdr, iScd, iKbn, 2)      '名前 and 住所 
                         ' A non-empty result ends the search. An empty one falls through to the
                         ' name-or-address query.
@@ -1526,7 +1526,7 @@ S_Exit:
                             GoTo S_END
                         End If
                     End If
-                    iRet = GetM05OnM06ToDataEx(sName, sAdr, iScd, iKbn, 3)      '名前 or 住所 
+                    If iTp = 1 Then iRet = GetM05OnM06ToDataEx(sName, sAdr, iScd, iKbn, 3) '名前 or 住所 
                 Case 1
                     Select Case iKbn
                         Case 1
@@ -1536,7 +1536,7 @@ S_Exit:
                     End Select
                 ' Several rows: the query is narrowed to code, name and address (iTp 4).
                 Case Is >= 2
-                    If iKbn = 4 Then        '  とりあえず、全部にヒットしたら、空で返す。
+                    If iTp = 4 Then        '  とりあえず、全部にヒットしたら、空で返す。
                         iRet = ""
                     Else
                         iRet = GetM05OnM06ToDataEx(sName, sAdr, iScd, iKbn, 4)      ' コード and  名前 and 住所 
