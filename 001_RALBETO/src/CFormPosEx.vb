@@ -90,7 +90,7 @@ Public Class CFormPosEx
                     End If
                 End If
                 If mtFlg2 = False Then
-                    If h < screenHeight Then
+                    If y < screenHeight Then
                         mtFlg2 = True
                     End If
                 End If
@@ -152,7 +152,7 @@ Public Class CFormPosEx
             pvF.Size = New Size(w, h)
         End If
 
-        MyBase.CenterWindow(pvF, vBack, 0, 0)
+        MyBase.CenterWindow(pvF, vBack, iX, iY)
     End Sub
 
     ''' <summary>
