@@ -113,6 +113,7 @@ Public Class CFtpEx
             End If
             sFiles = Nothing
         Catch ex As Exception
+            m_sPath = ""
             Throw ex
         End Try
 
@@ -144,7 +145,7 @@ Public Class CFtpEx
                 'ファイルが存在しない場合にIOExceptionが発生しないため
                 '  System.IO.IOException: Could not get File size.
                 bRc = MyBase.GetFileSize(sFile) > 0
-            Catch ioEx As System.IO.IOException
+            Catch ioEx As System.IO.IOException When ioEx.Message.Trim.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").ToLower = "could not get file size."
             End Try
 
         Catch aeEx As ArgumentOutOfRangeException
@@ -153,14 +154,17 @@ Public Class CFtpEx
             '  System.Net.Sockets.TcpClient.GetStream()
             '  System.Net.FtpClient.New()
             '  System.Net.FtpClient.GetFileSize(...)
+            m_sPath = ""
             Throw aeEx
         Catch ioEx As System.IO.IOException
             ' Only "could not get file size." is treated as absent and returns False. Any other
             ' IOException is rethrown.
             If ioEx.Message.Trim.Replace(vbCr, "").Replace(vbLf, "").Replace(vbCrLf, "").ToLower <> "could not get file size." Then
+                m_sPath = ""
                 Throw ioEx
             End If
         Catch ex As Exception
+            m_sPath = ""
             Throw ex
         End Try
 
@@ -188,6 +192,7 @@ Public Class CFtpEx
             bRc = MyBase.UploadFile(sFile, bResume)
 
         Catch ex As Exception
+            m_sPath = ""
             Throw ex
         End Try
 
@@ -215,6 +220,7 @@ Public Class CFtpEx
             bRc = MyBase.DownloadFile(sWebFile, sLocalFile, bResume)
 
         Catch ex As Exception
+            m_sPath = ""
             Throw ex
         End Try
 
@@ -246,6 +252,7 @@ Public Class CFtpEx
                 bRc = MyBase.SetPermission(sFile, nMode)
             End If
         Catch ex As Exception
+            m_sPath = ""
             Throw ex
         End Try
 
