@@ -29,6 +29,7 @@ Partial Public Class Cls_WebData
 
         ' sBuf is a string compared with integers under Option Strict Off, so it is matched
         ' numerically and "01" selects the same server as "1".
+        If Not IsNumeric(sBuf) Then sBuf = "0"
         Select Case sBuf
             Case 1
                 sHtm = "https://www.portal.example"
