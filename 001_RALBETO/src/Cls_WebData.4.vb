@@ -179,7 +179,7 @@ Partial Public Class Cls_WebData
                         Threading.Thread.Sleep(m_iSleep)
                     End While
 
-                    If m_sLFile <> "" Then
+                    If m_sLFile <> "" AndAlso Debugger.IsAttached Then
                         Debugger.Break()
                     End If
 
@@ -249,7 +249,7 @@ Partial Public Class Cls_WebData
 
         ' When m_iWeb is 0, nothing is checked and the result is False.
         If m_iWeb <> 0 Then
-            If dr("style") Is Nothing Then dr("style") = 0
+            If dr("style") Is Nothing OrElse IsDBNull(dr("style")) Then dr("style") = 0
             ' Style 1 (new) runs every check, style 2 (update) decides which checks apply, and any
             ' other style returns True without checking.
             Select Case CInt(dr("style"))
