@@ -339,11 +339,11 @@ Partial Public Class Cls_WebData
 
                     ' Setting 9 has the same three-slot format and is compared with s_code.
                     sA = CAsp.GetCnkaisya(1, 9).Split(","c)
-                    If CInt(sA(0)) > 0 AndAlso CInt(sA(0)) = CInt(dr("s_code")) Then
+                    If CInt(sA(0)) > 0 AndAlso CInt(sA(0)) = CInt(CSmsdb.NullToBlank(dr("s_code"), 2)) Then
                         bM06 = True
-                    ElseIf CInt(sA(1)) > 0 AndAlso CInt(sA(1)) = CInt(dr("s_code")) Then
+                    ElseIf CInt(sA(1)) > 0 AndAlso CInt(sA(1)) = CInt(CSmsdb.NullToBlank(dr("s_code"), 2)) Then
                         bM06 = True
-                    ElseIf CInt(sA(2)) > 0 AndAlso CInt(sA(2)) = CInt(dr("s_code")) Then
+                    ElseIf CInt(sA(2)) > 0 AndAlso CInt(sA(2)) = CInt(CSmsdb.NullToBlank(dr("s_code"), 2)) Then
                         bM06 = True
                     Else
                         bM06 = False

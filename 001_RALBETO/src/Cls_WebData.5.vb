@@ -57,7 +57,7 @@ Partial Public Class Cls_WebData
             ' Item 21 is the value the messages call the subscriber number. It is read again here
             ' for the self-disposal comparison.
             Dim m0121 As String = CAsp.GetM01(CInt(dr("h_code")), 21)
-            m0621 = CAsp.GetM06(CInt(dr("s_code")), CInt(dr("sj_code")), 21)
+            m0621 = CAsp.GetM06(CInt(CSmsdb.NullToBlank(dr("s_code"), 2)), CInt(CSmsdb.NullToBlank(dr("sj_code"), 2)), 21)
             ' This rejects self-disposal only when both hold: the issuer's item 21 equals the
             ' disposer's item 21, and GetM06Jisya_ finds exactly one m06 row whose jisha_shobun is
             ' 0. Matching numbers alone do not block sending.
@@ -65,7 +65,7 @@ Partial Public Class Cls_WebData
                 MessageBox.Show("自己処分です、やり直してください。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             ElseIf dr("m_date") Is Nothing OrElse IsDate(dr("M_DATE")) = False Then
                 MessageBox.Show("交付日が未入力です。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            ElseIf dr("shimei") Is Nothing OrElse dr("shimei") = "" Then
+            ElseIf dr("shimei") Is Nothing OrElse dr("shimei").ToString = "" Then
                 MessageBox.Show("交付担当者が未入力です。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             ElseIf dr("kind_code") Is Nothing OrElse CInt(dr("kind_code")) = 0 Then
                 MessageBox.Show("廃棄物種類・名称が未入力です。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -81,8 +81,8 @@ Partial Public Class Cls_WebData
                 If dr("last_dis") Is Nothing = False AndAlso dr("last_dis") = "2" Then
                     If (dr("ss_scode") Is Nothing OrElse CInt(dr("ss_scode")) = 0) _
                         OrElse (dr("ss_sjcode") Is Nothing OrElse CInt(dr("ss_sjcode")) = 0) Then
-                        If (dr("s_code") Is Nothing OrElse CInt(dr("s_code")) = 0) _
-                        OrElse (dr("sj_code") Is Nothing OrElse CInt(dr("sj_code")) = 0) Then
+                        If (dr("s_code") Is Nothing OrElse CInt(CSmsdb.NullToBlank(dr("s_code"), 2)) = 0) _
+                        OrElse (dr("sj_code") Is Nothing OrElse CInt(CSmsdb.NullToBlank(dr("sj_code"), 2)) = 0) Then
                             MessageBox.Show("処分受託者・処分場が未入力です。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             Exit Function
                         End If
@@ -152,7 +152,7 @@ ByVal oTdate As Object, ByVal oTanto As Object, _
         ' for unused legs.
         If oTcd Is Nothing = False AndAlso oTcd <> 0 Then
             If oTdate Is Nothing = False OrElse oTanto Is Nothing = False Then
-                If IsDBNull(oTdate) = False OrElse oTanto <> "" Then
+                If IsDBNull(oTdate) = False OrElse Convert.ToString(oTanto) <> "" Then
                     If CAsp.GetM03(CInt(oTcd), 21) = "" Then
                         MessageBox.Show(sMsg6, "確認", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Exit Function
@@ -176,7 +176,7 @@ ByVal oTdate As Object, ByVal oTanto As Object, _
                     ' this leg is the row's final_trader, and its carrier equals GetCnkaisya(1,
                     ' 4). Every other leg may be sent without a quantity.
                     If dr("final_trader").ToString = iTrader Then
-                        If CDec(oQuant) <= 0 OrElse CInt(oUncd) = 0 Then
+                        If IsDBNull(oQuant) OrElse IsDBNull(oUncd) OrElse CDec(oQuant) <= 0 OrElse CInt(oUncd) = 0 Then
                             If CInt(CAsp.GetCnkaisya(1, 4)) = CInt(oTcd.ToString) Then
                                 MessageBox.Show(sMsg5, "確認", MessageBoxButtons.OK, MessageBoxIcon.Information)
                                 Exit Function
@@ -199,14 +199,14 @@ ByVal oTdate As Object, ByVal oTanto As Object, _
         Dim bRtn As Boolean = False
         Dim sM0301 As String = ""
 
-        If dr("s_code") Is Nothing = False AndAlso (dr("s_code")) <> 0 Then
+        If dr("s_code") Is Nothing = False AndAlso CInt(CSmsdb.NullToBlank(dr("s_code"), 2)) <> 0 Then
             If dr("s_date") Is Nothing = False OrElse dr("s_tanto") Is Nothing = False Then
-                If IsDBNull(dr("s_date")) = False OrElse dr("s_tanto") <> "" Then
-                    If CAsp.GetM06(CInt(dr("s_code")), CInt(dr("sj_code")), 21) = "" Then
+                If IsDBNull(dr("s_date")) = False OrElse dr("s_tanto").ToString <> "" Then
+                    If CAsp.GetM06(CInt(dr("s_code")), CInt(CSmsdb.NullToBlank(dr("sj_code"), 2)), 21) = "" Then
                         MessageBox.Show("処分事業者、加入者番号が未入力です。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Exit Function
                     Else
-                        sM0301 = CAsp.GetM06(CInt(dr("s_code")), CInt(dr("sj_code")), 3)
+                        sM0301 = CAsp.GetM06(CInt(dr("s_code")), CInt(CSmsdb.NullToBlank(dr("sj_code"), 2)), 3)
                         If sM0301 <> "" Then
                             If IsExistPref_(sM0301) = False Then
                                 MessageBox.Show("処分事業場住所に都道府県名が入力されていません。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -238,7 +238,7 @@ ByVal oTdate As Object, ByVal oTanto As Object, _
                     ' quantity is required only then, and only for the company GetCnkaisya(1, 5)
                     ' returns.
                     If dr("final_trader").ToString = "5" Then
-                        If CDec(dr("s_quant")) <= 0 OrElse CInt(dr("s_un_code")) = 0 Then
+                        If IsDBNull(dr("s_quant")) OrElse IsDBNull(dr("s_un_code")) OrElse CDec(dr("s_quant")) <= 0 OrElse CInt(dr("s_un_code")) = 0 Then
                             If CInt(CAsp.GetCnkaisya(1, 5)) = CInt(dr("s_code")) Then
                                 MessageBox.Show("処分数量が入力されていません。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Information)
                                 Exit Function
