@@ -32,6 +32,7 @@ Partial Public Class Cls_WebData
                          "愛知県", "三重県", "滋賀県", "京都府", "大阪府", "兵庫県", "奈良県", _
                          "鳥取県", "島根県", "岡山県", "広島県", "山口県", "香川県", "愛媛県", _
                          "徳島県", "高知県"
+                        bRtn = True
                     Case "福岡県", "佐賀県", "長崎県", "大分県", "熊本県", _
                          "宮崎県", "沖縄県"
                         bRtn = True
@@ -48,10 +49,6 @@ Partial Public Class Cls_WebData
                             bRtn = False
                         End If
                 End Select
-
-                'テスト時用=================
-                bRtn = True
-                'ーーーーーーーーーーーー--
         End Select
 
         Return bRtn
@@ -392,7 +389,9 @@ PROC_EXIT:
             writer.Dispose()
         End If
 
-        EraseCsvData()
+        If bRes Then
+            EraseCsvData()
+        End If
 
         Return bRes
 
