@@ -197,12 +197,12 @@ Partial Public Class Cls_WebData : Implements IDisposable
                                 iMNo = drMnf.t_code_a
                             End If
                         Case 4  '中間処理
-                            If drMnf.Ist2_code_aNull = False AndAlso
+                            If drMnf.Ist4_code_aNull = False AndAlso
                                sCode.IndexOf(drMnf.t4_code_a.ToString) > -1 Then
                                 iMNo = drMnf.t_code_a
                             End If
                         Case 5  '中間処理替保管場所
-                            If drMnf.Ist2_code_aNull = False AndAlso
+                            If drMnf.Ist5_code_aNull = False AndAlso
                                sCode.IndexOf(drMnf.t5_code_a.ToString) > -1 Then
                                 iMNo = drMnf.t_code_a
                             End If
@@ -453,7 +453,7 @@ Partial Public Class Cls_WebData : Implements IDisposable
             Using oWriter As New StreamWriter(sFile, True, System.Text.Encoding.GetEncoding("Shift-JIS"))
 
                 'HD1：ヘッダレコード１行目
-                WriteJwnetHD1_(sBuf, iKbn, oAgr.GetLength(0))
+                WriteJwnetHD1_(sBuf, iKbn, Array.FindAll(oAgr, Function(a) a.sEdi IsNot Nothing).Length)
                 oWriter.WriteLine(sBuf)
 
                 'HD2：ヘッダレコード２行目
@@ -550,7 +550,7 @@ Partial Public Class Cls_WebData : Implements IDisposable
         sFld = sFld & SetQuot_(sUnix) & ","
         sFld = sFld & """" & ""","
         sFld = sFld & """" & ""","
-        sFld = sFld & ""","
+        sFld = sFld & SetQuot_(iKbn) & ","
         sFld = sFld & SetQuot_(iCnt.ToString) & ","
         sFld = sFld & SetQuot_(Now.ToString("yyyyMMdd")) & ","
         sFld = sFld & SetQuot_(Now.ToString("HHmmss"))

@@ -7686,6 +7686,18 @@ Partial Public Class dsSanpaiWEB
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Ist4_code_aNull() As Boolean
+            Return Me.IsNull(Me.tablemsdata_inner_msdatadel.t4_code_aColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Ist5_code_aNull() As Boolean
+            Return Me.IsNull(Me.tablemsdata_inner_msdatadel.t5_code_aColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function Iss_code_aNull() As Boolean
             Return Me.IsNull(Me.tablemsdata_inner_msdatadel.s_code_aColumn)
         End Function
