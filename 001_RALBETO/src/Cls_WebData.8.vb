@@ -21,6 +21,11 @@ Partial Public Class Cls_WebData
 
 
 #Region "ローカル変数"
+    ''' <summary>
+    ''' ＦＴＰ使用中フラグ・スレッド数の排他用
+    ''' </summary>
+    ''' <remarks></remarks>
+    Private ReadOnly m_oFtpOnLock As New Object
 
 #End Region
 
@@ -100,7 +105,9 @@ Partial Public Class Cls_WebData
     ''' </summary>
     ''' <remarks>スレッド処理で呼び出し</remarks>
     Private Sub DoThreadWebUp_()
-        m_iTherad += 1
+        SyncLock m_oFtpOnLock
+            m_iTherad += 1
+        End SyncLock
 
         Dim cFtp As CFtpEx = Nothing
         Dim sMsg As String = "アップロードファイルが見つかりません。" & vbCrLf & "もう一度アップロードしてください。"
@@ -139,7 +146,9 @@ Partial Public Class Cls_WebData
             FtpClose_(cFtp)
 
         End Try
-        If m_iTherad > 0 Then m_iTherad -= 1
+        SyncLock m_oFtpOnLock
+            If m_iTherad > 0 Then m_iTherad -= 1
+        End SyncLock
 
         Call DebugLog("4" & vbTab & Now.ToString("HH:mm:ss.fff") & vbTab & sL_File & vbTab & sW_File)
     End Sub
@@ -233,6 +242,19 @@ Partial Public Class Cls_WebData
     End Function
 
     ''' <summary>
+    ''' ＦＴＰ使用中フラグを取得
+    ''' </summary>
+    ''' <returns>True : 取得　False : 使用中</returns>
+    ''' <remarks></remarks>
+    Private Function TryFtpOn_() As Boolean
+        SyncLock m_oFtpOnLock
+            If m_bFtpOn Then Return False
+            m_bFtpOn = True
+            Return True
+        End SyncLock
+    End Function
+
+    ''' <summary>
     ''' ファイルアップロード
     ''' </summary>
     ''' <param name="oFtp"> ＣＦＴＰクラス </param>
@@ -255,8 +277,7 @@ Partial Public Class Cls_WebData
             Threading.Thread.Sleep(m_iSleep)
         Loop
 
-        If Not (m_bFtpOn) Then
-            m_bFtpOn = True
+        If TryFtpOn_() Then
 
             bRet = False
             Dim sFile As String = ""
@@ -320,8 +341,7 @@ Partial Public Class Cls_WebData
             Threading.Thread.Sleep(m_iSleep)
         Loop
 
-        If Not (m_bFtpOn) Then
-            m_bFtpOn = True
+        If TryFtpOn_() Then
 
             bRet = False
             Dim sFiles() As String = Nothing
@@ -389,8 +409,7 @@ Partial Public Class Cls_WebData
             Threading.Thread.Sleep(m_iSleep)
         Loop
 
-        If Not (m_bFtpOn) Then
-            m_bFtpOn = True
+        If TryFtpOn_() Then
 
             bRet = False
             Dim oEx As Exception = Nothing, dat1 As Date
@@ -454,8 +473,7 @@ Partial Public Class Cls_WebData
             Threading.Thread.Sleep(m_iSleep)
         Loop
 
-        If Not (m_bFtpOn) Then
-            m_bFtpOn = True
+        If TryFtpOn_() Then
 
             bRet = False
             Dim oEx As Exception = Nothing
@@ -512,8 +530,7 @@ Partial Public Class Cls_WebData
             Threading.Thread.Sleep(m_iSleep)
         Loop
 
-        If Not (m_bFtpOn) Then
-            m_bFtpOn = True
+        If TryFtpOn_() Then
 
             lSize = 0
             Dim oEx As Exception = Nothing
@@ -594,11 +611,10 @@ Partial Public Class Cls_WebData
                 Try
                     sRet = m_sHtpDwPth & IO.Path.GetFileName(sWFile)
                     My.Computer.Network.DownloadFile(sRet, sLFile, WEBDATA_USER, WEBDATA_PASS, False, 60000, True, FileIO.UICancelOption.DoNothing)
+                    bResult = True
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "HttpDownload1_", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End Try
-
-                bResult = True
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "HttpDownload2_", MessageBoxButtons.OK, MessageBoxIcon.Information)
