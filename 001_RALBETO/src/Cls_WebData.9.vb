@@ -98,6 +98,8 @@ Partial Public Class Cls_WebData
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RunScript2", MessageBoxButtons.OK, MessageBoxIcon.Error)
             bRet = False
+        Finally
+            If oReq IsNot Nothing Then oReq.Dispose()
         End Try
         Cls_WebData.DebugLog("OUT" & vbTab & sRet & vbTab & sPost & vbTab & sRet & vbTab & sStatus & vbTab & bWait & vbTab & sEnc & vbTab & sUser & vbTab & sPass)
 
@@ -143,7 +145,7 @@ Partial Public Class Cls_WebData
                         ' The retry passes Nothing for sRet, so its response text is dropped.
                         bRet = RunScript_(m_sJwnet, Nothing, sPost, sStatus, oEx)
                     Catch ex As Exception
-                        MessageBox.Show(oEx.Message, "DirectJwnet_1", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        MessageBox.Show(ex.Message, "DirectJwnet_1", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         bRet = False
                     End Try
                 End If
