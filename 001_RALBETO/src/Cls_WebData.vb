@@ -455,6 +455,7 @@ Partial Public Class Cls_WebData
                                     dtTimer = Now.AddSeconds(10)
                                 End If
                             Catch ex As Exception
+                                DebugLog("E" & vbTab & Now.ToString("HH:mm:ss.fff") & vbTab & sUpFile & vbTab & ex.Message, "Error.log")
                             End Try
                         End If
                     Next
