@@ -527,11 +527,14 @@ Public Class XmlFileSanpaiWeb
     Public Sub WriteXmlFile()
         Try
             Dim oSerializer As New XmlSerializer(GetType(xmlSanpaiWeb))
-            ' FileMode.Create empties an existing file first, so if Serialize throws, the file is
-            ' left partial and no error reaches the caller. A missing Setting directory also
-            ' throws here, and nothing is written.
-            Using oFs As New FileStream(m_sFile, FileMode.Create, FileAccess.Write, FileShare.Write)
-                oSerializer.Serialize(oFs, m_oXml)
+            ' The XML is built in memory first, so a Serialize error leaves the existing file as it
+            ' was. Errors, such as a missing Setting directory or a locked file, do not reach the
+            ' caller, and then nothing is written.
+            Using oMs As New MemoryStream()
+                oSerializer.Serialize(oMs, m_oXml)
+                Using oFs As New FileStream(m_sFile, FileMode.Create, FileAccess.Write, FileShare.Write)
+                    oMs.WriteTo(oFs)
+                End Using
             End Using
         Catch ex As Exception
         End Try
