@@ -4233,6 +4233,12 @@ Partial Public Class dsAspGrid
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Isu_tantoNull() As Boolean
+            Return Me.IsNull(Me.tablemsdata_find.u_tantoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function Is最終更新者Null() As Boolean
             Return Me.IsNull(Me.tablemsdata_find.最終更新者Column)
         End Function

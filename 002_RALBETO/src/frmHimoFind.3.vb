@@ -407,7 +407,7 @@ Partial Public Class frmHimoFind
                 End If
 
 
-                If Not _Dr.Isun_codeNull Then
+                If Not _Dr.Isu_tantoNull Then
                     _DrGrid.Cells("u_tanto").Value = _Dr.u_tanto
                 End If
 
