@@ -339,11 +339,11 @@ Partial Class frmHimoFind
         Me.edtOrdEnd.DisabledBackColor = System.Drawing.Color.White
         Me.edtOrdEnd.DisabledForeColor = System.Drawing.Color.Black
         Me.edtOrdEnd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.edtOrdEnd.ImeMode = System.Windows.Forms.ImeMode.Hiragana
+        Me.edtOrdEnd.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.edtOrdEnd.LengthAsByte = True
         Me.edtOrdEnd.Location = New System.Drawing.Point(273, 65)
         Me.edtOrdEnd.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
-        Me.edtOrdEnd.MaxLength = 58
+        Me.edtOrdEnd.MaxLength = 9
         Me.edtOrdEnd.Name = "edtOrdEnd"
         Me.edtOrdEnd.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Enter"}, New GrapeCity.Win.Input.KeyActions() {GrapeCity.Win.Input.KeyActions.TabForward})
         Me.edtOrdEnd.ShowContextMenu = False
@@ -418,7 +418,7 @@ Partial Class frmHimoFind
         Me.rbnTransOn.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
         Me.rbnTransOn.Name = "rbnTransOn"
         Me.rbnTransOn.Size = New System.Drawing.Size(97, 20)
-        Me.rbnTransOn.TabIndex = HIMOFIND_WIDTH
+        Me.rbnTransOn.TabIndex = 37
         Me.rbnTransOn.Text = "含める"
         Me.rbnTransOn.UseVisualStyleBackColor = True
         '
