@@ -190,6 +190,7 @@ Public Class frmRealtime
         Dim strSend As String = ""
         Dim strReceive As String = ""
         Dim cnt As Integer = 0
+        Dim batchOK As Boolean = True
 
         ' With no row selected, the button does nothing.
         If Not (dgvJwnetList.SelectedRows.Count <> 0) Then
@@ -232,7 +233,9 @@ Public Class frmRealtime
                 strSend = strSend.Substring(0, strSend.Length - 1)
                 strSend = strSend & "&ralbeto_id=" & m_cWeb.Get_RalbetoID
                 strSend = strSend & "&pc=" & My.Computer.Name
-                m_cWeb.DirectPhpOpenEx(strUri, strSend, Nothing, strReceive, False)
+                If Not m_cWeb.DirectPhpOpenEx(strUri.Replace("https://www3.", "https://www."), strSend, Nothing, strReceive, False) Then
+                    batchOK = False
+                End If
                 strSend = "key_num=" & rw.Cells("key_num").Value.ToString() & ","
                 cnt = 1  '１件で開始
             Else
@@ -245,9 +248,9 @@ Public Class frmRealtime
         strSend = strSend.Substring(0, strSend.Length - 1)
         strSend = strSend & "&ralbeto_id=" & m_cWeb.Get_RalbetoID
         strSend = strSend & "&pc=" & My.Computer.Name
-        ' Only the result of this last request decides the message and whether the list is
-        ' cleared. The results of the earlier 30-key requests are not checked.
-        Dim isOK As Boolean = m_cWeb.DirectPhpOpenEx(strUri.Replace("https://www3.", "https://www."), strSend, Nothing, strReceive, False)
+        ' The message reports success only when this last request and every earlier 30-key
+        ' request succeeded.
+        Dim isOK As Boolean = m_cWeb.DirectPhpOpenEx(strUri.Replace("https://www3.", "https://www."), strSend, Nothing, strReceive, False) AndAlso batchOK
         If isOK = False Then
             'ＪＷＮＥＴが落ちている場合の対応
             dgvJwnetList.Rows.Clear() '一覧クリア
@@ -335,6 +338,9 @@ Public Class frmRealtime
     Private Sub dgvJwnetList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvJwnetList.DoubleClick
         Dim rwSelect As DataGridViewRow
 
+        If dgvJwnetList.CurrentRow Is Nothing Then
+            Return
+        End If
         rwSelect = dgvJwnetList.Rows(dgvJwnetList.CurrentRow.Index)
         Dim key_num As Integer = 0
         If Integer.TryParse(rwSelect.Cells("key_num").Value.ToString(), key_num) Then
