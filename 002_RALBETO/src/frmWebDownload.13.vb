@@ -314,14 +314,14 @@ Partial Public Class frmWebDownload
         dr.useLast_s_note = False
         dr.useSs_snote = False
 
-        ' While SJ2edino is set, each download appends SJ2name on a new line to an existing
-        ' note_com1. Only a null note gets the label prefix.
+        ' While SJ2edino is set, SJ2name is appended on a new line to an existing note_com1
+        ' that does not already contain it. Only a null note gets the label prefix.
         If drR18.IsSJ2edinoNull OrElse drR18.SJ2edino = "" Then
             If dr.Isnote_com1Null Then dr.note_com1 = ""
         Else
             If dr.Isnote_com1Null Then
                 dr.note_com1 = "再処分委託先：" & drR18.SJ2name
-            Else
+            ElseIf Not dr.note_com1.Contains(drR18.SJ2name) Then
                 dr.note_com1 &= vbCrLf & drR18.SJ2name
             End If
         End If
