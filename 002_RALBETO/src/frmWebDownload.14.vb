@@ -357,6 +357,8 @@ Partial Public Class frmWebDownload
         Dim sMntReq As String = ""
         Dim sRetMnt_req As String = ""
         Dim asResMnt_req() As String = Nothing
+        Dim iBusy As Integer = 0
+        Dim iTransCnt As Integer = 0
 
         sMntReq = "ralbeto_id=" & m_cWeb.Get_RalbetoID() & "&busy=1"
 
@@ -366,7 +368,7 @@ Partial Public Class frmWebDownload
 
         ' Field 2 of the comma-separated reply is compared with the same constant that indexes the
         ' function key below.
-        If asResMnt_req.GetLength(0) > 2 AndAlso CInt(asResMnt_req(2)) > WEBDOWN_GRID_E01 Then
+        If asResMnt_req.GetLength(0) > 2 AndAlso Integer.TryParse(asResMnt_req(2), iBusy) AndAlso iBusy > WEBDOWN_GRID_E01 Then
             sMsg = "現在ＪＷＮＥＴと通信が込合っています。" & vbCrLf
             sMsg += "時間をおいてやり直してください。" & vbCrLf
             MessageBox.Show(sMsg, WEBDOWN_MSG_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -376,7 +378,7 @@ Partial Public Class frmWebDownload
         End If
 
         'JWNETに通信中のデータがある場合、処理行数を表示警告
-        If CInt(asResMnt_req(0)) > 0 Then
+        If Integer.TryParse(asResMnt_req(0), iTransCnt) AndAlso iTransCnt > 0 Then
             sMsg = "現在ＪＷＮＥＴと通信中のデータが存在します。" & vbCrLf
             sMsg &= "通信件数は " + asResMnt_req(0) + " 件です。" & vbCrLf
             sMsg &= "このままダウンロードを実行しますか？"
