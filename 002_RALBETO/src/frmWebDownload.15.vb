@@ -208,8 +208,8 @@ Partial Public Class frmWebDownload
 
             Catch ex As Exception
                 '* データが不正 *
-                sMsg = "レイアウト番号：" & sData(0) & vbNewLine
-                sMsg = sMsg & "機能番号：" & sData(1) & vbNewLine
+                sMsg = "レイアウト番号：" & If(sData IsNot Nothing AndAlso sData.Length > 0, sData(0), "") & vbNewLine
+                sMsg = sMsg & "機能番号：" & If(sData IsNot Nothing AndAlso sData.Length > 1, sData(1), "") & vbNewLine
                 sMsg = sMsg & "行番号：" & intSName.ToString() & vbNewLine & vbNewLine
                 sMsg = sMsg & ex.Message
                 MessageBox.Show(sMsg, WEBDOWN_MSG_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
