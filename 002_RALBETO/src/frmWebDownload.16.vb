@@ -478,7 +478,7 @@ Partial Public Class frmWebDownload
 
             If dsdt.Count = 1 Then
                 R18R.db_ManiKbn = 3
-            ElseIf CInt(sLine(91)) > 1 Then
+            ElseIf R18R.R19cnt > 1 Then
                 R18R.db_ManiKbn = 2
             Else
                 R18R.db_ManiKbn = 1
@@ -486,7 +486,7 @@ Partial Public Class frmWebDownload
         Else
             '初期で建廃区分コード設定があった場合
             'マニフェスト・産廃コードが > 1 を優先する。
-            If R18R.db_ManiKbn = 1 AndAlso CInt(sLine(91)) > 1 Then
+            If R18R.db_ManiKbn = 1 AndAlso R18R.R19cnt > 1 Then
                 R18R.db_ManiKbn = 2
             End If
         End If
@@ -533,7 +533,7 @@ Partial Public Class frmWebDownload
             Case Else
                 ' Reached only when the stored category is outside 1 to 3. The cleared kind code
                 ' makes the row an error below.
-                R18R.db_ManiKbnName = """"
+                R18R.db_ManiKbnName = ""
                 R18R.db_KindCode = 0
         End Select
 
