@@ -265,7 +265,7 @@ Partial Public Class frmWebDownload
             If objDta.Count = 1 Then
                 objRow.db_ManiKbn = 3
             Else
-                If CInt(sLine(91)) > 1 Then
+                If objRow.R19cnt > 1 Then
                     objRow.db_ManiKbn = 2
                 Else
                     objRow.db_ManiKbn = 1
@@ -304,7 +304,7 @@ Partial Public Class frmWebDownload
                     objRow.db_NameName = ""
                 End If
             Case Else
-                objRow.db_ManiKbnName = """"
+                objRow.db_ManiKbnName = ""
                 objRow.db_KindCode = Nothing
         End Select
 
@@ -389,7 +389,7 @@ Partial Public Class frmWebDownload
 
         If objRow.db_YbCode = 0 Then
             objRow.ErrFlg = True
-        ElseIf m_dtR02.Select("web_Mno = " & dcMno.ToString).Length > 0 Then
+        ElseIf m_dtR02.Select("web_Mno = " & objRow.web_Mno.ToString).Length > 0 Then
             objRow.ErrFlg = True
         Else
             objRow.ErrFlg = False
