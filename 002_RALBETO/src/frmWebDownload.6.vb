@@ -906,7 +906,7 @@ Partial Public Class frmWebDownload
             End If
         Next
         If col IsNot Nothing Then
-            col.Dispose()
+            col = Nothing
         End If
     End Sub
 
