@@ -168,7 +168,7 @@ Public Class frmWebDownloadEx
         dr.useSs_snote = False
 
         ' A new note gets the label plus the name. An existing note gets only the name, added on a
-        ' new line.
+        ' new line when the note does not already hold it.
         If drR18.IsSJ2edinoNull OrElse drR18.SJ2edino = "" Then
             If dr.Isnote_com1Null Then
                 dr.note_com1 = ""
@@ -176,7 +176,7 @@ Public Class frmWebDownloadEx
         Else
             If dr.Isnote_com1Null Then
                 dr.note_com1 = "再処分委託先：" & drR18.SJ2name
-            Else
+            ElseIf Not dr.note_com1.Contains(drR18.SJ2name) Then
                 dr.note_com1 = dr.note_com1 & vbCrLf & drR18.SJ2name
             End If
         End If
