@@ -351,6 +351,10 @@ Public Class frmWebInfo
                     Else
                         ' データの取得
                         dtWebInfo = pTblAdpt.GetDataByKey(m_iKey)
+                        If dtWebInfo.Count = 0 Then
+                            dtWebInfo.Dispose()
+                            Exit Sub
+                        End If
                         '*** 更新 ***
                         pRow = dtWebInfo.Item(0)
                         ' MultiSelect is off, so this is the single row that set m_iKey.
