@@ -373,11 +373,12 @@ Public Class frmWebRemove
         sInput = ""
         sPath = ""
         sFileName = ""
-        ' The grid is cleared before the service call, so a failed or empty search leaves an empty
-        ' grid.
+        ' The grid and m_oDt are cleared before the service call, so a failed or empty search
+        ' leaves nothing to cancel.
         If Me.dgvYoyaku.RowCount > 0 Then
             Me.dgvYoyaku.Rows.Clear()
         End If
+        m_oDt.Clear()
         ' Example: RALBETO ID 123 on computer PC01 gives "RALBETO_ASP_123_PC01_YoyakuList.dat".
         sFileName = "RALBETO_ASP_" & m_cWeb.Get_RalbetoID & "_" & My.Computer.Name & "_YoyakuList.dat" ' ファイル名
         sPath = m_cWeb.GetSanpaiLocalTextPath                                   ' データ格納パス名
@@ -684,16 +685,16 @@ DoFind_Exit:
                 row.Cells("j_name").Value = CAsp.GetM02(dr.h_code, dr.j_code, 2)
                 row.Cells("h_tanto").Value = dr.shimei
                 row.Cells("t_name").Value = CAsp.GetM03(dr.t1_code, 2)
-                ' Here kukan is taken as a section number, 1 to 3. Any other value leaves the
+                ' Here kukan is taken as a single section flag, 1, 2 or 4. Any other value leaves the
                 ' transporter person blank.
                 Select Case dr.kukan
                     Case 1
                         row.Cells("t_tanto").Value = dr.t1_tanto
                     Case 2
                         row.Cells("t_tanto").Value = dr.t2_tanto
-                    Case 3
-                        row.Cells("t_tanto").Value = dr.t3_tanto
                     Case 4
+                        row.Cells("t_tanto").Value = dr.t3_tanto
+                    Case 3
                         row.Cells("t_tanto").Value = ""
                     Case 5
                         row.Cells("t_tanto").Value = ""
@@ -892,9 +893,9 @@ DoFind_Exit:
                             GetJwnetQuant_ = dr.t1_quant.ToString("#,##0.0##")
                         Case 2
                             GetJwnetQuant_ = dr.t2_quant.ToString("#,##0.0##")
-                        Case 3
-                            GetJwnetQuant_ = dr.t3_quant.ToString("#,##0.0##")
                         Case 4
+                            GetJwnetQuant_ = dr.t3_quant.ToString("#,##0.0##")
+                        Case 3
                             GetJwnetQuant_ = ""
                         Case 5
                             GetJwnetQuant_ = ""
@@ -952,9 +953,9 @@ DoFind_Exit:
                             GetJwnetUnName_ = CAsp.GetM12(dr.t1_un_code, 1)
                         Case 2
                             GetJwnetUnName_ = CAsp.GetM12(dr.t2_un_code, 1)
-                        Case 3
-                            GetJwnetUnName_ = CAsp.GetM12(dr.t3_un_code, 1)
                         Case 4
+                            GetJwnetUnName_ = CAsp.GetM12(dr.t3_un_code, 1)
+                        Case 3
                             GetJwnetUnName_ = ""
                         Case 5
                             GetJwnetUnName_ = ""
