@@ -516,7 +516,7 @@ Partial Public Class DS_Sanpai
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function Newsms_codeRow() As ralbeto_codeRow
+        Public Function Newralbeto_codeRow() As ralbeto_codeRow
             Return CType(Me.NewRow,ralbeto_codeRow)
         End Function
         

@@ -122,7 +122,7 @@ Public Class frmWebSetting
                     tbJWNET = taJW.GetDataByCodeNO(1013, codeStr(intCnt - 1))
                     If tbJWNET.Count = 0 Then
                         '追加
-                        rowJWNET = tbJWNET.Newsms_codeRow
+                        rowJWNET = tbJWNET.Newralbeto_codeRow
                         rowJWNET.code_id = 1013
                         rowJWNET.code_no = codeStr(intCnt - 1)
                         rowJWNET.code_name = ""
