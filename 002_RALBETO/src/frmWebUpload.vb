@@ -783,6 +783,7 @@ Public Class frmWebUpload
         If m_cWeb.MaintenanceEx(True, True, False, False) = False Then
             Exit Sub
         End If
+        m_bEsc = False
 
         ' The Make method is chosen from the combo, not from the bound table. This relies on the
         ' grid being cleared whenever the selection changes.
@@ -1376,7 +1377,7 @@ Public Class frmWebUpload
                 Application.DoEvents()
 
                 If m_bEsc = True Then
-                    Return
+                    Exit For
                 End If
 
             Next
