@@ -1359,7 +1359,11 @@ Public Class CUdpSend
             Try
                 ' A start failure is swallowed. The caller gets no sign that the listener did not
                 ' start.
-                System.Diagnostics.Process.Start(sP)
+                Using pL As System.Diagnostics.Process = System.Diagnostics.Process.Start(sP)
+                    ' The notice below needs the listener's window, so the start waits (at most
+                    ' 5 seconds) until the listener is ready for input.
+                    If pL IsNot Nothing Then pL.WaitForInputIdle(5000)
+                End Using
             Catch ex As Exception
             End Try
         End If
