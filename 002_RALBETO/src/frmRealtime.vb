@@ -206,13 +206,14 @@ Public Class frmRealtime
         strSend = "ralbeto_id=" & m_cWeb.Get_RalbetoID & "&busy=1"
         Dim strReceive_ As String = ""
         Dim saCounts() As String = Nothing
+        Dim iBusy As Integer = 0
         Dim uri As String = m_cWeb.GetAspServer & "/UnilinkCheck.php"
         m_cWeb.DirectPhpOpen(uri.Replace("https://www3.", "https://www."), strSend, strReceive_)
         saCounts = strReceive_.Split(","c)
         ' The third comma-separated field of the busy check is the number compared against 10. If
         ' the reply has fewer than three fields, the send goes ahead.
         If saCounts.GetLength(0) > 2 Then
-            If CInt(saCounts(2)) > 10 Then
+            If Integer.TryParse(saCounts(2), iBusy) AndAlso iBusy > 10 Then
                 msg = "現在ＪＷＮＥＴと通信が込合っています。" & vbCrLf
                 msg &= "時間をおいてやり直してください。" & vbCrLf
                 MessageBox.Show(msg, "確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -623,12 +623,13 @@ Public Class frmWebNotice
             Dim SendMsg As String = "ralbeto_id=" & m_cWeb.Get_RalbetoID & "&busy=1"
             Dim RVal As String = ""
             Dim horg() As String = Nothing
+            Dim iBusy As Integer = 0
             ' The reply is split on commas and its third field compared with 10, e.g. "a,b,11"
             ' refuses the fetch while "a,b,10" goes on; a reply with fewer than three fields goes
             ' on.
             m_cWeb.DirectPhpOpen(m_cWeb.GetAspServer & "/ElbezoCheck.php", SendMsg, RVal)
             horg = RVal.Split(",")
-            If horg.GetLength(0) > 2 AndAlso CInt(horg(2)) > 10 Then
+            If horg.GetLength(0) > 2 AndAlso Integer.TryParse(horg(2), iBusy) AndAlso iBusy > 10 Then
                 sMsg = "現在ＪＷＮＥＴと通信が込合っています。" & vbCrLf
                 sMsg += "時間をおいてやり直してください。" & vbCrLf
 
