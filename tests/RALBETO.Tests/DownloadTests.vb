@@ -209,18 +209,23 @@ Public Class DownloadTests
             Pick(f, 0, "db_CoNameR18", "cmbCo", 2)
             Pick(f, 0, "db_ShNameR18", "cmbSh", 1)
             Assert.Equal("最終処分/埋立", dgv.Item("db_CoNameR18", 0).Value.ToString & "/" & dgv.Item("db_ShNameR18", 0).Value.ToString)
+            ' JWNET names a re-disposal contractor; its name goes into the note once, however often it is imported.
+            Dim drR18 As DataRow = CType(Fld(f, "m_dtR18"), DataTable).Rows(0)
+            drR18("SJ2edino") = "5678901"
+            drR18("SJ2name") = "関東処理センター株式会社"
             Assert.Contains("ＡＳＰデータダウンロード: 取込みに成功しました。", Import(f, 0))
 
             Dim iKey As Integer = CInt(TestEnv.Scalar("SELECT key_num FROM ralbeto.msdata WHERE m_no = 10000000001"))
             Assert.Equal("1/1/1/2/1/1", TestEnv.Scalar("SELECT CONCAT(h_code, '/', s_code, '/', m_kbn, '/', kind_code, '/', name_code, '/', fg_code) FROM ralbeto.msdata WHERE key_num = @p0", iKey))
             Assert.Equal(1, CInt(TestEnv.Scalar("SELECT t_code FROM ralbeto.msdata_un WHERE key_num = @p0 AND kukan = 1", iKey)))
             ' The imported manifest went on to the web centre (table 24 of the member).
-            Assert.True(WaitFor(Function() File.ReadAllLines("/var/lib/webcenter/m900000001/t24.csv").Any(Function(l) l.TrimStart(ChrW(&HFEFF)).StartsWith(iKey & ",") AndAlso l.Contains("10000000001"))))
+            Assert.True(WaitFor(Function() File.Exists("/var/lib/webcenter/m900000001/t24.csv") AndAlso File.ReadAllLines("/var/lib/webcenter/m900000001/t24.csv").Any(Function(l) l.TrimStart(ChrW(&HFEFF)).StartsWith(iKey & ",") AndAlso l.Contains("10000000001"))))
             ' The manifest as JWNET gave it is kept in msjwnet; a second import updates that row.
             Assert.Equal("10000000001/1234567/102/6/0/1/0", TestEnv.Scalar("SELECT CONCAT(m_no, '/', h_edino, '/', sh_code, '/', kindl_code, '/', kindm_code, '/', kinds_code, '/', kindt_code) FROM ralbeto.msjwnet WHERE key_num = @p0", iKey))
             TestEnv.Exec("UPDATE ralbeto.msjwnet SET h_edino = '0' WHERE key_num = @p0", iKey)
             Assert.Contains("ＡＳＰデータダウンロード: 取込みに成功しました。", Import(f, 0))
             Assert.Equal("1234567", TestEnv.Scalar("SELECT h_edino FROM ralbeto.msjwnet WHERE key_num = @p0", iKey))
+            Assert.Equal("再処分委託先：関東処理センター株式会社", TestEnv.Scalar("SELECT note_com1 FROM ralbeto.msdata WHERE key_num = @p0", iKey))
         Finally
             CloseAll(f)
             DropImported()

@@ -141,6 +141,8 @@ Public Class SendAndListTests
             Assert.Equal("確認: 送信が完了しました。", d.Messages.Last())
         End Using
         Assert.Equal(0, dgv.RowCount)
+        ' A double click on the emptied list does nothing.
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {EventArgs.Empty})
         ' Sent, it is no longer among the reservations マニ抽出 lists.
         Ctl(Of Button)(fRt, "btnFind").PerformClick()
         TestEnv.Pump()

@@ -86,6 +86,8 @@ Public Class UploadAndSettingsTests
                 Assert.Equal("試験くず乙", oRow.Cells("名称").Value)
                 dgv.ClearSelection()
                 oRow.Selected = True
+                ' An Escape pressed before (e.g. to close a list) does not stop the upload.
+                DownloadTests.Run(f, "frmWebUpload_KeyDown", f, New KeyEventArgs(Keys.Escape))
                 Using d As New Dialogs
                     Ctl(Of Button)(f, "btnUpdate").PerformClick()
                     TestEnv.Pump()
@@ -135,6 +137,12 @@ Public Class UploadAndSettingsTests
                 End Using
                 Assert.Equal(0, CInt(TestEnv.Scalar("SELECT COUNT(*) FROM ralbeto.web_info WHERE auto_num = @p0", iKey)))
                 Assert.True(WaitCenter(29, Function(r) r(0) = iKey.ToString, False))
+                ' 登録 right after the delete finds no notice to change and saves nothing.
+                Using d As New Dialogs(DialogResult.Yes)
+                    Ctl(Of Button)(f, "btnUpdate").PerformClick()
+                    TestEnv.Pump()
+                End Using
+                Assert.Equal(0, CInt(TestEnv.Scalar("SELECT COUNT(*) FROM ralbeto.web_info WHERE information LIKE @p0", sInfo & "%")))
             End Using
         Finally
             TestEnv.Exec("DELETE FROM ralbeto.web_info WHERE information LIKE @p0", sInfo & "%")
