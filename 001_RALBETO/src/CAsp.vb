@@ -1709,7 +1709,7 @@ S_Exit:
     ''' <summary>
     ''' Resolves a shipper and site from partner EDI data. The lookups run from strict to loose, and
     ''' the first single-row result wins. When none gives exactly one row, only the shipper code and
-    ''' name are taken from the EDI number, and the site outputs stay empty. bLebel True skips the
+    ''' name are taken from the EDI number, and the site outputs stay empty. bLevel True skips the
     ''' two looser passes used when the strict query finds nothing.
     ''' </summary>
     Public Shared Sub JwnetM01ToCodeOrNameExt( _
@@ -1720,7 +1720,7 @@ S_Exit:
                                          ByRef oHnm As Object, _
                                          ByRef oJcd As Object, _
                                          ByRef oJnm As Object, _
-                                         ByVal bLebel As Boolean _
+                                         ByVal bLevel As Boolean _
                                          )
 
         '   荷主マスタ
@@ -1742,7 +1742,7 @@ S_Exit:
 
                 Select Case rsAsp.Count
                     Case 0
-                        If Not bLebel Then
+                        If Not bLevel Then
                             rsAsp = tAsp.GetDataByJwnetEx(sEdi, sName, sAdr)       ' edi Eng name に含まれている
                             Select Case rsAsp.Count
                                 Case 0

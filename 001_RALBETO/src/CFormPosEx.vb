@@ -36,7 +36,7 @@ Public Class CFormPosEx
     Public Overloads Function Move(ByRef vF As Form) As Boolean
         Dim bRc As Boolean = False
 
-        If MultDispaly_() = False Then
+        If MultiDisplay_() = False Then
             bRc = MyBase.Move(vF)
         Else
 
@@ -158,7 +158,7 @@ Public Class CFormPosEx
     ''' <summary>
     ''' True when more than one screen is attached.
     ''' </summary>
-    Private Function MultDispaly_() As Boolean
+    Private Function MultiDisplay_() As Boolean
         Dim s() As Screen = Screen.AllScreens
         Dim b As Boolean = False
         If s.GetLength(0) > 1 Then

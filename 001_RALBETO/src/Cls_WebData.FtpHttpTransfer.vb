@@ -106,7 +106,7 @@ Partial Public Class Cls_WebData
     ''' <remarks>スレッド処理で呼び出し</remarks>
     Private Sub DoThreadWebUp_()
         SyncLock m_oFtpOnLock
-            m_iTherad += 1
+            m_iThread += 1
         End SyncLock
 
         Dim cFtp As CFtpEx = Nothing
@@ -147,7 +147,7 @@ Partial Public Class Cls_WebData
 
         End Try
         SyncLock m_oFtpOnLock
-            If m_iTherad > 0 Then m_iTherad -= 1
+            If m_iThread > 0 Then m_iThread -= 1
         End SyncLock
 
         Call DebugLog("4" & vbTab & Now.ToString("HH:mm:ss.fff") & vbTab & sL_File & vbTab & sW_File)
@@ -171,7 +171,7 @@ Partial Public Class Cls_WebData
                 bRet = True
                 Exit Do
             Else
-                If iChk = WEBDATA_SQL2008 Then
+                If iChk = 10 Then
                     iChk = 0
                     Call FtpUpload_(oFtp, m_sFtpUP, sLFile, "0777")
                 End If

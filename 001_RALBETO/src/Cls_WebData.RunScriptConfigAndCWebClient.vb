@@ -307,9 +307,9 @@ Partial Public Class Cls_WebData
         cUp.UpdateDB()
 
         If bCheck = True Then
-            Using dsQuerys As New QueriesTableAdapterUpdateDB
-                dsQuerys.UpdateQueryMsdataLock()
-                dsQuerys.UpdateQueryCnkaisyaTcodeScode()
+            Using qryUpDB As New QueriesTableAdapterUpdateDB
+                qryUpDB.UpdateQueryMsdataLock()
+                qryUpDB.UpdateQueryCnkaisyaTcodeScode()
             End Using
         End If
     End Sub
@@ -432,6 +432,6 @@ Public Class CWebClient
         ' Every request WebClient creates gets this timeout, which covers synchronous calls such
         ' as UploadData.
         wr.Timeout = m_iTimeOut
-        Return CType(wr, WebRequest)
+        Return wr
     End Function
 End Class

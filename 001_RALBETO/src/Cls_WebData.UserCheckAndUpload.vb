@@ -259,11 +259,11 @@ PROC_EXIT:
 
                 Dim dat As Date = Now.AddSeconds(60)
                 While (dat >= Now)
-                    If (m_iTherad <= 5) Then Exit While
+                    If (m_iThread <= 5) Then Exit While
                     Thread.Sleep(m_iSleep)
                 End While
 
-                If m_iTherad <= 5 Then
+                If m_iThread <= 5 Then
 
                     DebugLog("2" & vbTab & Now.ToString("HH:mm:ss.fff") & vbTab & m_sLFile, Nothing)
 

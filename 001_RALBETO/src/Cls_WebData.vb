@@ -71,7 +71,7 @@ Partial Public Class Cls_WebData
     Private m_sPass As String = ""
 
     '排他フラグ（スレッド処理=1:非同期実行中、0:同期地待機中)
-    Private m_iTherad As Integer = 0
+    Private m_iThread As Integer = 0
     Private m_bFtpOn As Boolean = False
 
     Private m_sFtpUser As String = ""
@@ -180,7 +180,7 @@ Partial Public Class Cls_WebData
     ''' </summary>
     Public ReadOnly Property GetUpFile() As String
         Get
-            Return GetAspFile_(WEBDATA_TRUCK1)
+            Return GetAspFile_(1)
         End Get
     End Property
     ''' <summary>
@@ -341,7 +341,7 @@ Partial Public Class Cls_WebData
                     RunScript_(sUrl, sResTxt, Nothing, sResErr, exWeb, False, "", "", "")
                     DateTime.TryParse(sResTxt, m_datTime(1))
                     DateTime.TryParse(Now, m_datTime(2))
-                    m_iTherad = 0
+                    m_iThread = 0
                     m_bFtpOn = False
                     m_bDownFlg = False
 
@@ -397,10 +397,10 @@ Partial Public Class Cls_WebData
                 Dim dtTimer As DateTime
 
                 dtTimer = Now.AddSeconds(60)
-                DebugLog("5" & vbTab & Now.ToString("HH:mm:ss.fff") & vbTab & dtTimer & vbTab & m_iTherad & vbTab & dtTimer, Nothing)
+                DebugLog("5" & vbTab & Now.ToString("HH:mm:ss.fff") & vbTab & dtTimer & vbTab & m_iThread & vbTab & dtTimer, Nothing)
                 ' 処理中なら待機
                 Do While dtTimer >= Now
-                    If m_iTherad = 0 Then
+                    If m_iThread = 0 Then
                         Exit Do
                     End If
                     System.Threading.Thread.Sleep(m_iSleep)  '待機処理
@@ -462,7 +462,7 @@ Partial Public Class Cls_WebData
 
                     FtpClose_(cFtp)
                 End If
-                DebugLog("6" & vbTab & Now.ToString("HH:mm:ss.fff") & vbTab & Now & vbTab & m_iTherad & vbTab & dtTimer, Nothing)
+                DebugLog("6" & vbTab & Now.ToString("HH:mm:ss.fff") & vbTab & Now & vbTab & m_iThread & vbTab & dtTimer, Nothing)
                 CSmsdb.LogDelete(1024)
             End If
             ' This is set even when m_iWeb is 0, so a second Dispose does nothing.
@@ -697,7 +697,7 @@ Partial Public Class Cls_WebData
     ''' </summary>
     Private Function CheckFtp_() As Boolean
         Dim bFlg As Boolean = False
-        Dim sQuestion As String = CSmsdb.GetRalbetoCode(1001, WEBDATA_SQL2008, 1)
+        Dim sQuestion As String = CSmsdb.GetRalbetoCode(1001, 10, 1)
         ' サンパイFTP機能使用チェック
 
         If sQuestion.Length = 0 Then
