@@ -285,9 +285,6 @@ Public Class CUdpSend
     ''' </summary>
     Public Const UM_POPUP As Integer = (WM_USER + 7001)   'ポップアップを出して下さい
 
-    ''' <summary>
-    ''' SendPopup also reuses AM_Boot as its return code for an empty address.
-    ''' </summary>
     Public Const AM_Boot As Integer = 11                       '             :活性化 
     Public Const AM_Close As Integer = 16                      '             :終了
     Public Const AM_Stand As Integer = 21                      '             :最小化
@@ -804,37 +801,35 @@ Public Class CUdpSend
     End Function
     '完全一致
     Public Function IDbyReal(ByVal sOnly As String) As Integer
-        ' Returns -1 for any name not listed, including an empty string. The literal numbers must
-        ' stay equal to the matching ID_ constants. For example, SR_HAND returns 921, which is
-        ' ID_HAND, not a bit value.
+        ' Returns -1 for any name not listed, including an empty string.
         IDbyReal = -1
         Select Case sOnly
-            Case SR_1_RO : IDbyReal = 1
-            Case SR_KING : IDbyReal = 2
-            Case SR_4_RO : IDbyReal = 4
-            Case SR_CONT : IDbyReal = 8
-            Case SR_OCAR : IDbyReal = 16
-            Case SR_RACT : IDbyReal = 32
-            Case SR_HIMO : IDbyReal = 64
-            Case SR_BACK : IDbyReal = 128
-            Case SR_POLL : IDbyReal = 256
-            Case SR_HAND : IDbyReal = 921
+            Case SR_1_RO : IDbyReal = ID_1_RO
+            Case SR_KING : IDbyReal = ID_KING
+            Case SR_4_RO : IDbyReal = ID_4_RO
+            Case SR_CONT : IDbyReal = ID_CONT
+            Case SR_OCAR : IDbyReal = ID_OCAR
+            Case SR_RACT : IDbyReal = ID_RACT
+            Case SR_HIMO : IDbyReal = ID_HIMO
+            Case SR_BACK : IDbyReal = ID_BACK
+            Case SR_POLL : IDbyReal = ID_POLL
+            Case SR_HAND : IDbyReal = ID_HAND
 
-            Case SR_SWEB : IDbyReal = 1024
-            Case SR_STOK : IDbyReal = 4096
-            Case SR_MAGN : IDbyReal = 8192
-            Case SR_ESTM : IDbyReal = 32768
-            Case SR_SYNO : IDbyReal = 65536
-            Case SR_1ROL : IDbyReal = 131072
-            Case SR_HANA : IDbyReal = 524288
-            Case SR_SMSM : IDbyReal = 1048576
-            Case SR_DEVP : IDbyReal = 2097152
-            Case SR_SYSM : IDbyReal = 4194304
-            Case SR_BOOK : IDbyReal = 8388608
-            Case SR_VIEW : IDbyReal = 16777216
-            Case SR_KANE : IDbyReal = 33554432
-            Case SR_PERF : IDbyReal = 67108864
-            Case SR_SOJI : IDbyReal = 134217728
+            Case SR_SWEB : IDbyReal = ID_SWEB
+            Case SR_STOK : IDbyReal = ID_STOK
+            Case SR_MAGN : IDbyReal = ID_MAGN
+            Case SR_ESTM : IDbyReal = ID_ESTM
+            Case SR_SYNO : IDbyReal = ID_SYNO
+            Case SR_1ROL : IDbyReal = ID_1ROL
+            Case SR_HANA : IDbyReal = ID_HANA
+            Case SR_SMSM : IDbyReal = ID_SMSM
+            Case SR_DEVP : IDbyReal = ID_DEVP
+            Case SR_SYSM : IDbyReal = ID_SYSM
+            Case SR_BOOK : IDbyReal = ID_BOOK
+            Case SR_VIEW : IDbyReal = ID_VIEW
+            Case SR_KANE : IDbyReal = ID_KANE
+            Case SR_PERF : IDbyReal = ID_PERF
+            Case SR_SOJI : IDbyReal = ID_SOJI
             Case SR_CUSM : IDbyReal = ID_CUSM
 
             Case SR_COMS : IDbyReal = ID_COMSRV
@@ -1176,7 +1171,7 @@ Public Class CUdpSend
         ' The port is read on every send, so an edited file takes effect on the next datagram. If
         ' the file is removed later, the last port read stays in m_iPort.
         If System.IO.File.Exists(stFile) = True Then
-            Dim iiPort As Integer = 0
+            Dim iPort As Integer = 0
             Dim stB As String = ""
 
             Try
@@ -1188,22 +1183,22 @@ Public Class CUdpSend
             Catch ex As System.Exception
                 stB = ""
             End Try
-            iiPort = 0
+            iPort = 0
             Try
                 If String.IsNullOrEmpty(stB) = False Then
                     ' The whole file text is parsed. The default integer style allows leading and
                     ' trailing white space, so "12000" followed by a line break parses. Any other
-                    ' text leaves iiPort at 0.
-                    Integer.TryParse(stB, iiPort)
+                    ' text leaves iPort at 0.
+                    Integer.TryParse(stB, iPort)
                 End If
             Catch ex As System.Exception
-                iiPort = 0
+                iPort = 0
             End Try
             ' A zero, negative or unparsable value keeps the current port, which starts at 11000.
             ' A value above 65535 passes this test but makes the IPEndPoint in SendStr_ throw, and
             ' that datagram is then dropped.
-            If iiPort > 0 Then
-                m_iPort = iiPort
+            If iPort > 0 Then
+                m_iPort = iPort
             End If
         End If
 
@@ -1379,11 +1374,11 @@ Public Class CUdpSend
     End Sub
     '!msgは、申し送り事項＆日時、伝居までやるから
     Public Function SendPopup(ByVal hWnd As IntPtr, ByVal sToIP As String, ByVal sMsg As String, Optional ByVal iID As Integer = 0, Optional ByVal iCode As Integer = 0) As Integer
-        ' Return codes: 1 for an empty message, AM_Boot (11) for an empty address, 12 for an
+        ' Return codes: 1 for an empty message, 11 for an empty address, 12 for an
         ' address that fails IsIPv4_, and 0 once the send has been attempted. 0 is returned even
         ' when SendStr_ dropped the datagram.
         If String.IsNullOrEmpty(sMsg) = True Then Return 1
-        If String.IsNullOrEmpty(sToIP) = True Then Return AM_Boot
+        If String.IsNullOrEmpty(sToIP) = True Then Return 11
         If IsIPv4_(sToIP) = False Then Return 12
         Dim iR As Integer = 0
         Dim iAction As Integer = 0
