@@ -155,7 +155,7 @@ Partial Public Class frmWebDownload
 
     End Sub
 
-    Private Sub DataGridVeiwCellEnter_(ByVal oDgv As DataGridView, ByVal iCol As Integer, ByVal iRow As Integer)
+    Private Sub DataGridViewCellEnter_(ByVal oDgv As DataGridView, ByVal iCol As Integer, ByVal iRow As Integer)
 
         Dim oCellDisp As Rectangle = oDgv.GetCellDisplayRectangle(iCol, iRow, True)
         Dim oRect As New Rectangle
@@ -246,7 +246,7 @@ Partial Public Class frmWebDownload
     ''' 他データグリッドビュー
     ''' </summary>
     ''' <param name="oDgv">DataGridView</param>
-    Private Sub DataGridVeiwScroll_(ByVal oDgv As DataGridView)
+    Private Sub DataGridViewScroll_(ByVal oDgv As DataGridView)
 
         '他データグリッドの表示を消す
         For Each oControl As Control In Me.Controls

@@ -99,13 +99,13 @@ Partial Public Class frmWebDownload
             Select Case dr.Kukan
 
                 Case 1
-                    CurrentDtR18Err_(4)                                                                               '2010/02/04 ADD 
+                    CurrentDtR18Err_(WEBDOWN_ERR_R191)                                                                '2010/02/04 ADD 
 
                 Case 2
-                    CurrentDtR18Err_(8)                                                                               '2010/02/04 ADD 
+                    CurrentDtR18Err_(WEBDOWN_ERR_R192)                                                                '2010/02/04 ADD 
 
                 Case 3
-                    CurrentDtR18Err_(16)                                                                              '2010/02/04 ADD 
+                    CurrentDtR18Err_(WEBDOWN_ERR_R193)                                                                '2010/02/04 ADD 
 
                 Case 4
                     CurrentDtR18Err_(WEBDOWN_ERR_R194)                                                                'エラーフラグ 追加 10.05.03 
@@ -121,13 +121,13 @@ Partial Public Class frmWebDownload
             Select Case dr.Kukan
 
                 Case 1
-                    CurrentDtR18_(4)                                                                                  '2010/02/04 ADD 
+                    CurrentDtR18_(WEBDOWN_ERR_R191)                                                                   '2010/02/04 ADD 
 
                 Case 2
-                    CurrentDtR18_(8)                                                                                  '2010/02/04 ADD 
+                    CurrentDtR18_(WEBDOWN_ERR_R192)                                                                   '2010/02/04 ADD 
 
                 Case 3
-                    CurrentDtR18_(16)                                                                                 '2010/02/04 ADD 
+                    CurrentDtR18_(WEBDOWN_ERR_R193)                                                                   '2010/02/04 ADD 
 
                 Case 4
                     CurrentDtR18_(WEBDOWN_ERR_R194)                                                                   'エラーフラグ 追加 10.05.03 
@@ -529,7 +529,7 @@ msgJump:
         Me.Cursor = Cursors.WaitCursor
 
         SetEnableBtn_(Me, False)
-        Dim dtEdi As DateTime = Now.AddSeconds(m_iInterVal)
+        Dim dtEdi As DateTime = Now.AddSeconds(m_iInterval)
 
         ' 600 seconds, counted from the creation of each scope, including every scope opened at a
         ' cut.
@@ -561,7 +561,7 @@ msgJump:
 
                             transScope = New System.Transactions.TransactionScope(System.Transactions.TransactionScopeOption.Required, timeSpn)
 
-                            ' After the first cut, cuts come every 30 seconds. With m_iInterVal =
+                            ' After the first cut, cuts come every 30 seconds. With m_iInterval =
                             ' 120, the first commit happens at the first row started after 2:00,
                             ' then after 2:30, 3:00 and so on. The time is checked only between
                             ' rows, so one row is never split across scopes.

@@ -19,7 +19,7 @@ Partial Public Class frmWebDownload
     Private m_iDgv As Integer = 0
     Private m_iAsp As Integer = 0
     Private m_iDaikan As Integer = 0
-    Private m_iInterVal As Integer = 0
+    Private m_iInterval As Integer = 0
     Private m_bOpen As Boolean = False
     Private m_bIndex As Boolean = True
     Private m_bAllCol1 As Boolean = False
@@ -32,7 +32,7 @@ Partial Public Class frmWebDownload
 
     Private m_sEdi As String = ""
     Private m_bEnv As Boolean = False
-    Private m_bLebel As Boolean = False
+    Private m_bLevel As Boolean = False
 
     '万一、初期設定タブ起動時のみ
     Private m_bRetry As Boolean = False

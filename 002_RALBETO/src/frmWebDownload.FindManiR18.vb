@@ -40,7 +40,7 @@ Partial Public Class frmWebDownload
     '   備考：
     '--------------------------------------------------------------------------------
     Private Sub ComboDataSourceChangeR19Ex_(ByVal oDgv As DataGridView, ByVal oCmb As Combo, ByVal oRow As DataGridViewRow, ByVal oCell As DataGridViewCell, ByVal oCol As DataGridViewCell, ByVal sCell As String, ByVal sCol As String, ByVal iKey As Integer)
-        DataGridVeiwCellEnter_(Me.dgvManiR19, Me.dgvManiR19.Columns.Item(sCell).Index, Me.dgvManiR19.CurrentRow.Index)
+        DataGridViewCellEnter_(Me.dgvManiR19, Me.dgvManiR19.Columns.Item(sCell).Index, Me.dgvManiR19.CurrentRow.Index)
         ComboSelectedIndexChangedEx_(oCmb, oCell, oCol)
         ' The R19 handler follows the same steps as the R18 one, with "R19" removed from the
         ' names.
@@ -56,7 +56,7 @@ Partial Public Class frmWebDownload
     '   備考：
     '--------------------------------------------------------------------------------
     Private Sub ComboDataSourceChangeR04Ex_(ByVal oDgv As DataGridView, ByVal oCmb As Combo, ByVal oRow As DataGridViewRow, ByVal oCell As DataGridViewCell, ByVal oCol As DataGridViewCell, ByVal sCell As String, ByVal sCol As String, ByVal iKey As Integer)
-        DataGridVeiwCellEnter_(Me.dgvManiR04, Me.dgvManiR04.Columns.Item(sCell).Index, Me.dgvManiR04.CurrentRow.Index)
+        DataGridViewCellEnter_(Me.dgvManiR04, Me.dgvManiR04.Columns.Item(sCell).Index, Me.dgvManiR04.CurrentRow.Index)
         ComboSelectedIndexChangedEx_(oCmb, oCell, oCol)
         ' The R04 handler follows the same steps, with "R04" removed from the names.
         EditR04Ex_(iKey, sCell.Replace("R04", ""), sCol.Replace("R04", ""), oCell.Value, oCol.Value, oRow, oCmb)
@@ -71,7 +71,7 @@ Partial Public Class frmWebDownload
     '   備考：
     '--------------------------------------------------------------------------------
     Private Sub ComboDataSourceChangeR13Ex_(ByVal oDgv As DataGridView, ByVal oCmb As Combo, ByVal oRow As DataGridViewRow, ByVal oCell As DataGridViewCell, ByVal oCol As DataGridViewCell, ByVal sCell As String, ByVal sCol As String, ByVal iKey As Integer)
-        DataGridVeiwCellEnter_(Me.dgvManiR13, Me.dgvManiR13.Columns.Item(sCell).Index, Me.dgvManiR13.CurrentRow.Index)
+        DataGridViewCellEnter_(Me.dgvManiR13, Me.dgvManiR13.Columns.Item(sCell).Index, Me.dgvManiR13.CurrentRow.Index)
         ComboSelectedIndexChangedEx_(oCmb, oCell, oCol)
         ' The R13 handler follows the same steps, with "R13" removed from the names.
         EditR13Ex_(iKey, sCell.Replace("R13", ""), sCol.Replace("R13", ""), oCell.Value, oCol.Value, oRow, oCmb)
@@ -113,7 +113,7 @@ Partial Public Class frmWebDownload
                         Return False
                     End If
                 Case 5 'EDIで絞込み
-                    If m_sEdi <> CAsp.GetM01(dr.db_Hcode, WEBDOWN_PRN_DOWN) Then
+                    If m_sEdi <> CAsp.GetM01(dr.db_Hcode, CWebUtl.ASP_M01_EDI) Then
                         Return False
                     End If
                 Case 6 '確定日が当日まで

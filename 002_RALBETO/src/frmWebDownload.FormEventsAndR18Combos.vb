@@ -45,7 +45,7 @@ Partial Public Class frmWebDownload
     Public WriteOnly Property SetLebel() As Boolean
         Set(ByVal value As Boolean)
             ' In the shown code its only effect is the title suffix chosen in Load.
-            m_bLebel = value
+            m_bLevel = value
         End Set
     End Property
 
@@ -257,8 +257,8 @@ Partial Public Class frmWebDownload
             Me.Text = Me.Text & CWebUtl.SystemTitle(m_cWeb.AspKbn)
 
             'レベルによって名称を変える
-            If m_bLebel = True Then
-                ' The title suffix is added only at level 2 (m_bLebel True) and only for m_iWeb 8
+            If m_bLevel = True Then
+                ' The title suffix is added only at level 2 (m_bLevel True) and only for m_iWeb 8
                 ' or 9.
                 Select Case m_iWeb
                     Case 8, 9

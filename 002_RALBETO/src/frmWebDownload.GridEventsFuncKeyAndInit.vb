@@ -316,9 +316,9 @@ Partial Public Class frmWebDownload
         ' cell-enter handling.
         If dgv.Item(e.ColumnIndex, e.RowIndex).Value Is Nothing Then Exit Sub
         '横スクロール時の制御
-        DataGridVeiwScroll_(dgv)
+        DataGridViewScroll_(dgv)
         ' The R18 grid uses its own cell-enter routine. The other grids share
-        ' DataGridVeiwCellEnter_.
+        ' DataGridViewCellEnter_.
         dgvManiR18CellEnter_(dgv, e.ColumnIndex, e.RowIndex)
 
     End Sub
@@ -329,7 +329,7 @@ Partial Public Class frmWebDownload
 
         'キャスト
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
-        DataGridVeiwScroll_(dgv)
+        DataGridViewScroll_(dgv)
     End Sub
 
     '< summary > DGV KeyDownイベント </summary>
@@ -350,14 +350,14 @@ Partial Public Class frmWebDownload
                 dgv.Rows.RemoveAt(dgv.CurrentRow.Index)
                 If dgv.Rows.Count = 0 Then
                     '売上明細が全てなくなってしまった場合に、スクロール制御
-                    DataGridVeiwScroll_(dgv)
+                    DataGridViewScroll_(dgv)
                 End If
         End Select
     End Sub
 
     Private Sub dgvManiR18_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgvManiR18.RowEnter
         'CellMouseClickイベントがないので、行Enter時にスクロール処理をする
-        DataGridVeiwScroll_(Me.dgvManiR18)
+        DataGridViewScroll_(Me.dgvManiR18)
     End Sub
 
     Private Sub dgvManiR18_RowHeaderMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvManiR18.RowHeaderMouseDoubleClick
@@ -386,7 +386,7 @@ Partial Public Class frmWebDownload
 
     Private Sub dgvManiR18_Scroll(sender As Object, e As ScrollEventArgs) Handles dgvManiR18.Scroll
         'スクロールしてる時に、列幅の調整をする
-        DataGridVeiwScroll_(dgvManiR18)
+        DataGridViewScroll_(dgvManiR18)
     End Sub
 
     Private Sub dgvManiR18_Validated(sender As Object, e As EventArgs) Handles dgvManiR18.Validated
@@ -407,8 +407,8 @@ Partial Public Class frmWebDownload
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         If dgv.Item(e.ColumnIndex, e.RowIndex).Value Is Nothing Then Exit Sub
         '横スクロール時の制御
-        DataGridVeiwScroll_(dgv)
-        DataGridVeiwCellEnter_(dgv, e.ColumnIndex, e.RowIndex)
+        DataGridViewScroll_(dgv)
+        DataGridViewCellEnter_(dgv, e.ColumnIndex, e.RowIndex)
 
     End Sub
 
@@ -417,17 +417,17 @@ Partial Public Class frmWebDownload
 
         'キャスト
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
-        DataGridVeiwScroll_(dgv)
+        DataGridViewScroll_(dgv)
     End Sub
 
     Private Sub dgvManiR02_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgvManiR02.RowEnter
         'CellMouseClickイベントがないので、行Enter時にスクロール処理をする
-        DataGridVeiwScroll_(Me.dgvManiR02)
+        DataGridViewScroll_(Me.dgvManiR02)
     End Sub
 
     Private Sub dgvManiR02_Scroll(sender As Object, e As ScrollEventArgs) Handles dgvManiR02.Scroll
         'スクロールしてる時に、列幅の調整をする
-        DataGridVeiwScroll_(Me.dgvManiR02)
+        DataGridViewScroll_(Me.dgvManiR02)
     End Sub
 
     Private Sub dgvManiR02_Validated(sender As Object, e As EventArgs) Handles dgvManiR02.Validated
@@ -467,8 +467,8 @@ Partial Public Class frmWebDownload
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         If dgv.Item(e.ColumnIndex, e.RowIndex).Value Is Nothing Then Exit Sub
         '横スクロール時の制御
-        DataGridVeiwScroll_(dgv)
-        DataGridVeiwCellEnter_(dgv, e.ColumnIndex, e.RowIndex)
+        DataGridViewScroll_(dgv)
+        DataGridViewCellEnter_(dgv, e.ColumnIndex, e.RowIndex)
 
     End Sub
 
@@ -477,17 +477,17 @@ Partial Public Class frmWebDownload
 
         'キャスト
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
-        DataGridVeiwScroll_(dgv)
+        DataGridViewScroll_(dgv)
     End Sub
 
     Private Sub dgvManiR19_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgvManiR19.RowEnter
         'CellMouseClickイベントがないので、行Enter時にスクロール処理をする
-        DataGridVeiwScroll_(Me.dgvManiR19)
+        DataGridViewScroll_(Me.dgvManiR19)
     End Sub
 
     Private Sub dgvManiR19_Scroll(sender As Object, e As ScrollEventArgs) Handles dgvManiR19.Scroll
         'スクロールしてる時に、列幅の調整をする
-        DataGridVeiwScroll_(Me.dgvManiR19)
+        DataGridViewScroll_(Me.dgvManiR19)
     End Sub
 
     Private Sub dgvManiR19_Validated(sender As Object, e As EventArgs) Handles dgvManiR19.Validated
@@ -526,8 +526,8 @@ Partial Public Class frmWebDownload
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         If dgv.Item(e.ColumnIndex, e.RowIndex).Value Is Nothing Then Exit Sub
         '横スクロール時の制御
-        DataGridVeiwScroll_(dgv)
-        DataGridVeiwCellEnter_(dgv, e.ColumnIndex, e.RowIndex)
+        DataGridViewScroll_(dgv)
+        DataGridViewCellEnter_(dgv, e.ColumnIndex, e.RowIndex)
 
     End Sub
 
@@ -536,17 +536,17 @@ Partial Public Class frmWebDownload
 
         'キャスト
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
-        DataGridVeiwScroll_(dgv)
+        DataGridViewScroll_(dgv)
     End Sub
 
     Private Sub dgvManiR04_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgvManiR04.RowEnter
         'CellMouseClickイベントがないので、行Enter時にスクロール処理をする
-        DataGridVeiwScroll_(Me.dgvManiR04)
+        DataGridViewScroll_(Me.dgvManiR04)
     End Sub
 
     Private Sub dgvManiR04_Scroll(sender As Object, e As ScrollEventArgs) Handles dgvManiR04.Scroll
         'スクロールしてる時に、列幅の調整をする
-        DataGridVeiwScroll_(Me.dgvManiR04)
+        DataGridViewScroll_(Me.dgvManiR04)
     End Sub
 
     Private Sub dgvManiR04_Validated(sender As Object, e As EventArgs) Handles dgvManiR04.Validated
@@ -588,8 +588,8 @@ Partial Public Class frmWebDownload
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
         If dgv.Item(e.ColumnIndex, e.RowIndex).Value Is Nothing Then Exit Sub
         '横スクロール時の制御
-        DataGridVeiwScroll_(dgv)
-        DataGridVeiwCellEnter_(dgv, e.ColumnIndex, e.RowIndex)
+        DataGridViewScroll_(dgv)
+        DataGridViewCellEnter_(dgv, e.ColumnIndex, e.RowIndex)
 
     End Sub
 
@@ -598,17 +598,17 @@ Partial Public Class frmWebDownload
 
         'キャスト
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
-        DataGridVeiwScroll_(dgv)
+        DataGridViewScroll_(dgv)
     End Sub
 
     Private Sub dgvManiR13_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgvManiR13.RowEnter
         'CellMouseClickイベントがないので、行Enter時にスクロール処理をする
-        DataGridVeiwScroll_(Me.dgvManiR13)
+        DataGridViewScroll_(Me.dgvManiR13)
     End Sub
 
     Private Sub dgvManiR13_Scroll(sender As Object, e As ScrollEventArgs) Handles dgvManiR13.Scroll
         'スクロールしてる時に、列幅の調整をする
-        DataGridVeiwScroll_(Me.dgvManiR13)
+        DataGridViewScroll_(Me.dgvManiR13)
     End Sub
 
     Private Sub dgvManiR13_Validated(sender As Object, e As EventArgs) Handles dgvManiR13.Validated

@@ -179,9 +179,9 @@ Partial Public Class frmWebDownload
         '"7：二次マニフェストのみ一覧"
         m_dicMani.Add(7, "二次マニフェストのみ一覧表")
         'プログレスバー更新間隔
-        Int32.TryParse(GetDataKing.GetRalbetoCodeRs(1001, WebOptCodeNo.nCodeNo_No0, GetDataKing.CODERS_ITEM.nITEM_P3), m_iInterVal)
+        Int32.TryParse(GetDataKing.GetRalbetoCodeRs(1001, WebOptCodeNo.nCodeNo_No0, GetDataKing.CODERS_ITEM.nITEM_P3), m_iInterval)
         '更新間隔が0以下または30を超えた場合は30にする
-        m_iInterVal = If(m_iInterVal <= 0 OrElse m_iInterVal > 30, 30, m_iInterVal)
+        m_iInterval = If(m_iInterval <= 0 OrElse m_iInterval > 30, 30, m_iInterval)
     End Sub
 #End Region
 
@@ -218,34 +218,34 @@ Partial Public Class frmWebDownload
         If oDgv Is Nothing Then
             'DataGridViewが指定されていない場合処理を判定
             Select Case m_iDgv
-                Case 2
+                Case WEBDOWN_GRID_R02
                     Call VisibleDataGridViewColumn_(dgvManiR02)
 
-                Case 4
+                Case WEBDOWN_GRID_R04
                     Call VisibleDataGridViewColumn_(dgvManiR04)
 
-                Case 6
+                Case WEBDOWN_GRID_R05
                     Call VisibleDataGridViewColumn_(dgvManiR05)
 
-                Case 7
+                Case WEBDOWN_GRID_R06
                     Call VisibleDataGridViewColumn_(dgvManiR06)
 
-                Case 8
+                Case WEBDOWN_GRID_R08
                     Call VisibleDataGridViewColumn_(dgvManiR08)
 
-                Case 5
+                Case WEBDOWN_GRID_R13
                     Call VisibleDataGridViewColumn_(dgvManiR13)
 
-                Case 1
+                Case WEBDOWN_GRID_R18
                     Call VisibleDataGridViewColumn_(dgvManiR18)
 
-                Case 3
+                Case WEBDOWN_GRID_R19
                     Call VisibleDataGridViewColumn_(dgvManiR19)
 
-                Case 9
+                Case WEBDOWN_GRID_R32
                     Call VisibleDataGridViewColumn_(dgvManiR32)
 
-                Case 10
+                Case WEBDOWN_GRID_E01
                     Call VisibleDataGridViewColumn_(dgvManiE01)
             End Select
             Exit Sub
@@ -296,10 +296,9 @@ Partial Public Class frmWebDownload
                                 dgvc.Visible = dgvc.Tag
                             End If
 
-                        ' The literal 10 here matches the E01 case in the dispatch above.
                         Case WEBDOWN_GRID_R02, WEBDOWN_GRID_R04, WEBDOWN_GRID_R05, WEBDOWN_GRID_R06,
                              WEBDOWN_GRID_R08, WEBDOWN_GRID_R13, WEBDOWN_GRID_R19,
-                             WEBDOWN_GRID_R32, 10
+                             WEBDOWN_GRID_R32, WEBDOWN_GRID_E01
 
                             dgvc.Visible = dgvc.Tag
                     End Select

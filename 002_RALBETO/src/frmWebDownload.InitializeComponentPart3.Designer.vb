@@ -225,7 +225,7 @@ Partial Class frmWebDownload
         Me.edtEdiName.DisabledBackColor = System.Drawing.Color.White
         Me.edtEdiName.DisabledForeColor = System.Drawing.Color.Black
         Me.edtEdiName.Enabled = False
-        Me.edtEdiName.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.edtEdiName.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.edtEdiName.Location = New System.Drawing.Point(262, 16)
         Me.edtEdiName.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
         Me.edtEdiName.Name = "edtEdiName"
@@ -250,7 +250,7 @@ Partial Class frmWebDownload
         Me.cmbEdiCode.DropDownShadow = True
         Me.cmbEdiCode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbEdiCode.DropDownWidth = 523
-        Me.cmbEdiCode.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbEdiCode.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbEdiCode.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbEdiCode.IntegralHeight = False
         Me.cmbEdiCode.ItemHeight = 18
@@ -272,7 +272,7 @@ Partial Class frmWebDownload
         'Label1
         '
         Me.Label1.BackColor = System.Drawing.Color.MidnightBlue
-        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label1.ForeColor = System.Drawing.Color.White
         Me.Label1.Location = New System.Drawing.Point(6, 16)
         Me.Label1.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
@@ -306,7 +306,7 @@ Partial Class frmWebDownload
         'Label8
         '
         Me.Label8.BackColor = System.Drawing.Color.MidnightBlue
-        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label8.ForeColor = System.Drawing.Color.White
         Me.Label8.Location = New System.Drawing.Point(677, 87)
         Me.Label8.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
@@ -320,7 +320,7 @@ Partial Class frmWebDownload
         'Label2
         '
         Me.Label2.BackColor = System.Drawing.Color.MidnightBlue
-        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label2.ForeColor = System.Drawing.Color.White
         Me.Label2.Location = New System.Drawing.Point(6, 18)
         Me.Label2.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
@@ -421,7 +421,7 @@ Partial Class frmWebDownload
         Me.edtMnos.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.edtMnos.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(229, Byte), Integer), CType(CType(229, Byte), Integer), CType(CType(229, Byte), Integer))
         Me.edtMnos.DisabledForeColor = System.Drawing.Color.Black
-        Me.edtMnos.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.edtMnos.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.edtMnos.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.edtMnos.LengthAsByte = True
         Me.edtMnos.Location = New System.Drawing.Point(109, 87)
@@ -460,7 +460,7 @@ Partial Class frmWebDownload
         Me.cmbAutoSh.DropDownShadow = True
         Me.cmbAutoSh.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbAutoSh.DropDownWidth = 150
-        Me.cmbAutoSh.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbAutoSh.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbAutoSh.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbAutoSh.IntegralHeight = False
         Me.cmbAutoSh.ItemHeight = 18
@@ -475,7 +475,7 @@ Partial Class frmWebDownload
         Me.cmbAutoSh.ShowContextMenu = False
         Me.cmbAutoSh.SingleBorderColor = System.Drawing.Color.SteelBlue
         Me.cmbAutoSh.Size = New System.Drawing.Size(150, 20)
-        Me.cmbAutoSh.TabIndex = WEBDOWN_ERR_R195
+        Me.cmbAutoSh.TabIndex = 64
         Me.cmbAutoSh.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Left
         Me.cmbAutoSh.TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
         Me.cmbAutoSh.Value = ""
@@ -483,7 +483,7 @@ Partial Class frmWebDownload
         'Label16
         '
         Me.Label16.BackColor = System.Drawing.Color.MidnightBlue
-        Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label16.ForeColor = System.Drawing.Color.White
         Me.Label16.Location = New System.Drawing.Point(6, 87)
         Me.Label16.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
@@ -506,9 +506,9 @@ Partial Class frmWebDownload
         'Label15
         '
         Me.Label15.BackColor = System.Drawing.Color.MidnightBlue
-        Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label15.ForeColor = System.Drawing.Color.White
-        Me.Label15.Location = New System.Drawing.Point(421, WEBDOWN_ERR_R195)
+        Me.Label15.Location = New System.Drawing.Point(421, 64)
         Me.Label15.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(100, 20)
@@ -529,13 +529,13 @@ Partial Class frmWebDownload
         Me.cmbUpdate.DropDownShadow = True
         Me.cmbUpdate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbUpdate.DropDownWidth = 150
-        Me.cmbUpdate.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbUpdate.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbUpdate.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbUpdate.IntegralHeight = False
         Me.cmbUpdate.ItemHeight = 18
         Me.cmbUpdate.Items.AddRange(New GrapeCity.Win.Input.ComboItem() {New GrapeCity.Win.Input.ComboItem(0, Nothing, "本登録", Nothing, "1", System.Drawing.Color.Transparent, True, System.Drawing.Color.Empty, Nothing, True), New GrapeCity.Win.Input.ComboItem(0, Nothing, "予約登録", Nothing, "2", System.Drawing.Color.Transparent, True, System.Drawing.Color.Empty, Nothing, True)})
         Me.cmbUpdate.ListBoxStyle = GrapeCity.Win.Input.ListBoxStyle.MultiColumn
-        Me.cmbUpdate.Location = New System.Drawing.Point(524, WEBDOWN_ERR_R195)
+        Me.cmbUpdate.Location = New System.Drawing.Point(524, 64)
         Me.cmbUpdate.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
         Me.cmbUpdate.MaxDropDownItems = 20
         Me.cmbUpdate.Name = "cmbUpdate"
@@ -581,7 +581,7 @@ Partial Class frmWebDownload
         'Label11
         '
         Me.Label11.BackColor = System.Drawing.Color.MidnightBlue
-        Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label11.ForeColor = System.Drawing.Color.White
         Me.Label11.Location = New System.Drawing.Point(421, 18)
         Me.Label11.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
@@ -613,10 +613,10 @@ Partial Class frmWebDownload
         Me.numMnoe.DisabledForeColor = System.Drawing.Color.Black
         Me.numMnoe.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("###########", "", "", "-", "", "", "")
         Me.numMnoe.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.None, True, GrapeCity.Win.Input.Visibility.None, System.Windows.Forms.FlatStyle.System)
-        Me.numMnoe.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.numMnoe.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.numMnoe.Format = New GrapeCity.Win.Input.NumberFormat("###########", "", "", "-", "", "", "")
         Me.numMnoe.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.numMnoe.Location = New System.Drawing.Point(262, WEBDOWN_ERR_R195)
+        Me.numMnoe.Location = New System.Drawing.Point(262, 64)
         Me.numMnoe.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
         Me.numMnoe.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 0})
         Me.numMnoe.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
@@ -628,16 +628,16 @@ Partial Class frmWebDownload
         Me.numMnoe.TabIndex = 6
         Me.numMnoe.TabStop = False
         Me.numMnoe.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
-        Me.numMnoe.TextMargins = New GrapeCity.Win.Input.Margins(1, WEBDOWN_GRID_E01, 1, 1)
+        Me.numMnoe.TextMargins = New GrapeCity.Win.Input.Margins(1, 10, 1, 1)
         Me.numMnoe.TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
         Me.numMnoe.Value = Nothing
         '
         'Label7
         '
         Me.Label7.BackColor = System.Drawing.SystemColors.Control
-        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label7.ForeColor = System.Drawing.Color.Black
-        Me.Label7.Location = New System.Drawing.Point(232, WEBDOWN_ERR_R195)
+        Me.Label7.Location = New System.Drawing.Point(232, 64)
         Me.Label7.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(27, 20)
@@ -653,10 +653,10 @@ Partial Class frmWebDownload
         Me.numMnos.DisabledForeColor = System.Drawing.Color.Black
         Me.numMnos.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("###########", "", "", "-", "", "", "")
         Me.numMnos.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.None, True, GrapeCity.Win.Input.Visibility.None, System.Windows.Forms.FlatStyle.System)
-        Me.numMnos.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.numMnos.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.numMnos.Format = New GrapeCity.Win.Input.NumberFormat("###########", "", "", "-", "", "", "")
         Me.numMnos.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.numMnos.Location = New System.Drawing.Point(109, WEBDOWN_ERR_R195)
+        Me.numMnos.Location = New System.Drawing.Point(109, 64)
         Me.numMnos.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
         Me.numMnos.MaxValue = New Decimal(New Integer() {1215752191, 23, 0, 0})
         Me.numMnos.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
@@ -668,16 +668,16 @@ Partial Class frmWebDownload
         Me.numMnos.TabIndex = 5
         Me.numMnos.TabStop = False
         Me.numMnos.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
-        Me.numMnos.TextMargins = New GrapeCity.Win.Input.Margins(1, WEBDOWN_GRID_E01, 1, 1)
+        Me.numMnos.TextMargins = New GrapeCity.Win.Input.Margins(1, 10, 1, 1)
         Me.numMnos.TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
         Me.numMnos.Value = Nothing
         '
         'Label6
         '
         Me.Label6.BackColor = System.Drawing.Color.MidnightBlue
-        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label6.ForeColor = System.Drawing.Color.White
-        Me.Label6.Location = New System.Drawing.Point(6, WEBDOWN_ERR_R195)
+        Me.Label6.Location = New System.Drawing.Point(6, 64)
         Me.Label6.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(100, 20)
@@ -688,7 +688,7 @@ Partial Class frmWebDownload
         'Label5
         '
         Me.Label5.BackColor = System.Drawing.Color.MidnightBlue
-        Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label5.ForeColor = System.Drawing.Color.White
         Me.Label5.Location = New System.Drawing.Point(421, 41)
         Me.Label5.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
@@ -710,7 +710,7 @@ Partial Class frmWebDownload
         Me.cmbFindItem.DropDownShadow = True
         Me.cmbFindItem.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbFindItem.DropDownWidth = 150
-        Me.cmbFindItem.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbFindItem.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbFindItem.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbFindItem.IntegralHeight = False
         Me.cmbFindItem.ItemHeight = 18
@@ -733,7 +733,7 @@ Partial Class frmWebDownload
         'Label3
         '
         Me.Label3.BackColor = System.Drawing.SystemColors.Control
-        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label3.ForeColor = System.Drawing.Color.Black
         Me.Label3.Location = New System.Drawing.Point(232, 41)
         Me.Label3.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
@@ -757,7 +757,7 @@ Partial Class frmWebDownload
         Me.dteMdatee.DropDownCalendar.SelectedDate = New GrapeCity.Win.Input.DateTimeEx(New Date(2006, 4, 3, 0, 0, 0, 0))
         Me.dteMdatee.DropDownCalendar.Size = New System.Drawing.Size(172, 187)
         Me.dteMdatee.DropDownCalendar.UseHeaderFormat = True
-        Me.dteMdatee.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.dteMdatee.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.dteMdatee.Format = New GrapeCity.Win.Input.DateFormat("gee/MM/dd", " ", "yyyy/MM/dd")
         Me.dteMdatee.Location = New System.Drawing.Point(262, 41)
         Me.dteMdatee.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
@@ -787,7 +787,7 @@ Partial Class frmWebDownload
         Me.dteMdates.DropDownCalendar.SelectedDate = New GrapeCity.Win.Input.DateTimeEx(New Date(2006, 4, 3, 0, 0, 0, 0))
         Me.dteMdates.DropDownCalendar.Size = New System.Drawing.Size(172, 187)
         Me.dteMdates.DropDownCalendar.UseHeaderFormat = True
-        Me.dteMdates.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.dteMdates.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.dteMdates.Format = New GrapeCity.Win.Input.DateFormat("gee/MM/dd", " ", "yyyy/MM/dd")
         Me.dteMdates.Location = New System.Drawing.Point(109, 41)
         Me.dteMdates.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
@@ -806,7 +806,7 @@ Partial Class frmWebDownload
         'Label4
         '
         Me.Label4.BackColor = System.Drawing.Color.MidnightBlue
-        Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label4.ForeColor = System.Drawing.Color.White
         Me.Label4.Location = New System.Drawing.Point(6, 41)
         Me.Label4.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
@@ -825,7 +825,7 @@ Partial Class frmWebDownload
         Me.numManiCnt.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("#######", "", "", "-", "", "", "")
         Me.numManiCnt.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.None, True, GrapeCity.Win.Input.Visibility.None, System.Windows.Forms.FlatStyle.System)
         Me.numManiCnt.Enabled = False
-        Me.numManiCnt.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.numManiCnt.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.numManiCnt.Format = New GrapeCity.Win.Input.NumberFormat("#######", "", "", "-", "", "", "")
         Me.numManiCnt.ImeMode = System.Windows.Forms.ImeMode.Disable
         Me.numManiCnt.Location = New System.Drawing.Point(876, 172)
@@ -840,14 +840,14 @@ Partial Class frmWebDownload
         Me.numManiCnt.TabIndex = 55
         Me.numManiCnt.TabStop = False
         Me.numManiCnt.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
-        Me.numManiCnt.TextMargins = New GrapeCity.Win.Input.Margins(1, WEBDOWN_GRID_E01, 1, 1)
+        Me.numManiCnt.TextMargins = New GrapeCity.Win.Input.Margins(1, 10, 1, 1)
         Me.numManiCnt.TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
         Me.numManiCnt.Value = Nothing
         '
         'Label10
         '
         Me.Label10.BackColor = System.Drawing.Color.MidnightBlue
-        Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label10.ForeColor = System.Drawing.Color.White
         Me.Label10.Location = New System.Drawing.Point(773, 172)
         Me.Label10.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
@@ -880,7 +880,7 @@ Partial Class frmWebDownload
         Me.cmbHcd.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, True, GrapeCity.Win.Input.Visibility.Always, System.Windows.Forms.FlatStyle.System)
         Me.cmbHcd.DropDownShadow = True
         Me.cmbHcd.DropDownWidth = 150
-        Me.cmbHcd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbHcd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbHcd.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbHcd.IntegralHeight = False
         Me.cmbHcd.ItemHeight = 18
@@ -912,7 +912,7 @@ Partial Class frmWebDownload
         Me.cmbJcd.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, True, GrapeCity.Win.Input.Visibility.Always, System.Windows.Forms.FlatStyle.System)
         Me.cmbJcd.DropDownShadow = True
         Me.cmbJcd.DropDownWidth = 150
-        Me.cmbJcd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbJcd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbJcd.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbJcd.IntegralHeight = False
         Me.cmbJcd.ItemHeight = 18
@@ -944,7 +944,7 @@ Partial Class frmWebDownload
         Me.cmbScd.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, True, GrapeCity.Win.Input.Visibility.Always, System.Windows.Forms.FlatStyle.System)
         Me.cmbScd.DropDownShadow = True
         Me.cmbScd.DropDownWidth = 150
-        Me.cmbScd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbScd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     End Sub
 
 End Class

@@ -43,7 +43,7 @@ Partial Class frmWebDownload
         Me.cmbSJcd.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, True, GrapeCity.Win.Input.Visibility.Always, System.Windows.Forms.FlatStyle.System)
         Me.cmbSJcd.DropDownShadow = True
         Me.cmbSJcd.DropDownWidth = 150
-        Me.cmbSJcd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbSJcd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbSJcd.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbSJcd.IntegralHeight = False
         Me.cmbSJcd.ItemHeight = 18
@@ -75,7 +75,7 @@ Partial Class frmWebDownload
         Me.cmbKind.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, True, GrapeCity.Win.Input.Visibility.Always, System.Windows.Forms.FlatStyle.System)
         Me.cmbKind.DropDownShadow = True
         Me.cmbKind.DropDownWidth = 150
-        Me.cmbKind.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbKind.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbKind.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbKind.IntegralHeight = False
         Me.cmbKind.ItemHeight = 18
@@ -107,7 +107,7 @@ Partial Class frmWebDownload
         Me.cmbName.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, True, GrapeCity.Win.Input.Visibility.Always, System.Windows.Forms.FlatStyle.System)
         Me.cmbName.DropDownShadow = True
         Me.cmbName.DropDownWidth = 150
-        Me.cmbName.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbName.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbName.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbName.IntegralHeight = False
         Me.cmbName.ItemHeight = 18
@@ -140,7 +140,7 @@ Partial Class frmWebDownload
         Me.cmbMani.DropDownShadow = True
         Me.cmbMani.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbMani.DropDownWidth = 150
-        Me.cmbMani.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbMani.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbMani.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbMani.IntegralHeight = False
         Me.cmbMani.ItemHeight = 18
@@ -174,7 +174,7 @@ Partial Class frmWebDownload
         Me.cmbUn.DropDownShadow = True
         Me.cmbUn.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbUn.DropDownWidth = 150
-        Me.cmbUn.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbUn.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbUn.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbUn.IntegralHeight = False
         Me.cmbUn.ItemHeight = 18
@@ -189,7 +189,7 @@ Partial Class frmWebDownload
         Me.cmbUn.ShowContextMenu = False
         Me.cmbUn.SingleBorderColor = System.Drawing.Color.SteelBlue
         Me.cmbUn.Size = New System.Drawing.Size(30, 20)
-        Me.cmbUn.TabIndex = WEBDOWN_ERR_R195
+        Me.cmbUn.TabIndex = 64
         Me.cmbUn.Tag = "dgvManiR18"
         Me.cmbUn.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Center
         Me.cmbUn.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
@@ -208,7 +208,7 @@ Partial Class frmWebDownload
         Me.cmbFg.DropDownShadow = True
         Me.cmbFg.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbFg.DropDownWidth = 150
-        Me.cmbFg.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbFg.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbFg.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbFg.IntegralHeight = False
         Me.cmbFg.ItemHeight = 18
@@ -242,7 +242,7 @@ Partial Class frmWebDownload
         Me.cmbCo.DropDownShadow = True
         Me.cmbCo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbCo.DropDownWidth = 150
-        Me.cmbCo.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbCo.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbCo.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbCo.IntegralHeight = False
         Me.cmbCo.ItemHeight = 18
@@ -276,7 +276,7 @@ Partial Class frmWebDownload
         Me.cmbSh.DropDownShadow = True
         Me.cmbSh.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbSh.DropDownWidth = 150
-        Me.cmbSh.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbSh.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbSh.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbSh.IntegralHeight = False
         Me.cmbSh.ItemHeight = 18
@@ -310,7 +310,7 @@ Partial Class frmWebDownload
         Me.cmbSun.DropDownShadow = True
         Me.cmbSun.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbSun.DropDownWidth = 150
-        Me.cmbSun.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbSun.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbSun.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbSun.IntegralHeight = False
         Me.cmbSun.ItemHeight = 18
@@ -436,7 +436,7 @@ Partial Class frmWebDownload
         Me.cmbYb.DropDownShadow = True
         Me.cmbYb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbYb.DropDownWidth = 150
-        Me.cmbYb.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbYb.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbYb.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbYb.IntegralHeight = False
         Me.cmbYb.ItemHeight = 18
@@ -468,7 +468,7 @@ Partial Class frmWebDownload
         Me.cmbTcd.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, True, GrapeCity.Win.Input.Visibility.Always, System.Windows.Forms.FlatStyle.System)
         Me.cmbTcd.DropDownShadow = True
         Me.cmbTcd.DropDownWidth = 150
-        Me.cmbTcd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbTcd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbTcd.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbTcd.IntegralHeight = False
         Me.cmbTcd.ItemHeight = 18
@@ -500,7 +500,7 @@ Partial Class frmWebDownload
         Me.cmbTJcd.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, True, GrapeCity.Win.Input.Visibility.Always, System.Windows.Forms.FlatStyle.System)
         Me.cmbTJcd.DropDownShadow = True
         Me.cmbTJcd.DropDownWidth = 150
-        Me.cmbTJcd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbTJcd.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbTJcd.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbTJcd.IntegralHeight = False
         Me.cmbTJcd.ItemHeight = 18
@@ -533,7 +533,7 @@ Partial Class frmWebDownload
         Me.cmbTun.DropDownShadow = True
         Me.cmbTun.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbTun.DropDownWidth = 150
-        Me.cmbTun.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbTun.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbTun.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbTun.IntegralHeight = False
         Me.cmbTun.ItemHeight = 18
@@ -566,7 +566,7 @@ Partial Class frmWebDownload
         Me.cmbYun.DropDownShadow = True
         Me.cmbYun.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbYun.DropDownWidth = 150
-        Me.cmbYun.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbYun.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbYun.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbYun.IntegralHeight = False
         Me.cmbYun.ItemHeight = 18
@@ -598,7 +598,7 @@ Partial Class frmWebDownload
         Me.cmbSScdR04.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, True, GrapeCity.Win.Input.Visibility.Always, System.Windows.Forms.FlatStyle.System)
         Me.cmbSScdR04.DropDownShadow = True
         Me.cmbSScdR04.DropDownWidth = 150
-        Me.cmbSScdR04.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbSScdR04.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbSScdR04.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbSScdR04.IntegralHeight = False
         Me.cmbSScdR04.ItemHeight = 18
@@ -630,7 +630,7 @@ Partial Class frmWebDownload
         Me.cmbSSjcdR04.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, True, GrapeCity.Win.Input.Visibility.Always, System.Windows.Forms.FlatStyle.System)
         Me.cmbSSjcdR04.DropDownShadow = True
         Me.cmbSSjcdR04.DropDownWidth = 150
-        Me.cmbSSjcdR04.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbSSjcdR04.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbSSjcdR04.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbSSjcdR04.IntegralHeight = False
         Me.cmbSSjcdR04.ItemHeight = 18
@@ -662,7 +662,7 @@ Partial Class frmWebDownload
         Me.cmbSSjcdR13.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, True, GrapeCity.Win.Input.Visibility.Always, System.Windows.Forms.FlatStyle.System)
         Me.cmbSSjcdR13.DropDownShadow = True
         Me.cmbSSjcdR13.DropDownWidth = 150
-        Me.cmbSSjcdR13.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbSSjcdR13.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbSSjcdR13.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbSSjcdR13.IntegralHeight = False
         Me.cmbSSjcdR13.ItemHeight = 18
@@ -694,7 +694,7 @@ Partial Class frmWebDownload
         Me.cmbSScdR13.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, True, GrapeCity.Win.Input.Visibility.Always, System.Windows.Forms.FlatStyle.System)
         Me.cmbSScdR13.DropDownShadow = True
         Me.cmbSScdR13.DropDownWidth = 150
-        Me.cmbSScdR13.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbSScdR13.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbSScdR13.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cmbSScdR13.IntegralHeight = False
         Me.cmbSScdR13.ItemHeight = 18
@@ -726,7 +726,7 @@ Partial Class frmWebDownload
         Me.cmbName2.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, True, GrapeCity.Win.Input.Visibility.Always, System.Windows.Forms.FlatStyle.System)
         Me.cmbName2.DropDownShadow = True
         Me.cmbName2.DropDownWidth = 150
-        Me.cmbName2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.cmbName2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbName2.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.cmbName2.IntegralHeight = False
         Me.cmbName2.ItemHeight = 18

@@ -196,7 +196,7 @@ Partial Class frmWebDownload
         'Label9
         '
         Me.Label9.BackColor = System.Drawing.Color.MidnightBlue
-        Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(WEBDOWN_ERR_R04, Byte))
+        Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label9.ForeColor = System.Drawing.Color.White
         Me.Label9.Location = New System.Drawing.Point(291, 172)
         Me.Label9.Margin = New System.Windows.Forms.Padding(3, 3, 0, 0)
@@ -260,7 +260,7 @@ Partial Class frmWebDownload
         Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.MinimumSize = New System.Drawing.Size(WEBDOWN_ERR_R06, 700)
+        Me.MinimumSize = New System.Drawing.Size(1024, 700)
         Me.Name = "frmWebDownload"
         Me.Text = WEBDOWN_MSG_TITLE
         CType(Me.dgvManiR18, System.ComponentModel.ISupportInitialize).EndInit()

@@ -366,9 +366,7 @@ Partial Public Class frmWebDownload
         m_cWeb.DirectPhpOpen(m_cWeb.GetAspServer.Replace("https://www3.", "https://www.") + WEBDOWN_UNICHECK, sMntReq, sRetMnt_req)
         asResMnt_req = sRetMnt_req.Split(",")
 
-        ' Field 2 of the comma-separated reply is compared with the same constant that indexes the
-        ' function key below.
-        If asResMnt_req.GetLength(0) > 2 AndAlso Integer.TryParse(asResMnt_req(2), iBusy) AndAlso iBusy > WEBDOWN_GRID_E01 Then
+        If asResMnt_req.GetLength(0) > 2 AndAlso Integer.TryParse(asResMnt_req(2), iBusy) AndAlso iBusy > 10 Then
             sMsg = "現在ＪＷＮＥＴと通信が込合っています。" & vbCrLf
             sMsg += "時間をおいてやり直してください。" & vbCrLf
             MessageBox.Show(sMsg, WEBDOWN_MSG_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -397,7 +395,7 @@ Partial Public Class frmWebDownload
         Timer1.Enabled = IsUketukeVisible_()
         'Enableが元々Falseであると、Enableを変更してもイベントが発生しないため、必ずリセットする。
         m_cWeb.SetDownCancel = False
-        funcKey.KeySets(funcKey.ActiveKeySet).Item(WEBDOWN_GRID_E01).Enabled = IsCmbUpdate_()
+        funcKey.KeySets(funcKey.ActiveKeySet).Item(10).Enabled = IsCmbUpdate_()
         ' With no selection, the update option defaults to 1.
         If cmbUpdate.SelectedIndex = -1 Then
             iUp = 1

@@ -611,7 +611,7 @@ Partial Public Class frmWebDownload
                 drMunRow.style = drMd.Style
                 drMunRow.lock_kbn = drMd.lock_kbn
                 drMunRow.lock_date = drMd.lock_date
-                m_cWeb.Edi_ReUpdate(drMunRow, WEBDOWN_WIDTH, 2, 1, True, False)
+                m_cWeb.Edi_ReUpdate(drMunRow, CWebUtl.TB_MSDATAUN, 2, 1, True, False)
             Next
         End Using
 

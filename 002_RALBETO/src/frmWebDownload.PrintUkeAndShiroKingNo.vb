@@ -346,7 +346,7 @@ Partial Public Class frmWebDownload
         End If
         ' Any RalbetoID not matched by these cases still passes when AspKbn is 8 or 9.
         Select Case m_cWeb.Get_RalbetoID
-            Case 200000065
+            Case WEBDOWN_JALBEVIK
                 Return True
             Case WEBDOWN_EVVENO
                 Return True
@@ -390,7 +390,7 @@ Partial Public Class frmWebDownload
             ' Storing the manifest key_num makes sync_ichiro_num positive, so Is4roDone_ rejects
             ' this scale row on any later download of the same Mno.
             dr.sync_ichiro_num = drIchi.key_num
-            adpR_scale.Update(CType(dr, DataRow))
+            adpR_scale.Update(dr)
             drIchi.shiro_number = dr.den_no
             drIchi.king_num = 0
             If m_cWeb.Get_RalbetoID = WEBDOWN_EVVENO Then
@@ -517,7 +517,7 @@ Partial Public Class frmWebDownload
         dt = adpR_thed.GetDataByMno(dcMno)
         If IsKingDone_(dt, dr) Then
             dr.key_num = drIchi.key_num
-            adpR_thed.Update(CType(dr, DataRow))
+            adpR_thed.Update(dr)
             drIchi.king_num = dr.den_no
             bRet = True
         End If

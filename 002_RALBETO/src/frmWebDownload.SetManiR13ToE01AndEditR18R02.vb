@@ -660,7 +660,7 @@ EndOf_Open:
 
             ' The R02 result is written into bit 2 of the R18 row that is current in dgvManiR18,
             ' so that row must be the one this requester record belongs to.
-            Call CurrentDtR18Err_(2)
+            Call CurrentDtR18Err_(WEBDOWN_ERR_R02)
 
         Else
             oRow.HeaderCell.Style.SelectionBackColor = Color.Empty
@@ -668,7 +668,7 @@ EndOf_Open:
 
             ' A valid requester code clears bit 2 in both ErrKbn and WarnKbn of the current R18
             ' row.
-            Call CurrentDtR18_(2)
+            Call CurrentDtR18_(WEBDOWN_ERR_R02)
         End If
     End Sub
 #End Region

@@ -250,7 +250,7 @@ Partial Public Class frmWebDownload
 
         If sLine(98).Length > 0 Then
             If IsNumeric(sLine(98)) Then
-                Short.TryParse(CAsp.GetMsdata(CInt(sLine(98)), WEBDOWN_GRID_E01), objRow.db_ManiKbn)
+                Short.TryParse(CAsp.GetMsdata(CInt(sLine(98)), 10), objRow.db_ManiKbn)
             End If
         End If
 
@@ -400,9 +400,9 @@ Partial Public Class frmWebDownload
             ' therefore run for the parent first, and m_dtR18 must not be empty. Bit 2 marks a
             ' detail-level problem, and cancelled manifests get it as a warning instead.
             If m_dtR18.Item(m_dtR18.Count - 1).DeleteFlg = 1 Then
-                Call SetdtR18WarnOn_(m_dtR18.Count - 1, 2)
+                Call SetdtR18WarnOn_(m_dtR18.Count - 1, WEBDOWN_ERR_R02)
             Else
-                Call SetdtR18ErrOn_(m_dtR18.Count - 1, 2)
+                Call SetdtR18ErrOn_(m_dtR18.Count - 1, WEBDOWN_ERR_R02)
             End If
         End If
 

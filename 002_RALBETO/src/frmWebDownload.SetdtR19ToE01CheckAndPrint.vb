@@ -176,11 +176,11 @@ Partial Public Class frmWebDownload
                 ' set and still leave the manifest row unchanged.
                 Select Case dtRow.Kukan
                     Case 1
-                        SetdtR18WarnOn_(Me.m_dtR18.Count - 1, 4)    '//WEB運搬先
+                        SetdtR18WarnOn_(Me.m_dtR18.Count - 1, WEBDOWN_ERR_R191)    '//WEB運搬先
                     Case 2
-                        SetdtR18WarnOn_(Me.m_dtR18.Count - 1, 8)    '//WEB運搬先
+                        SetdtR18WarnOn_(Me.m_dtR18.Count - 1, WEBDOWN_ERR_R192)    '//WEB運搬先
                     Case 3
-                        SetdtR18WarnOn_(Me.m_dtR18.Count - 1, 16)    '//WEB運搬先
+                        SetdtR18WarnOn_(Me.m_dtR18.Count - 1, WEBDOWN_ERR_R193)    '//WEB運搬先
                     Case 4
                         SetdtR18WarnOn_(Me.m_dtR18.Count - 1, WEBDOWN_ERR_R194)    '//WEB運搬先
                     Case 5
@@ -189,11 +189,11 @@ Partial Public Class frmWebDownload
             Else
                 Select Case dtRow.Kukan
                     Case 1
-                        SetdtR18ErrOn_(Me.m_dtR18.Count - 1, 4)    '//WEB運搬先
+                        SetdtR18ErrOn_(Me.m_dtR18.Count - 1, WEBDOWN_ERR_R191)    '//WEB運搬先
                     Case 2
-                        SetdtR18ErrOn_(Me.m_dtR18.Count - 1, 8)    '//WEB運搬先
+                        SetdtR18ErrOn_(Me.m_dtR18.Count - 1, WEBDOWN_ERR_R192)    '//WEB運搬先
                     Case 3
-                        SetdtR18ErrOn_(Me.m_dtR18.Count - 1, 16)    '//WEB運搬先
+                        SetdtR18ErrOn_(Me.m_dtR18.Count - 1, WEBDOWN_ERR_R193)    '//WEB運搬先
                     Case 4
                         SetdtR18ErrOn_(Me.m_dtR18.Count - 1, WEBDOWN_ERR_R194)    '//WEB運搬先
                     Case 5
@@ -658,7 +658,7 @@ Partial Public Class frmWebDownload
             frmwk10.SetDtR19 = Me.m_dtR19
             frmwk10.SetDtR13 = Me.m_dtR13
             frmwk10.SetTitle = strText
-            frmwk10.ShowDialog(CType(Me, IWin32Window))
+            frmwk10.ShowDialog(Me)
         End Using
     End Sub
 #End Region

@@ -53,7 +53,7 @@ Partial Public Class frmWebDownload
         Integer.TryParse(sLine(7), R18R.SyobunEndFlg)
         Integer.TryParse(sLine(8), R18R.SaisyuEndFlg)
         R18R.KakinDay = sLine(9)
-        R18R.TourokuDay = sLine(WEBDOWN_GRID_E01)
+        R18R.TourokuDay = sLine(10)
         R18R.UnpanEndDay = sLine(11)
         R18R.SaisyuEndDay = sLine(12)
         R18R.YoyakuEndDay = sLine(13)
@@ -64,7 +64,7 @@ Partial Public Class frmWebDownload
         R18R.Hadr1 = sLine(18)
         R18R.Hadr2 = sLine(19)
         R18R.Hadr3 = sLine(20)
-        R18R.Hadr4 = sLine(WEBDOWN_PRN_DOWN)
+        R18R.Hadr4 = sLine(21)
         R18R.Htel = sLine(22)
         R18R.Hfax = sLine(23)
         R18R.Jname = sLine(24)
@@ -75,12 +75,12 @@ Partial Public Class frmWebDownload
         R18R.Jadr4 = sLine(29)
         R18R.Jtel = sLine(30)
         R18R.Touroku = sLine(31)
-        R18R.Hikiwata = sLine(WEBDOWN_ERR_R194)
+        R18R.Hikiwata = sLine(32)
         Integer.TryParse(sLine(33), R18R.Lkind)
         Integer.TryParse(sLine(34), R18R.Mkind)
         Integer.TryParse(sLine(35), R18R.Skind)
         Integer.TryParse(sLine(36), R18R.Tkind)
-        R18R.BunName = sLine(WEBDOWN_WIDTH)
+        R18R.BunName = sLine(37)
         R18R.KindName = sLine(38)
         R18R.NameName = sLine(39)
         Decimal.TryParse(sLine(40), R18R.Quant)
@@ -107,7 +107,7 @@ Partial Public Class frmWebDownload
         R18R.SJ2adr1 = sLine(61)
         R18R.SJ2adr2 = sLine(62)
         R18R.SJ2adr3 = sLine(63)
-        R18R.SJ2adr4 = sLine(WEBDOWN_ERR_R195)
+        R18R.SJ2adr4 = sLine(64)
         R18R.SJ2tel = sLine(65)
         R18R.SJ2fax = sLine(66)
         Integer.TryParse(sLine(67), R18R.SJ2lno)
@@ -170,7 +170,7 @@ Partial Public Class frmWebDownload
         ' The four address columns are joined with no separator.
         sHadr = sLine(26) & sLine(27) & sLine(28) & sLine(29)
 
-        CAsp.JwnetM01ToCodeOrNameExt(sLine(15), sLine(24), sHadr, sTmp(1), sTmp(2), sTmp(3), sTmp(4), m_bLebel)
+        CAsp.JwnetM01ToCodeOrNameExt(sLine(15), sLine(24), sHadr, sTmp(1), sTmp(2), sTmp(3), sTmp(4), m_bLevel)
 
 
         '2021/12/08 ロードマップNo.201 排出事業場住所が取り込まれない不具合対応 BEGIN
@@ -464,7 +464,7 @@ Partial Public Class frmWebDownload
         '中間処理方法名称
         If sLine(102).Length > 0 AndAlso IsNumeric(sLine(102)) Then
             ' A stored value that fails to parse leaves 0, which triggers the default below.
-            Short.TryParse(CAsp.GetMsdata(CInt(sLine(102)), WEBDOWN_GRID_E01), R18R.db_ManiKbn)
+            Short.TryParse(CAsp.GetMsdata(CInt(sLine(102)), 10), R18R.db_ManiKbn)
         End If
         'M16-61 建廃区分のデフォルト機能を追加
         If R18R.db_ManiKbn = 0 Then
