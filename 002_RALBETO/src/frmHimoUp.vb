@@ -6,7 +6,7 @@ Public Class frmHimoUp
     ''' <summary>
     ''' These two flags are passed unchanged to every Edi_UpDate call in this form.
     ''' </summary>
-    Private Const HIMOUP_FILNAL As Boolean = True
+    Private Const HIMOUP_FINAL As Boolean = True
     Private Const HIMOUP_REMOVE As Boolean = False
     Private Const HIMOUP_MSG_TITLE As String = "ＡＳＰ最終処分報告"
 
@@ -394,7 +394,7 @@ Public Class frmHimoUp
             ' loop says.
             If sJwcode = "2000" Then
                 'ひも付けレコードの更新
-                m_cWeb.Edi_UpDate(dr, C_WEB.Web_UpDate.JWCODE, 2, HIMOUP_FILNAL, HIMOUP_REMOVE)
+                m_cWeb.Edi_UpDate(dr, C_WEB.Web_UpDate.JWCODE, 2, HIMOUP_FINAL, HIMOUP_REMOVE)
 
                 'ＭＡＮＩＦＥＳＴレコードの更新
                 ds = k.GetDataByKey(dt(0).KEY_NUM_T)
@@ -405,7 +405,7 @@ Public Class frmHimoUp
                     Continue For
                 Else
                     'ＭＡＮＩＦＥＳＴレコードの更新。完了フラグ。
-                    m_cWeb.Edi_UpDate(ds(0), C_WEB.Web_UpDate.WF, 2, HIMOUP_FILNAL, HIMOUP_REMOVE)
+                    m_cWeb.Edi_UpDate(ds(0), C_WEB.Web_UpDate.WF, 2, HIMOUP_FINAL, HIMOUP_REMOVE)
 
                     For Each dr2 As dsAspData.COMP_DATARow In dt
                         '二次マニフェストのひも付け最終処分終了報告実施済み。
@@ -421,7 +421,7 @@ Public Class frmHimoUp
                             End If
 
                             'ＭＡＮＩＦＥＳＴレコードの更新。完了フラグ。
-                            m_cWeb.Edi_UpDate(ds(0), C_WEB.Web_UpDate.WF, 2, HIMOUP_FILNAL, HIMOUP_REMOVE)
+                            m_cWeb.Edi_UpDate(ds(0), C_WEB.Web_UpDate.WF, 2, HIMOUP_FINAL, HIMOUP_REMOVE)
 
                             ReDim Preserve arKey(arKey.GetLength(0))
                             arKey(arKey.GetLength(0) - 1) = dr2.KEY_NUM_S
@@ -451,7 +451,7 @@ Public Class frmHimoUp
                 dr1.u_date = Now
                 dr1.notice = False
                 dr1.kukan = 0
-                m_cWeb.Edi_UpDate(dr1, C_WEB.Web_UpDate.JWTBL, 1, HIMOUP_FILNAL, HIMOUP_REMOVE)
+                m_cWeb.Edi_UpDate(dr1, C_WEB.Web_UpDate.JWTBL, 1, HIMOUP_FINAL, HIMOUP_REMOVE)
 
                 ' The direct msdata update runs only when RALBETO_USER equals this value. A report
                 ' sets the flag True and a cancellation sets it False.

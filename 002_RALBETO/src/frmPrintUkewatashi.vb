@@ -53,8 +53,8 @@ Public Class frmPrintUkewatashi
     ' 用紙の向き
     Private Const B_LANDSCAPE   As Boolean = False    '縦向き
     ' スクロール
-    Private Const WM_VSCROOL    As Integer = 277
-    Private Const WM_HSCROOL    As Integer = 276
+    Private Const WM_VSCROLL    As Integer = 277
+    Private Const WM_HSCROLL    As Integer = 276
     Private Const SB_LINEUP     As Integer = 0
     Private Const SB_LINEDOWN   As Integer = 1
     Private Const SB_PAGEUP     As Integer = 2
@@ -319,9 +319,9 @@ Public Class frmPrintUkewatashi
             End If
         Else
             If e.Delta > 0 Then
-                CCode.SendMsg(ppcPreview.Handle, WM_VSCROOL, SB_PAGEUP, 0)
+                CCode.SendMsg(ppcPreview.Handle, WM_VSCROLL, SB_PAGEUP, 0)
             Else
-                CCode.SendMsg(ppcPreview.Handle, WM_VSCROOL, SB_PAGEDOWN, 0)
+                CCode.SendMsg(ppcPreview.Handle, WM_VSCROLL, SB_PAGEDOWN, 0)
             End If
         End If
     End Sub
@@ -926,9 +926,9 @@ Public Class frmPrintUkewatashi
 
         ' マニフェスト番号
         rect1.X = CInt(snX + 28)      'x座標
-        ' PRINT_ZOOM_025 is 11 here, moving from the date row at snY+31 to the number row at
+        ' Moving from the date row at snY+31 to the number row at
         ' snY+42 drawn by DoPrintHed_.
-        rect1.Y = CInt(rect1.Y + PRINT_ZOOM_025)      'y座標
+        rect1.Y = CInt(rect1.Y + 11)      'y座標
         rect1.Width = 27   'width
         e.Graphics.DrawString(dr.Mno.ToString("00000000000"), font2, Brushes.Black, _
                                 rect1, sf)
@@ -936,8 +936,8 @@ Public Class frmPrintUkewatashi
         ' 排出事業者
         sf.LineAlignment = StringAlignment.Near
         rect1.X = CInt(snX + 42)      'x座標
-        ' PRINT_ZOOM_050 is 10, so the row starts at snY+52, the producer name line.
-        rect1.Y = CInt(rect1.Y + PRINT_ZOOM_050)      'y座標
+        ' The row starts at snY+52, the producer name line.
+        rect1.Y = CInt(rect1.Y + 10)      'y座標
         rect1.Width = 141   'width
         sf.Alignment = StringAlignment.Near
         sf.LineAlignment = StringAlignment.Center
@@ -1031,7 +1031,7 @@ Public Class frmPrintUkewatashi
         End If
         rect1.X = CInt(snX + 144)      'x座標
         ' A width of 10 is the unit column between the lines at 144 and 154.
-        rect1.Width = PRINT_ZOOM_050   'width
+        rect1.Width = 10   'width
         ' The unit is tried at 10.5 and 9 point, then from 8 down to 4. Only a result of 1 from
         ' MeasureStrings counts as fitting, and if even 4 point does not fit, nothing is drawn.
         If MeasureStrings(e.Graphics, font1, rect1.Width, vbf) = 1 Then
@@ -1068,7 +1068,7 @@ Public Class frmPrintUkewatashi
         rect1.X = CInt(snX + 42)      'x座標
         ' 221 + 10 = 231, the disposal site name line; the address and phone follow at 239 and
         ' 255.
-        rect1.Y = CInt(rect1.Y + PRINT_ZOOM_050)      'y座標
+        rect1.Y = CInt(rect1.Y + 10)      'y座標
         rect1.Width = 141   'width
         rect1.Height = 8    'height
 
