@@ -21,9 +21,9 @@ Public Class frmPrintPreviewSO
     Private m_iWeb As Integer = CInt(0)
     Private m_iPrint As Integer = CInt(0)
     Private m_iMax As Integer = CInt(0)             '印刷の最大ページ数
-    Private m_sPrint As String = CStr("")           ' 印刷帳票
-    Private m_sSta As String = CStr("")
-    Private m_sEnd As String = CStr("")
+    Private m_sPrint As String = ""           ' 印刷帳票
+    Private m_sSta As String = ""
+    Private m_sEnd As String = ""
     Private m_bQuant As Boolean = False
     Private m_bIdent As Boolean = False
 
@@ -399,7 +399,7 @@ Public Class frmPrintPreviewSO
         Dim snX As Single = PRINT_LEFT - fLeft           'X座標
         Dim snY As Single = PRINT_TOP - fTop           'Y座標          
         Dim iRow As Integer = CInt(0)
-        Dim sSelect As String = CStr("")
+        Dim sSelect As String = ""
 
         With e.Graphics
             .PageUnit = GraphicsUnit.Millimeter     'ミリメートルでグラフィックを描画
@@ -780,7 +780,7 @@ Public Class frmPrintPreviewSO
 
     Private Sub PrintLine_(ByVal snX As Single, ByVal snY As Single, ByVal oFont As Font, ByVal dr As dsAspTable.dtPrintManiExRow, ByVal oPrint As PrintDocument, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Dim oFormat As New StringFormat  '文字列の書式情報を格納するオブジェクト
-        Dim sSyu As String = CStr("")
+        Dim sSyu As String = ""
         Dim oGrp As Graphics = e.Graphics
 
         If oPrint.PrintController.IsPreview Then     'プレビュー表示の場合はツリーのrootを作成

@@ -140,9 +140,7 @@ Public Class frmWebList
 
         '2013.11.22 status更新ボタンを有効にする
         Select Case CInt(cmbReport.SelectedItem.Value)
-            ' These literals match WEBLIST_LST_RESEV, TRANS and ERR; renumbering the constants
-            ' means updating this list too.
-            Case 1, 2, 3
+            Case WEBLIST_LST_RESEV, WEBLIST_LST_TRANS, WEBLIST_LST_ERR
                 btnView.Enabled = True
             Case Else
                 btnView.Enabled = False

@@ -9,10 +9,6 @@ Public Class frmWebNotice
 
 #Region "　定数　"
     Private Const WEBNOTICE_MSG_TITLE As String = "ＡＳＰ通知情報"
-    ''' <summary>
-    ''' DoAgreTrans_ compares its argument to the literals "1" and "2" when choosing the result
-    ''' message, so these two values must stay in step with those literals.
-    ''' </summary>
     Private Const WEBNOTICE_AGRE As String = "1"                'マニフェスト承認パラメータ
     Private Const WEBNOTICE_NEGATE As String = "2"              '     〃         否認
     ''' <summary>
@@ -529,7 +525,7 @@ Public Class frmWebNotice
                 dr.edi_name = r.name
                 dr.edi_code1 = r.h_code
                 dr.edi_code2 = 0
-                dr.edi_table = 1
+                dr.edi_table = WEBNOTICE_M01
                 dr.u_date = Now
                 dr.u_tanto = My.Settings.UserID
                 m_oDt.Rows.Add(dr)
@@ -546,7 +542,7 @@ Public Class frmWebNotice
                 dr.edi_name = r.name
                 dr.edi_code1 = r.t_code
                 dr.edi_code2 = 0
-                dr.edi_table = 2
+                dr.edi_table = WEBNOTICE_M03
                 dr.u_date = Now
                 dr.u_tanto = My.Settings.UserID
                 m_oDt.Rows.Add(dr)
@@ -563,7 +559,7 @@ Public Class frmWebNotice
                 dr.edi_name = r.name
                 dr.edi_code1 = r.s_code
                 dr.edi_code2 = r.j_code
-                dr.edi_table = 3
+                dr.edi_table = WEBNOTICE_M06
                 dr.u_date = Now
                 dr.u_tanto = My.Settings.UserID
                 m_oDt.Rows.Add(dr)
@@ -1066,10 +1062,9 @@ Public Class frmWebNotice
                 End If
 
             Else
-                ' Same values as WEBNOTICE_AGRE and WEBNOTICE_NEGATE.
-                If sKbn = "1" Then
+                If sKbn = WEBNOTICE_AGRE Then
                     MessageBox.Show("承認しました", WEBNOTICE_MSG_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                ElseIf sKbn = "2" Then
+                ElseIf sKbn = WEBNOTICE_NEGATE Then
                     MessageBox.Show("否認しました", WEBNOTICE_MSG_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
             End If

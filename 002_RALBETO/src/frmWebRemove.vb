@@ -292,15 +292,15 @@ Public Class frmWebRemove
             ' cancelled. Kind 3 (errors) allows neither. Other values leave the controls as they
             ' were.
             Select Case CType(CType(.SelectedItem, GrapeCity.Win.Input.ListItemBase).Value, Integer)
-                Case 1
+                Case WEBLIST_LST_RESEV
                     Me.dteTrans.Enabled = False
                     Me.dteTrans.SingleBorderColor = Color.DarkGray
                     Me.btnSend.Enabled = True
-                Case 2
+                Case WEBLIST_LST_TRANS
                     Me.dteTrans.Enabled = True
                     Me.dteTrans.SingleBorderColor = Color.SteelBlue
                     Me.btnSend.Enabled = False
-                Case 3
+                Case WEBLIST_LST_ERR
                     Me.dteTrans.Enabled = False
                     Me.dteTrans.SingleBorderColor = Color.DarkGray
                     Me.btnSend.Enabled = False
@@ -365,7 +365,7 @@ Public Class frmWebRemove
         End If
 
         ' The sent list (item 2) is searched by date, so it cannot run without one.
-        If cmbKind.SelectedIndex > 0 AndAlso CType(cmbKind.SelectedItem.Value, Integer) = 2 AndAlso Me.dteTrans.Value Is Nothing Then
+        If cmbKind.SelectedIndex > 0 AndAlso CType(cmbKind.SelectedItem.Value, Integer) = WEBLIST_LST_TRANS AndAlso Me.dteTrans.Value Is Nothing Then
             MessageBox.Show("正しい日付が選択されていません。", WEBLIST_MSG_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             GoTo DoFind_Exit
         End If
@@ -390,12 +390,12 @@ Public Class frmWebRemove
 
         If cmbKind.SelectedIndex > 0 Then
             Select Case CType(CType(cmbKind.SelectedItem, GrapeCity.Win.Input.ListItemBase).Value, Integer)
-                Case 1
+                Case WEBLIST_LST_RESEV
                     m_cWeb.EdiYoyakuList(1, sBase, sInput, sFileName)            ' 予約一覧機能呼び出し
-                Case 2
+                Case WEBLIST_LST_TRANS
                     sBase = dteTrans.Value.ToString("yyyy/MM/dd")
                     m_cWeb.EdiYoyakuList(2, sBase, sInput, sFileName)            ' 予約一覧機能呼び出し
-                Case 3
+                Case WEBLIST_LST_ERR
                     m_cWeb.EdiYoyakuList(3, sBase, sInput, sFileName)            ' 予約一覧機能呼び出し
                 Case Else
                     MessageBox.Show("種別が正しく選択されていません。", WEBLIST_MSG_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Warning)
