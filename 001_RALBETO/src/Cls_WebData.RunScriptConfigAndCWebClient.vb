@@ -84,7 +84,6 @@ Partial Public Class Cls_WebData
                 ' shows a message box and returns False.
                 sRet = Encoding.GetEncoding(sEnc).GetString(btRet)
             End If
-            oReq.Dispose()
             bRet = True
         Catch exWeb As WebException
             If sStatus Is Nothing Then
