@@ -124,7 +124,7 @@ Public Class SendAndListTests
         dgv.CurrentCell = rw.Cells("key_num")
         Dim sLog As String = "/tmp/browser/urls.log"
         Dim iSeen As Integer = If(File.Exists(sLog), File.ReadAllLines(sLog).Length, 0)
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {EventArgs.Empty})
+        DownloadTests.Run(dgv, "OnDoubleClick", EventArgs.Empty)
         Dim dtEnd As Date = Now.AddSeconds(15)
         Do Until (File.Exists(sLog) AndAlso File.ReadAllLines(sLog).Skip(iSeen).Any(Function(x) x.Contains("&key=" & iKey & "&"))) OrElse Now > dtEnd
             TestEnv.Pump(200)
@@ -142,7 +142,7 @@ Public Class SendAndListTests
         End Using
         Assert.Equal(0, dgv.RowCount)
         ' A double click on the emptied list does nothing.
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {EventArgs.Empty})
+        DownloadTests.Run(dgv, "OnDoubleClick", EventArgs.Empty)
         ' Sent, it is no longer among the reservations マニ抽出 lists.
         Ctl(Of Button)(fRt, "btnFind").PerformClick()
         TestEnv.Pump()
