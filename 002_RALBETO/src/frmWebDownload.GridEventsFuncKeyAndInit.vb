@@ -905,9 +905,6 @@ Partial Public Class frmWebDownload
                 col.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
             End If
         Next
-        If col IsNot Nothing Then
-            col = Nothing
-        End If
     End Sub
 
 End Class

@@ -323,7 +323,6 @@ Partial Public Class frmWebDownload
             ' one flag, so the step carries over when the user switches between them.
             m_bAllCol2 = Not m_bAllCol2
         End If
-        If dgvc IsNot Nothing Then : dgvc = Nothing : End If
     End Sub
 #Region "管理票一覧画面の切り替え処理"
 
