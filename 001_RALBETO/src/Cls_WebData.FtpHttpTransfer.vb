@@ -12,11 +12,6 @@ Partial Public Class Cls_WebData
     ''' </summary>
     ''' <remarks></remarks>
     Private Const WEBDATA_PASS As String = "<PASSWORD>"
-    ''' <summary>
-    '''SERVER種別（SQL2008 = 10、SQL2012 = 11）
-    ''' </summary>
-    ''' <remarks></remarks>
-    Private Const WEBDATA_SQL2008 As Integer = 10
 #End Region
 
 

@@ -39,13 +39,6 @@ Partial Public Class Cls_WebData
     '廃棄物情報・大項目コード
     Private Const WEBDATA_CNST = 1
 
-    '車両番号１
-    Private Const WEBDATA_TRUCK1 = 1
-    '車両番号２
-    Private Const WEBDATA_TRUCK2 = 2
-    '車両番号３
-    Private Const WEBDATA_TRUCK3 = 3
-
     'ALERT メッセージタイトル
 
     'RALBETO_DBのバージョン（SQL2008）
