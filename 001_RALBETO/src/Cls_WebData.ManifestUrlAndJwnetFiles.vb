@@ -372,7 +372,7 @@ Partial Public Class Cls_WebData : Implements IDisposable
 
     End Function
 
-    Public Sub WriteJwnetTrans(sFile As String, oMani As CWebUtl.JwnetTrans, aoD25() As CWebUtl.JwnetD25)
+    Public Function WriteJwnetTrans(sFile As String, oMani As CWebUtl.JwnetTrans, aoD25() As CWebUtl.JwnetD25) As Boolean
 
         ' Web type 1 writes kind 1 in the header, and every other type writes 2.
         Dim iKbn As Integer = IIf(m_iWeb = 1, 1, 2)
@@ -434,13 +434,15 @@ Partial Public Class Cls_WebData : Implements IDisposable
                 End If
 
             End Using
+            WriteJwnetTrans = True
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "WriteJwnetTrans", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-    End Sub
+    End Function
 
-    Public Sub WriteJwnetAgre(sFile As String, oAgr() As CWebUtl.JwnetAgre)
+    Public Function WriteJwnetAgre(sFile As String, oAgr() As CWebUtl.JwnetAgre) As Boolean
 
         Dim iKbn As Integer = IIf(m_iWeb = 1, 1, 2)
         Dim sBuf As String = ""
@@ -474,11 +476,13 @@ Partial Public Class Cls_WebData : Implements IDisposable
                 Next
 
             End Using
+            WriteJwnetAgre = True
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "WriteJwnetAgre", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-    End Sub
+    End Function
 
     Public Function WriteJwnetInfo(sFile As String, dr() As DataRow, sInfo As String, sKind As String, sSta As String, sEnd As String) As Boolean
 
@@ -522,7 +526,6 @@ Partial Public Class Cls_WebData : Implements IDisposable
             End Using
 
         Catch ex As Exception
-            ' Unlike the other writers, this one reports errors to the user.
             MessageBox.Show(ex.Message, "MakeJwnetInfo", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 

@@ -188,8 +188,9 @@ Public Class frmPrintPreviewSO
     Private Sub treList_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles treList.AfterSelect
         Dim p As Integer = CInt(0)
 
-        ' If Tag does not parse, p stays 0. Page numbers in the tree start at 1, while StartPage
-        ' starts at 0.
+        ' The blank node at the end of a long list has no Tag and no page. Page numbers in the tree
+        ' start at 1, while StartPage starts at 0.
+        If e.Node.Tag Is Nothing Then Return
         Call Integer.TryParse(e.Node.Tag.ToString, p)
 
         ppcPreview.StartPage = p - 1
@@ -211,7 +212,8 @@ Public Class frmPrintPreviewSO
                     ' becomes 1.1.
                     .Zoom += 0.1
                 Case MouseButtons.Right
-                    .Zoom -= 0.1
+                    ' Zoom must stay above 0, so the last step down is not taken.
+                    If .Zoom > 0.1 Then .Zoom -= 0.1
             End Select
         End With
     End Sub
@@ -588,7 +590,6 @@ Public Class frmPrintPreviewSO
     Private Sub PrintCheckList_(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Dim oFont As New Font("メイリオ", 9)
         Dim oPrint As PrintDocument = CType(sender, PrintDocument)
-        Dim flg As Boolean = False
         Dim Dt As dsAspTable.dtPrintManiExRow = Nothing     '帳票用データテーブルの行を格納する変数
 
         Dim fLeft As Single = CSng(IIf(Not oPrint.PrintController.IsPreview, oPrint.DefaultPageSettings.Margins.Left, 0))
@@ -639,22 +640,20 @@ Public Class frmPrintPreviewSO
                 Select Case m_iPrint
                     Case PRINT_LST_RESEV, PRINT_LST_TRANS
                     Case Else
-                        ' Records the key of the first row on every page after the first, so a
-                        ' range print can restore m_iKey for that page.
+                        ' Records the key carried into every page after the first, so a range
+                        ' print can restore m_iKey for that page.
                         If oPrint.PrintController.IsPreview AndAlso _
                             iRow > 0 AndAlso iRow = m_iRow Then
-                            m_iRang(m_iPage).iKey = Dt.key_num
+                            m_iRang(m_iPage).iKey = m_iKey
                         End If
 
                         ' With m_bIdent set, a row whose key_num equals the previous printed row's
                         ' key is skipped. Only consecutive duplicates collapse, so the grouping
-                        ' depends on row order. A skipped row does not move snY or update m_iRow,
-                        ' and the page-break test below is not reached for it.
+                        ' depends on row order. A skipped row does not move snY, but it moves
+                        ' m_iRow on and takes the page-break test below.
                         If m_bIdent AndAlso m_iKey = Dt.key_num Then
-                            flg = True
-                            Continue For
+                            GoTo NextRow
                         Else
-                            flg = False
                             m_iKey = Dt.key_num
                         End If
                 End Select
@@ -673,6 +672,7 @@ Public Class frmPrintPreviewSO
                 End Select
                 snY += 15.0F
 
+NextRow:
                 '帳票用データテーブルの行インデックスを次に進める
                 m_iRow = iRow + 1
                 ' The break tests the absolute row index, so pages end after rows 10, 21, 32 and
@@ -697,18 +697,8 @@ Public Class frmPrintPreviewSO
                     If oPrint.PrintController.IsPreview Then
                         m_iMax = m_iPage
                     End If
-                    ' The last row is still to print, so the list goes on to a further page; the
-                    ' other lists end here only when that row was a skipped duplicate.
-                    Select Case m_iPrint
-                        Case PRINT_LST_RESEV, PRINT_LST_TRANS
-                            e.HasMorePages = True
-                        Case Else
-                            If flg Then
-                                m_iRow = 0
-                                m_iPage = 0
-                            End If
-                            e.HasMorePages = Not flg
-                    End Select
+                    ' The last row is still to print, so the list goes on to a further page.
+                    e.HasMorePages = True
 
                 Else
                     If Not oPrint.PrintController.IsPreview AndAlso _

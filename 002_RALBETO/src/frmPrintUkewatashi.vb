@@ -177,9 +177,10 @@ Public Class frmPrintUkewatashi
         Select Case e.KeyCode
             Case Keys.Enter
                 With ppcPreview
-                    If tstPage.Text <> "" Then
+                    If Val(tstPage.Text) > 0 Then
                         ' The box accepts only digits and backspace, so the text is a page number
-                        ' counted from 1, while StartPage counts from 0.
+                        ' counted from 1, while StartPage counts from 0. An empty box or 0 shows
+                        ' the first page.
                         .StartPage = CInt(tstPage.Text) - 1
                     Else
                         .StartPage = 0
@@ -283,6 +284,8 @@ Public Class frmPrintUkewatashi
 
     Private Sub treList_AfterSelect(sender As Object, e As System.Windows.Forms.TreeViewEventArgs) Handles treList.AfterSelect
         Dim iPage As Integer = 0
+        ' The blank node at the end of a long list has no Tag and no page.
+        If e.Node.Tag Is Nothing Then Return
         Integer.TryParse(e.Node.Tag.ToString, iPage)
         ' Tag holds the page number counted from 1; StartPage counts from 0.
         ppcPreview.StartPage = iPage - 1
@@ -302,7 +305,8 @@ Public Class frmPrintUkewatashi
                 End With
             Case Windows.Forms.MouseButtons.Right
                 With o
-                    .Zoom -= 0.1
+                    ' Zoom must stay above 0, so the last step down is not taken.
+                    If .Zoom > 0.1 Then .Zoom -= 0.1
                 End With
         End Select
     End Sub

@@ -512,7 +512,10 @@ Partial Public Class frmWebDownload
         End If
 
         'トランファイルの生成
-        m_cWeb.WriteJwnetTrans(sCsv, m_tagTrans, m_tagD25)
+        If m_cWeb.WriteJwnetTrans(sCsv, m_tagTrans, m_tagD25) = False Then
+            doTimerStop_()
+            GoTo ExitProc
+        End If
 
         'メンテナンスコードが正しいかをまず判定
         If m_cWeb.Edi_UploadEx(sCsv, sDown, True, True) = False Then

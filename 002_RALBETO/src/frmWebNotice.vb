@@ -1024,7 +1024,7 @@ Public Class frmWebNotice
             sNEdi = "加入者番号："
             sNNo = "通知番号："
 
-            m_cWeb.WriteJwnetAgre(sUp, Jagre)
+            If m_cWeb.WriteJwnetAgre(sUp, Jagre) = False Then GoTo DeleteFiles
             m_cWeb.Edi_UpLoad(sUp, sDw, True)
             m_cWeb.ReadJwnetFile(sDw, Nothing, Nothing, dtAgre, dtErr)
             ' The success message appears only when the reply holds no error rows at all;
@@ -1071,6 +1071,7 @@ Public Class frmWebNotice
             dtAgre.Dispose()
             dtErr.Dispose()
         End If
+DeleteFiles:
         ' The temporary files are removed even when nothing was sent.
         If System.IO.File.Exists(sUp) Then
             System.IO.File.Delete(sUp)

@@ -357,11 +357,27 @@ Public Class DownloadTests
             Dim dgv As DataGridView = Ctl(Of DataGridView)(f, "dgvManiR18")
             dgv.Rows(0).Selected = True
             Dim iPages As Integer = -1
+            Dim oErr As Exception = Nothing
+            Dim dZoom As Double = 0
+            Dim sPage As String = ""
             Dim tp As Timer = Nothing
             Dim t As Timer = OnShown(Function(x) TypeOf x Is RALBETO.frmPrintUkewatashi,
                                      Sub(o)
                                          TestEnv.Pump(1500)
                                          iPages = CInt(Fld(o, "m_iMax"))
+                                         ' Right clicks at 25 % stop above 0; page 0 in the page box shows page 1.
+                                         Dim ppc As PrintPreviewControl = Ctl(Of PrintPreviewControl)(o, "ppcPreview")
+                                         Dim tst As ToolStripItem = AllControls(o).OfType(Of ToolStrip).SelectMany(Function(x) x.Items.Cast(Of ToolStripItem)).First(Function(x) x.Name = "tstPage")
+                                         oErr = Record.Exception(Sub()
+                                                                     ppc.Zoom = 0.25
+                                                                     For i As Integer = 1 To 3
+                                                                         Run(o, "ppcPrintPreview_MouseClick", ppc, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
+                                                                     Next
+                                                                     tst.Text = "0"
+                                                                     Run(o, "tstPage_KeyDown", tst, New KeyEventArgs(Keys.Enter))
+                                                                 End Sub)
+                                         dZoom = ppc.Zoom
+                                         sPage = tst.Text
                                          tp = OnPrintDialog()
                                          Run(o, "tsbPrint_Click", o, EventArgs.Empty)
                                          o.Close()
@@ -369,6 +385,9 @@ Public Class DownloadTests
             Dim sText As String = TestEnv.PrintedText(AddressOf btn.PerformClick)
             t.Dispose()
             Assert.Equal(1, iPages)
+            Assert.Null(oErr)
+            Assert.InRange(dZoom, 0.01, 0.1)
+            Assert.Equal("1", sPage)
             Assert.Contains("確 認 票", sText)
         Finally
             CloseAll(f)

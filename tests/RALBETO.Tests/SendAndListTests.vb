@@ -183,6 +183,43 @@ Public Class SendAndListTests
         ' Pages 1-2 of the 13 rows (DAY～DAY+1): page 2 starts with the 12th.
         Ctl(Of GrapeCity.Win.Input.Date)(f, "dteMdateEnd").Value = DAY.AddDays(1)
         Assert.Equal(13, oRows.Matches(TestEnv.PrintList(Ctl(Of Button)(f, "btnPrint"), {1, 2})).Count)
+
+        ' 同じマニフェストは印刷しない on 60 rows made from that list, numbered 38000000000 on: rows 10
+        ' and 58-59 repeat the manifest before them. Row 10, skipped at the page break, ends page 1,
+        ' page 2 printed alone starts with row 11, and the list ends on page 6.
+        Dim sFile As String
+        Using cWeb As New RALBETO.Cls_WebData(9)
+            sFile = cWeb.GetSanpaiLocalTextPath & "YoyakuList.dat"
+        End Using
+        Dim oEuc As Text.Encoding = Text.Encoding.GetEncoding("EUC-JP")
+        Dim sF() As String = File.ReadAllLines(sFile, oEuc)(0).Split(","c)
+        File.WriteAllLines(sFile, Enumerable.Range(0, 60).Select(
+            Function(i)
+                sF(0) = If(i = 10, 10, Math.Min(i, 57) + 1).ToString       ' key_num
+                sF(3) = (38000000000L + i).ToString                         ' m_no
+                sF(sF.Length - 2) = (i + 1).ToString                        ' the list's line number
+                Return String.Join(",", sF)
+            End Function), oEuc)
+        Dim btn As New Button
+        AddHandler btn.Click, Sub()
+                                  Using p As New RALBETO.frmPrintPreviewSO With {.SetWebKbn = 9, .SetPrint = 6, .SetIdentity = True}
+                                      p.ShowDialog()
+                                  End Using
+                              End Sub
+        Assert.Equal(Enumerable.Range(11, 11).Select(Function(i) (38000000000L + i).ToString),
+                     New Regex("\b380000000\d\d\b").Matches(TestEnv.PrintList(btn, {2, 2})).Cast(Of Match).Select(Function(m) m.Value))
+        Assert.Equal("2/6", TestEnv.PreviewPage)
+        ' Right clicks at 25 % stop above 0.
+        Using p As New RALBETO.frmPrintPreviewSO With {.SetWebKbn = 9, .SetPrint = 6}
+            p.Show()
+            TestEnv.Pump()
+            Dim ppc As PrintPreviewControl = Ctl(Of PrintPreviewControl)(p, "ppcPreview")
+            ppc.Zoom = 0.25
+            For i As Integer = 1 To 3
+                DownloadTests.Run(p, "ppcPreview_MouseClick", ppc, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
+            Next
+            Assert.InRange(ppc.Zoom, 0.01, 0.1)
+        End Using
     End Sub
 
     <Fact>
