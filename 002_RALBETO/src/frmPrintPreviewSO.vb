@@ -640,10 +640,10 @@ Public Class frmPrintPreviewSO
                 Select Case m_iPrint
                     Case PRINT_LST_RESEV, PRINT_LST_TRANS
                     Case Else
-                        ' Records the key carried into every page after the first, so a range
-                        ' print can restore m_iKey for that page.
+                        ' Records the key carried into every page after the first, at the page's
+                        ' first row, so a range print can restore m_iKey for that page.
                         If oPrint.PrintController.IsPreview AndAlso _
-                            iRow > 0 AndAlso iRow = m_iRow Then
+                            iRow > 0 AndAlso iRow = m_iRang(m_iPage).iRow Then
                             m_iRang(m_iPage).iKey = m_iKey
                         End If
 

@@ -184,9 +184,9 @@ Public Class SendAndListTests
         Ctl(Of GrapeCity.Win.Input.Date)(f, "dteMdateEnd").Value = DAY.AddDays(1)
         Assert.Equal(13, oRows.Matches(TestEnv.PrintList(Ctl(Of Button)(f, "btnPrint"), {1, 2})).Count)
 
-        ' 同じマニフェストは印刷しない on 60 rows made from that list, numbered 38000000000 on: rows 10
+        ' 同じマニフェストは印刷しない on 60 rows made from that list, numbered 38000000000 on: rows 10-11
         ' and 58-59 repeat the manifest before them. Row 10, skipped at the page break, ends page 1,
-        ' page 2 printed alone starts with row 11, and the list ends on page 6.
+        ' page 2 printed alone skips row 11 too, and the list ends on page 6.
         Dim sFile As String
         Using cWeb As New RALBETO.Cls_WebData(9)
             sFile = cWeb.GetSanpaiLocalTextPath & "YoyakuList.dat"
@@ -195,7 +195,7 @@ Public Class SendAndListTests
         Dim sF() As String = File.ReadAllLines(sFile, oEuc)(0).Split(","c)
         File.WriteAllLines(sFile, Enumerable.Range(0, 60).Select(
             Function(i)
-                sF(0) = If(i = 10, 10, Math.Min(i, 57) + 1).ToString       ' key_num
+                sF(0) = If(i = 10 OrElse i = 11, 10, Math.Min(i, 57) + 1).ToString ' key_num
                 sF(3) = (38000000000L + i).ToString                         ' m_no
                 sF(sF.Length - 2) = (i + 1).ToString                        ' the list's line number
                 Return String.Join(",", sF)
@@ -206,7 +206,7 @@ Public Class SendAndListTests
                                       p.ShowDialog()
                                   End Using
                               End Sub
-        Assert.Equal(Enumerable.Range(11, 11).Select(Function(i) (38000000000L + i).ToString),
+        Assert.Equal(Enumerable.Range(12, 10).Select(Function(i) (38000000000L + i).ToString),
                      New Regex("\b380000000\d\d\b").Matches(TestEnv.PrintList(btn, {2, 2})).Cast(Of Match).Select(Function(m) m.Value))
         Assert.Equal("2/6", TestEnv.PreviewPage)
         ' Right clicks at 25 % stop above 0.
